@@ -1,0 +1,67 @@
+Partial Class frmTakbulim
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents chkNov As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDec As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMay As System.Windows.Forms.CheckBox
+    Friend WithEvents chkJun As System.Windows.Forms.CheckBox
+    Friend WithEvents chkMar As System.Windows.Forms.CheckBox
+    Friend WithEvents chkApr As System.Windows.Forms.CheckBox
+    Friend WithEvents chkFeb As System.Windows.Forms.CheckBox
+    Friend WithEvents chkJan As System.Windows.Forms.CheckBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents cmbShana As System.Windows.Forms.ComboBox
+    Friend WithEvents txtGviyaShnati As System.Windows.Forms.TextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblDiraNumK As System.Windows.Forms.Label
+    Friend WithEvents dtgKartisDayarimList As System.Windows.Forms.DataGridView
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents lblLnameK As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents dtgSugTakbul As System.Windows.Forms.DataGridView
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents lblEmailK As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents lblAvodaK As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents lblPelK As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents lblTelK As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents lblPaeilK As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents lblStatusk As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents lblDayar2K As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents lblDayar1K As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents lblChyuvItra As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents lblChyuvShulam As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents lblChyuvChodshi As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents lblChyuvLoShulam As System.Windows.Forms.Label
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents tlpTakbulim As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpKartisDayar As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpTakbulNew As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpShnati As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TableLayoutPanel6 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lblAtraa As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents txtDiraChoose As System.Windows.Forms.TextBox
+    Friend WithEvents btnBecharDiraChoose As System.Windows.Forms.Button
+    Friend WithEvents tlpDiraUserAddNewTakbulChoose As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpDiraUserKartisTakbulChoose As System.Windows.Forms.TableLayoutPanel
+
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents btnBecharDiraKartisChoose As System.Windows.Forms.Button
+    Friend WithEvents txtDiraKartisChoose As System.Windows.Forms.TextBox
+End Class
