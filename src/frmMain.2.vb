@@ -404,22 +404,6 @@ Partial Public Class frmMain
         con.Close()
 
     End Sub
-    Private Sub NavigateWebURL(URL As String, Optional browser As String = "default")
-        If browser <> "default" Then
-            Try
-                ' If the named browser cannot start, the URL is opened with the shell's default
-                ' handler.
-                System.Diagnostics.Process.Start(browser, URL)
-            Catch ex As Exception
-                System.Diagnostics.Process.Start(URL)
-            End Try
-
-        Else
-            System.Diagnostics.Process.Start(URL)
-
-        End If
-
-    End Sub
     Private Sub ShelachToSql()
 
         ' This closes the session log begun in frmMain_Load.

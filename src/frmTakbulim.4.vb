@@ -460,4 +460,71 @@ Partial Public Class frmTakbulim
     Private Sub dtgDayarListTakbulim_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dtgDayarListTakbulim.CellContentClick
 
     End Sub
+    ''' <summary>
+    ''' Shows the chosen flat's dues record for the year in cmbShana: the annual sum, the paid
+    ''' months and the charge block, and the balance after the year's receipts. A flat with no
+    ''' record for that year shows zeros. It writes nothing.
+    ''' </summary>
+    Private Sub HatzegGviyaShnati()
+        dsGV.Clear()
+        sqlGV = "SELECT GviyaId,NechesId,DiraNum,Shana,SchumShnati,Jan01,Feb02,Mar03,Apr04,May05,Jun06,Jul07,Aug08,Sep09,Oct10,Nov11,Dec12 FROM tblGviya WHERE (NechesId = " & NechesIdChoose & ") AND (DiraNum = " & DiraNumChoose & ") AND (Shana = ?)"
+        daGV = New OleDbDataAdapter(sqlGV, con)
+        daGV.SelectCommand.Parameters.AddWithValue("?", Val(cmbShana.Text))
+        daGV.Fill(dsGV, "GviyaShnatiHatzega")
+        Dim Chodashim() As CheckBox = {chkJan, chkFeb, chkMar, chkApr, chkMay, chkJun, chkJul, chkAug, chkSep, chkOct, chkNov, chkDec}
+        Dim Amudot() As String = {"Jan01", "Feb02", "Mar03", "Apr04", "May05", "Jun06", "Jul07", "Aug08", "Sep09", "Oct10", "Nov11", "Dec12"}
+        Dim SchumShnati As Double = 0
+        Dim KamutShulam As Integer = 0
+        With dsGV.Tables("GviyaShnatiHatzega")
+            If .Rows.Count > 0 Then SchumShnati = Val(.Rows(0)("SchumShnati").ToString)
+            For i = 0 To 11
+                Chodashim(i).Checked = .Rows.Count > 0 AndAlso CBool(.Rows(0)(Amudot(i)))
+                If Chodashim(i).Checked Then KamutShulam += 1
+            Next
+        End With
+        txtGviyaShnati.Text = SchumShnati
+        lblChyuvChodshi.Text = Format(SchumShnati / 12, "#,##0.00")
+        lblChyuvShulam.Text = KamutShulam
+        lblChyuvLoShulam.Text = 12 - KamutShulam
+
+        dsGV.Clear()
+        sqlGV = "SELECT tblTakbulim.Schum FROM tblDayarim INNER JOIN tblTakbulim ON tblDayarim.DayarId = tblTakbulim.DayarId " &
+            "WHERE (tblTakbulim.NechesId = ?) AND (DiraNum = ?) AND (DATEPART('yyyy',Pdate) = ?)"
+        daGV = New OleDbDataAdapter(sqlGV, con)
+        daGV.SelectCommand.Parameters.AddWithValue("?", CInt(NechesIdChoose))
+        daGV.SelectCommand.Parameters.AddWithValue("?", CInt(DiraNumChoose))
+        daGV.SelectCommand.Parameters.AddWithValue("?", CInt(Val(cmbShana.Text)))
+        daGV.Fill(dsGV, "TakbuleyShana")
+        SachSchumKolel = Val(dsGV.Tables("TakbuleyShana").Compute("SUM(Schum)", "").ToString)
+        lblChyuvItra.Text = Format(SchumShnati - SachSchumKolel, "#,##0.00")
+        lblAtraa.Visible = SachSchumKolel > SchumShnati
+    End Sub
+
+    ''' <summary>
+    ''' Clears the new-receipt entry row back to its defaults. The year panel is left alone, since
+    ''' btnShow_Click has just refreshed it.
+    ''' </summary>
+    Private Sub NakeSadotNewTakbul()
+        txtTdate.Value = Today.Date : txtPdate.Value = Today.Date
+        cmbSugTakbul.Text = "ועד בית" : cmbOfenTashlum.Text = "מזומן" : cmbVMembers.Text = "הנהלה"
+        txtPerut.Text = "" : txtSchum.Text = ""
+        txtCheckNum.Text = "" : txtBankNum.Text = "" : txtSnifNum.Text = "" : txtCheshbonNum.Text = ""
+        txtSchum.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The property's next receipt number: one more than the highest it has issued.
+    ''' </summary>
+    Private Sub MisparKabalaChadash()
+        dsKN.Clear()
+        sqlKN = "SELECT KabalaNum FROM tblTakbulim WHERE NechesId = ?"
+        daKN = New OleDbDataAdapter(sqlKN, con)
+        daKN.SelectCommand.Parameters.AddWithValue("?", CInt(NechesIdChoose))
+        daKN.Fill(dsKN, "MisparKabala")
+        Dim MisparGavoah As Double = 0
+        For Each rowKN As DataRow In dsKN.Tables("MisparKabala").Rows
+            If Val(rowKN("KabalaNum").ToString) > MisparGavoah Then MisparGavoah = Val(rowKN("KabalaNum").ToString)
+        Next
+        txtKabalaNum.Text = Format(MisparGavoah + 1, "00000")
+    End Sub
 End Class
