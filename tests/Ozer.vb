@@ -1,0 +1,170 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports Mono.Data.Sqlite
+Imports VaadBait.My
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helpers. Each test runs on a UI thread of its own, so the program's default form
+''' instances are new for it. It starts the program on a fresh copy of the database, answers
+''' the message boxes the program shows (keeping their text in Hodaot) and acts on each modal
+''' form as it opens, as a user would.
+''' </summary>
+Friend Module Ozer
+
+    ''' <summary>The text of every message box shown during the test, in order.</summary>
+    Public Hodaot As New List(Of String)
+    Private ReadOnly Tshuvot As New Queue(Of MsgBoxResult)
+    Private ReadOnly Peulot As New List(Of Tuple(Of Type, Action(Of Form)))
+    Private ReadOnly Shgiot As New List(Of Exception)
+    Private ReadOnly Neenu As New HashSet(Of Form)
+    Private SnapshotMuchan As Boolean
+
+    Public ReadOnly Property NovDb As String
+        Get
+            Return Path.Combine(Application.StartupPath, "NovDb.mdb")
+        End Get
+    End Property
+
+    ''' <summary>Runs a test on its own UI thread and fails it with whatever went wrong there.</summary>
+    Public Sub Harez(bdika As Action)
+        Hodaot.Clear() : Tshuvot.Clear() : Peulot.Clear() : Shgiot.Clear() : Neenu.Clear()
+        Dim t As New Thread(
+            Sub()
+                AddHandler Application.ThreadException, Sub(s, e) Shgiot.Add(e.Exception)
+                Dim Shaon As New System.Windows.Forms.Timer With {.Interval = 50}
+                AddHandler Shaon.Tick, AddressOf Tik
+                Shaon.Start()
+                Try
+                    bdika()
+                Catch ex As Exception
+                    Shgiot.Add(ex)
+                Finally
+                    Shaon.Stop()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(180000) Then Shgiot.Add(New TimeoutException("the test hung; messages: " & String.Join(" | ", Hodaot)))
+        If Shgiot.Count > 0 Then Throw New Exception(Shgiot(0).Message & " (messages: " & String.Join(" | ", Hodaot) & ")", Shgiot(0))
+    End Sub
+
+    ''' <summary>When a form of type T opens, runs the user's steps on it.</summary>
+    Public Sub KsheYiftach(Of T As Form)(peula As Action(Of T))
+        Peulot.Add(Tuple.Create(Of Type, Action(Of Form))(GetType(T), Sub(f) peula(CType(f, T))))
+    End Sub
+
+    ''' <summary>The answer for the next Yes/No message box; without one, the first button is taken.</summary>
+    Public Sub HosefTshuva(tshuva As MsgBoxResult)
+        Tshuvot.Enqueue(tshuva)
+    End Sub
+
+    Private Sub Tik(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.IsDisposed OrElse Not f.Visible OrElse Neenu.Contains(f) Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Neenu.Add(f)
+                AnehLeHodaa(f)
+                Continue For
+            End If
+            Dim p = Peulot.FirstOrDefault(Function(x) x.Item1 Is f.GetType())
+            If p Is Nothing Then Continue For
+            Peulot.Remove(p)
+            Neenu.Add(f)
+            Try
+                p.Item2(f)
+            Catch ex As Exception
+                Shgiot.Add(ex)
+                f.Close()
+            End Try
+        Next
+    End Sub
+
+    Private Sub AnehLeHodaa(f As Form)
+        Const Pnimi As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Hodaot.Add(CStr(f.GetType().GetField("msgbox_text", Pnimi).GetValue(f)))
+        Dim Kaftorim = CType(f.GetType().GetField("buttons", Pnimi).GetValue(f), Button()).Where(Function(b) b IsNot Nothing).ToList()
+        Dim Kaftor As Button = Kaftorim(0)
+        If Tshuvot.Count > 0 AndAlso Kaftorim.Count > 1 Then
+            Dim tshuva = CType(Tshuvot.Dequeue(), DialogResult)
+            Kaftor = Kaftorim.First(Function(b) b.DialogResult = tshuva)
+        End If
+        Kaftor.PerformClick()
+    End Sub
+
+    ''' <summary>Makes NovDb.mdb anew from the shipped NovDb.sql.</summary>
+    Public Sub NovDbChadash()
+        SqliteConnection.ClearAllPools()
+        File.Delete(NovDb)
+        Using con As New SqliteConnection("Data Source=" & NovDb)
+            con.Open()
+            Using cmd As New SqliteCommand(File.ReadAllText(Path.Combine(Application.StartupPath, "NovDb.sql")), con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The first run on the shipped database: the Demo licence is stored and the main window
+    ''' opens on the add-property form, which is filled and saved. Returns the main window.
+    ''' </summary>
+    Public Function KnisaRishona() As frmMain
+        NovDbChadash()
+        KsheYiftach(Of frmNeches)(
+            Sub(f)
+                f.txtAddress.Text = "הרצל 10"
+                f.txtCity.Text = "חיפה"
+                f.txtZip.Text = "31000"
+                f.btnSave.PerformClick()
+            End Sub)
+        MyProject.Forms.frmSismatKnisa.Show()
+        Return MyProject.Forms.frmMain
+    End Function
+
+    ''' <summary>
+    ''' A later start, behind the licence check that the first run stored: the login takes the
+    ''' password and opens the main window, which is returned.
+    ''' </summary>
+    Public Function PtachTochna(Optional sisma As String = "1234") As frmMain
+        Dim Snapshot As String = Path.Combine(Application.StartupPath, "NovDbRishon.mdb")
+        If Not SnapshotMuchan Then
+            KnisaRishona()
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                f.Dispose()
+            Next
+            SqliteConnection.ClearAllPools()
+            File.Copy(NovDb, Snapshot, True)
+            SnapshotMuchan = True
+        End If
+        SqliteConnection.ClearAllPools()
+        File.Copy(Snapshot, NovDb, True)
+        Peilut = ""
+        With MyProject.Forms.frmSismatKnisa
+            .Show()
+            .txtNewSisma.Text = sisma
+            .btnSaveNewSisma.PerformClick()
+        End With
+        Return MyProject.Forms.frmMain
+    End Function
+
+    ''' <summary>Reads the database directly, for the asserts.</summary>
+    Public Function Shailta(sql As String, ParamArray erchim() As Object) As DataTable
+        Dim dt As New DataTable
+        Using con As New SqliteConnection("Data Source=" & NovDb)
+            con.Open()
+            Using cmd As New SqliteCommand(sql, con)
+                For Each erech In erchim
+                    cmd.Parameters.AddWithValue(Nothing, erech)
+                Next
+                dt.Load(cmd.ExecuteReader())
+            End Using
+        End Using
+        Return dt
+    End Function
+
+End Module
