@@ -53,7 +53,7 @@ Module Variables
 
     ''' <summary>The program's folder, with a trailing separator.</summary>
     Public Function App_Path() As String
-        Return Application.StartupPath & "\"
+        Return IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location) & "\"
     End Function
 
     Public Sub NavigateWebURL(URL As String, Optional browser As String = "default")

@@ -10,6 +10,7 @@ Public Class HadrachaTests
                                                Ktovet = f.wbrInternet.Url
                                                f.Close()
                                            End Sub)
+                  Rashi.btnShonot.PerformClick()
                   Rashi.btnVideo.PerformClick()
                   Assert.Equal("הדרכה כללית לשימוש בתוכנה נ.ו.ב", Koteret)
                   Assert.Equal(New Uri("https://vaadbait.example/webfiles/novprogrun/videosguide/nov.htm"), Ktovet)

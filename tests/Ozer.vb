@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Threading
 Imports Mono.Data.Sqlite
-Imports VaadBait.My
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -22,9 +21,12 @@ Friend Module Ozer
     Private ReadOnly Neenu As New HashSet(Of Form)
     Private SnapshotMuchan As Boolean
 
+    ''' <summary>The program's folder.</summary>
+    Public ReadOnly Tikia As String = Path.GetDirectoryName(GetType(frmMain).Assembly.Location)
+
     Public ReadOnly Property NovDb As String
         Get
-            Return Path.Combine(Application.StartupPath, "NovDb.mdb")
+            Return Path.Combine(Tikia, "NovDb.mdb")
         End Get
     End Property
 
@@ -50,7 +52,7 @@ Friend Module Ozer
             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        If Not t.Join(180000) Then Shgiot.Add(New TimeoutException("the test hung; messages: " & String.Join(" | ", Hodaot)))
+        If Not t.Join(60000) Then Shgiot.Add(New TimeoutException("the test hung with these forms open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & If(f.Visible, "", " (hidden)")))))
         If Shgiot.Count > 0 Then Throw New Exception(Shgiot(0).Message & " (messages: " & String.Join(" | ", Hodaot) & ")", Shgiot(0))
     End Sub
 
@@ -76,12 +78,17 @@ Friend Module Ozer
             If p Is Nothing Then Continue For
             Peulot.Remove(p)
             Neenu.Add(f)
-            Try
-                p.Item2(f)
-            Catch ex As Exception
-                Shgiot.Add(ex)
-                f.Close()
-            End Try
+            ' Run outside the timer's tick, so that the timer goes on answering the message
+            ' boxes that the user's steps raise.
+            f.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Try
+                        p.Item2.Invoke(f)
+                    Catch ex As Exception
+                        Shgiot.Add(ex)
+                        f.Close()
+                    End Try
+                End Sub))
         Next
     End Sub
 
@@ -103,7 +110,7 @@ Friend Module Ozer
         File.Delete(NovDb)
         Using con As New SqliteConnection("Data Source=" & NovDb)
             con.Open()
-            Using cmd As New SqliteCommand(File.ReadAllText(Path.Combine(Application.StartupPath, "NovDb.sql")), con)
+            Using cmd As New SqliteCommand(File.ReadAllText(Path.Combine(Tikia, "NovDb.sql")), con)
                 cmd.ExecuteNonQuery()
             End Using
         End Using
@@ -122,8 +129,8 @@ Friend Module Ozer
                 f.txtZip.Text = "31000"
                 f.btnSave.PerformClick()
             End Sub)
-        MyProject.Forms.frmSismatKnisa.Show()
-        Return MyProject.Forms.frmMain
+        VaadBait.My.MyProject.Forms.frmSismatKnisa.Show()
+        Return VaadBait.My.MyProject.Forms.frmMain
     End Function
 
     ''' <summary>
@@ -131,7 +138,7 @@ Friend Module Ozer
     ''' password and opens the main window, which is returned.
     ''' </summary>
     Public Function PtachTochna(Optional sisma As String = "1234") As frmMain
-        Dim Snapshot As String = Path.Combine(Application.StartupPath, "NovDbRishon.mdb")
+        Dim Snapshot As String = Path.Combine(Tikia, "NovDbRishon.mdb")
         If Not SnapshotMuchan Then
             KnisaRishona()
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -144,12 +151,12 @@ Friend Module Ozer
         SqliteConnection.ClearAllPools()
         File.Copy(Snapshot, NovDb, True)
         Peilut = ""
-        With MyProject.Forms.frmSismatKnisa
+        With VaadBait.My.MyProject.Forms.frmSismatKnisa
             .Show()
             .txtNewSisma.Text = sisma
             .btnSaveNewSisma.PerformClick()
         End With
-        Return MyProject.Forms.frmMain
+        Return VaadBait.My.MyProject.Forms.frmMain
     End Function
 
     ''' <summary>Reads the database directly, for the asserts.</summary>
