@@ -124,6 +124,67 @@ Public Class EmailTests
     End Sub
 
     <Fact>
+    Public Sub SikumAsefa_NishlachLaDayarimShenivcharu()
+        Harez(Sub()
+                  Dim Rashi = PtachTochna()
+                  HosefDayarimVeAsefa()
+                  Dim Lifnei = Kayamim()
+                  Dim Nose As String = Nothing, Guf As String = Nothing
+                  KsheYiftach(Of frmDayarim)(Sub(d)
+                                                 d.dtgAsefotDayarimList.CurrentCell = d.dtgAsefotDayarimList.Rows(0).Cells(3)
+                                                 KsheYiftach(Of frmEmail)(Sub(f)
+                                                                              HosefNimaan(f, 0)
+                                                                              HosefNimaan(f, 1)
+                                                                              f.txtSenderEmail.Text = "vaad.herzl10"
+                                                                              f.txtSismaEmail.Text = "sod123"
+                                                                              Nose = f.txtSubject.Text : Guf = f.txtMessage.Text
+                                                                              Shlach(f)
+                                                                          End Sub)
+                                                 d.btnAsefaEmail.PerformClick()
+                                                 d.Close()
+                                             End Sub)
+                  Rashi.btnDayarim.PerformClick()
+                  Rashi.btnAsefa.PerformClick()
+
+                  Dim m = Nitkablu(Lifnei).Single()
+                  Assert.Equal("dana@example.com, yossi@example.com", m.Kotarot("To"))
+                  Assert.Equal("סיכום אסיפת דיירים מתאריך 03/11/2026", Nose)
+                  Assert.Equal(Nose, m.Kotarot("Subject"))
+                  Assert.Equal(Guf, m.Guf)
+                  Assert.Contains("באסיפת הדיירים שנערכה בתאריך 03/11/2026" & vbCrLf & "נושא האסיפה: צביעת חדר המדרגות", Guf)
+                  Assert.Contains("הוחלט לצבוע את חדר המדרגות בחודש הבא", Guf)
+                  Assert.Contains("שמות המשתתפים באסיפה:" & vbCrLf & "דנה כהן" & vbCrLf & "יוסי לוי", Guf)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MichtavLeDayar_NishlachLo()
+        Harez(Sub()
+                  Dim Rashi = PtachTochna()
+                  HosefDayarimVeAsefa()
+                  Dim Lifnei = Kayamim()
+                  KsheYiftach(Of frmDayarim)(Sub(d)
+                                                 d.dtgDayarimLetter.CurrentCell = d.dtgDayarimLetter.Rows(1).Cells(3)
+                                                 KsheYiftach(Of frmEmail)(Sub(f)
+                                                                              HosefNimaan(f, 0)
+                                                                              f.txtSenderEmail.Text = "vaad.herzl10"
+                                                                              f.txtSismaEmail.Text = "sod123"
+                                                                              Shlach(f)
+                                                                          End Sub)
+                                                 d.btnLetterEmail.PerformClick()
+                                                 d.Close()
+                                             End Sub)
+                  Rashi.btnDayarim.PerformClick()
+                  Rashi.btnDayarLetter.PerformClick()
+
+                  Dim m = Nitkablu(Lifnei).Single()
+                  Assert.Equal("dana@example.com", m.Kotarot("To"))
+                  Assert.Equal("משפחת כהן  מכתב מתאריך: 10/11/2026", m.Kotarot("Subject"))
+                  Assert.Equal("נא לפנות את האופניים מחדר המדרגות", m.Guf)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NimaanRek_NidcheBeHodaaVeDavarLoNishlach()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
@@ -145,6 +206,29 @@ Public Class EmailTests
                   Assert.True(PatuachAchrei)
                   Assert.Empty(Nitkablu(Lifnei))
               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Tenants with addresses (apartments 2 and 3) and one without, a meeting that both attended
+    ''' and a letter to apartment 2, written straight into the property's tables.
+    ''' </summary>
+    Private Sub HosefDayarimVeAsefa()
+        Dim Neches = Shailta("SELECT NechesId FROM tblNeches").Rows(0)(0)
+        Dim Dayar = "INSERT INTO tblDayarim (NechesId, DiraNum, Dayar1, Dayar2, Lname, Status, Paeil, Tel, Pel, Avoda, Email, Remark) VALUES (?, ?, ?, '', ?, 'בעלים', 'כן', '', '', '', ?, '')"
+        Shailta(Dayar, Neches, 2, "דנה", "כהן", "dana@example.com")
+        Shailta(Dayar, Neches, 3, "יוסי", "לוי", "yossi@example.com")
+        Shailta(Dayar, Neches, 4, "רות", "מזרחי", "")
+        Shailta("INSERT INTO tblAsefa (NechesId, ADate, Subject, Message, SachMishtatfim, Bead, Neged, Nidcha, Huskam, YoshevRoshVaad) VALUES (?, '2026-11-03 00:00:00', 'צביעת חדר המדרגות', 'הוחלט לצבוע את חדר המדרגות בחודש הבא', 2, 2, 0, 0, 'כן', 'הנהלה')", Neches)
+        For Each Shem In {"דנה כהן", "יוסי לוי"}
+            Shailta("INSERT INTO tblAsefaMishtatfim (NechesId, AsefaId, MishtatefName) VALUES (?, (SELECT max(AsefaId) FROM tblAsefa), ?)", Neches, Shem)
+        Next
+        Shailta("INSERT INTO tblLetter (DayarId, NechesId, Ldate, ToLetter, TochenLetter) VALUES ((SELECT DayarId FROM tblDayarim WHERE Lname = 'כהן'), ?, '2026-11-10 00:00:00', 'משפחת כהן', 'נא לפנות את האופניים מחדר המדרגות')", Neches)
+    End Sub
+
+    ''' <summary>Clicks the tenant's row of the address list (by its address cell), then "add recipient".</summary>
+    Private Sub HosefNimaan(f As frmEmail, shura As Integer)
+        f.dtgEmailDayarim.CurrentCell = f.dtgEmailDayarim.Rows(shura).Cells(3)
+        f.btnNimaanAdd.PerformClick()
     End Sub
 
     ''' <summary>Clicks Send; the form must close by itself (after a failed send it stays open, and is closed here).</summary>
