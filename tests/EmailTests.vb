@@ -185,6 +185,28 @@ Public Class EmailTests
     End Sub
 
     <Fact>
+    Public Sub EinKtovotLaDayarim_HodaaVeHaTofesNisgar()
+        Harez(Sub()
+                  Dim Rashi = PtachTochna()
+                  Dim Neches = Shailta("SELECT NechesId FROM tblNeches").Rows(0)(0)
+                  Shailta("INSERT INTO tblAsefa (NechesId, ADate, Subject, Message, SachMishtatfim, Bead, Neged, Nidcha, Huskam, YoshevRoshVaad) VALUES (?, '2026-11-03 00:00:00', 'גינה', 'שתילת פרחים', 0, 0, 0, 0, 'כן', 'הנהלה')", Neches)
+                  Dim Lifnei = Kayamim()
+                  Dim n As Integer
+                  KsheYiftach(Of frmDayarim)(Sub(d)
+                                                 n = Hodaot.Count
+                                                 d.btnAsefaEmail.PerformClick()
+                                                 d.Close()
+                                             End Sub)
+                  Rashi.btnDayarim.PerformClick()
+                  Rashi.btnAsefa.PerformClick()
+
+                  Assert.Equal({"פעולה זו לא ניתנת לביצוע, מאחר ועדיין לא צויינו כתובות דואר אלקטרוני של אף דייר"}, Hodaot.Skip(n))
+                  Assert.False(VaadBait.My.MyProject.Forms.frmEmail.Visible)
+                  Assert.Empty(Nitkablu(Lifnei))
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub NimaanRek_NidcheBeHodaaVeDavarLoNishlach()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
@@ -304,7 +326,7 @@ Public Class EmailTests
         If Tzrufa.Success Then
             m.Tzrufot(Tzrufa.Groups(1).Value) = Bytim
         Else
-            m.Guf = Encoding.UTF8.GetString(Bytim).Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf).TrimEnd()
+            m.Guf = Encoding.UTF8.GetString(Bytim).Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
         End If
     End Sub
 
