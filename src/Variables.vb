@@ -67,7 +67,9 @@ Module Variables
             End Try
 
         Else
-            System.Diagnostics.Process.Start(URL)
+            ' Mono's Process.Start(URL) finds no handler for an address; xdg-open hands it to the
+            ' desktop's browser.
+            System.Diagnostics.Process.Start("xdg-open", URL)
 
         End If
 
