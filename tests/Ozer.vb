@@ -95,6 +95,7 @@ Friend Module Ozer
     Private Sub AnehLeHodaa(f As Form)
         Const Pnimi As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         Hodaot.Add(CStr(f.GetType().GetField("msgbox_text", Pnimi).GetValue(f)))
+        Console.WriteLine(Hodaot.Last())
         Dim Kaftorim = CType(f.GetType().GetField("buttons", Pnimi).GetValue(f), Button()).Where(Function(b) b IsNot Nothing).ToList()
         Dim Kaftor As Button = Kaftorim(0)
         If Tshuvot.Count > 0 AndAlso Kaftorim.Count > 1 Then
@@ -134,10 +135,10 @@ Friend Module Ozer
     End Function
 
     ''' <summary>
-    ''' A later start, behind the licence check that the first run stored: the login takes the
-    ''' password and opens the main window, which is returned.
+    ''' Puts in place the database as the first run left it: the licence it stored, the property
+    ''' it added. The first call makes it by running the first start once.
     ''' </summary>
-    Public Function PtachTochna(Optional sisma As String = "1234") As frmMain
+    Public Sub HachanDb()
         Dim Snapshot As String = Path.Combine(Tikia, "NovDbRishon.mdb")
         If Not SnapshotMuchan Then
             KnisaRishona()
@@ -151,13 +152,42 @@ Friend Module Ozer
         SqliteConnection.ClearAllPools()
         File.Copy(Snapshot, NovDb, True)
         Peilut = ""
-        With VaadBait.My.MyProject.Forms.frmSismatKnisa
-            .Show()
-            .txtNewSisma.Text = sisma
-            .btnSaveNewSisma.PerformClick()
-        End With
+        Hodaot.Clear()
+    End Sub
+
+    ''' <summary>The login: shows it, types the password and presses its button.</summary>
+    Public Function Knisa(sisma As String) As frmSismatKnisa
+        Dim Tofes As frmSismatKnisa = VaadBait.My.MyProject.Forms.frmSismatKnisa
+        Tofes.Show()
+        ' A login that the licence check refused has closed itself: there is nothing to type in.
+        If Tofes.IsDisposed Then Return Tofes
+        Tofes.txtNewSisma.Text = sisma
+        Tofes.btnSaveNewSisma.PerformClick()
+        Return Tofes
+    End Function
+
+    ''' <summary>
+    ''' A later start, behind the licence check that the first run stored: the login takes the
+    ''' password and opens the main window, which is returned.
+    ''' </summary>
+    Public Function PtachTochna(Optional sisma As String = "1234") As frmMain
+        HachanDb()
+        Knisa(sisma)
         Return VaadBait.My.MyProject.Forms.frmMain
     End Function
+
+    ''' <summary>Writes to the database directly, to set up what a test needs.</summary>
+    Public Sub Pkuda(sql As String, ParamArray erchim() As Object)
+        Using con As New SqliteConnection("Data Source=" & NovDb)
+            con.Open()
+            Using cmd As New SqliteCommand(sql, con)
+                For Each erech In erchim
+                    cmd.Parameters.AddWithValue(Nothing, erech)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
 
     ''' <summary>Reads the database directly, for the asserts.</summary>
     Public Function Shailta(sql As String, ParamArray erchim() As Object) As DataTable
