@@ -836,6 +836,7 @@ Public Class frmNov
         Dim Client As New System.Net.WebClient
         Dim Reader As New StreamReader(Client.OpenRead(UrlAddress))
         RishayonAmi = Reader.ReadLine
+        Reader.Close() ' Mono keeps the connection until the response is closed: a third read would wait for it
         lblHdSnAmi.Text = RishayonAmi
     End Sub
 
@@ -933,6 +934,7 @@ Public Class frmNov
         Dim Client As New System.Net.WebClient
         Dim Reader As New StreamReader(Client.OpenRead(UrlAddress))
         RishayonAmi = Reader.ReadLine
+        Reader.Close() ' Mono keeps the connection until the response is closed: a third read would wait for it
         lblKamutNechasimAmi.Text = RishayonAmi
     End Sub
 

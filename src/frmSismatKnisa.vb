@@ -261,6 +261,7 @@ Public Class frmSismatKnisa
         Dim sReader As New System.IO.StreamReader(wClient.OpenRead(Url))
 
         InetFile = sReader.ReadLine
+        sReader.Close() ' Mono keeps the connection until the response is closed: a third read would wait for it
 
         If InetFile = "Confirm New Hard Drive" Then
             HardDiskChadash = True
