@@ -73,22 +73,23 @@ Public Class frmBank
             con.Open()
         End If
         ' Cash never passes through the account, so every other payment method is listed. The
-        ' tenant is joined with LEFT JOIN, so receipts of a deleted tenant still count.
+        ' tenant is joined with LEFT JOIN, so receipts of a deleted tenant still count. The period
+        ' ends before the day after txtTo, so the whole last day is in.
         dsTK.Clear()
-        sqlTK = "SELECT tblTakbulim.Pdate,tblDayarim.Lname,tblTakbulim.SugTakbul,tblTakbulim.Perut,tblTakbulim.OfenTashlum,tblTakbulim.CheckNum,tblTakbulim.Schum FROM tblTakbulim LEFT JOIN tblDayarim ON tblDayarim.DayarId = tblTakbulim.DayarId WHERE (tblTakbulim.NechesId = ?) AND (tblTakbulim.Pdate Between ? And ?) AND (tblTakbulim.OfenTashlum <> ?)"
+        sqlTK = "SELECT tblTakbulim.Pdate,tblDayarim.Lname,tblTakbulim.SugTakbul,tblTakbulim.Perut,tblTakbulim.OfenTashlum,tblTakbulim.CheckNum,tblTakbulim.Schum FROM tblTakbulim LEFT JOIN tblDayarim ON tblDayarim.DayarId = tblTakbulim.DayarId WHERE (tblTakbulim.NechesId = ?) AND (tblTakbulim.Pdate >= ?) AND (tblTakbulim.Pdate < ?) AND (tblTakbulim.OfenTashlum <> ?)"
         daTK = New OleDbDataAdapter(sqlTK, con)
         daTK.SelectCommand.Parameters.AddWithValue("?", CInt(NechesIdChoose))
         daTK.SelectCommand.Parameters.AddWithValue("?", txtFrom.Value.Date)
-        daTK.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date)
+        daTK.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date.AddDays(1))
         daTK.SelectCommand.Parameters.AddWithValue("?", "מזומן")
         daTK.Fill(dsTK, "TakbulimBank")
         '---
         dsHO.Clear()
-        sqlHO = "SELECT Pdate,Sapak,SugHotzaa,Perut,OfenTashlum,CheckNum,Schum FROM tblHotzaot WHERE (NechesId = ?) AND (Pdate Between ? And ?) AND (OfenTashlum <> ?)"
+        sqlHO = "SELECT Pdate,Sapak,SugHotzaa,Perut,OfenTashlum,CheckNum,Schum FROM tblHotzaot WHERE (NechesId = ?) AND (Pdate >= ?) AND (Pdate < ?) AND (OfenTashlum <> ?)"
         daHO = New OleDbDataAdapter(sqlHO, con)
         daHO.SelectCommand.Parameters.AddWithValue("?", CInt(NechesIdChoose))
         daHO.SelectCommand.Parameters.AddWithValue("?", txtFrom.Value.Date)
-        daHO.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date)
+        daHO.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date.AddDays(1))
         daHO.SelectCommand.Parameters.AddWithValue("?", "מזומן")
         daHO.Fill(dsHO, "HotzaotBank")
         con.Close()

@@ -66,13 +66,13 @@ Public Class frmHafkadot
             con.Open()
         End If
         ' Only cash and cheques are taken to the bank; the other methods reach the account by
-        ' themselves.
+        ' themselves. The period ends before the day after txtTo, so the whole last day is in.
         ds.Clear()
-        sql = "SELECT tblTakbulim.Pdate,tblDayarim.DiraNum,tblDayarim.Lname,tblTakbulim.OfenTashlum,tblTakbulim.CheckNum,tblTakbulim.BankNum,tblTakbulim.SnifNum,tblTakbulim.CheshbonNum,tblTakbulim.Schum FROM tblTakbulim LEFT JOIN tblDayarim ON tblDayarim.DayarId = tblTakbulim.DayarId WHERE (tblTakbulim.NechesId = ?) AND (tblTakbulim.Pdate Between ? And ?) AND ((tblTakbulim.OfenTashlum = ?) OR (tblTakbulim.OfenTashlum = ?)) ORDER BY tblTakbulim.OfenTashlum,tblTakbulim.Pdate"
+        sql = "SELECT tblTakbulim.Pdate,tblDayarim.DiraNum,tblDayarim.Lname,tblTakbulim.OfenTashlum,tblTakbulim.CheckNum,tblTakbulim.BankNum,tblTakbulim.SnifNum,tblTakbulim.CheshbonNum,tblTakbulim.Schum FROM tblTakbulim LEFT JOIN tblDayarim ON tblDayarim.DayarId = tblTakbulim.DayarId WHERE (tblTakbulim.NechesId = ?) AND (tblTakbulim.Pdate >= ?) AND (tblTakbulim.Pdate < ?) AND ((tblTakbulim.OfenTashlum = ?) OR (tblTakbulim.OfenTashlum = ?)) ORDER BY tblTakbulim.OfenTashlum,tblTakbulim.Pdate"
         da = New OleDbDataAdapter(sql, con)
         da.SelectCommand.Parameters.AddWithValue("?", CInt(NechesIdChoose))
         da.SelectCommand.Parameters.AddWithValue("?", txtFrom.Value.Date)
-        da.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date)
+        da.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date.AddDays(1))
         da.SelectCommand.Parameters.AddWithValue("?", "מזומן")
         da.SelectCommand.Parameters.AddWithValue("?", "המחאה")
         da.Fill(ds, "Hafkadot")
