@@ -2,7 +2,6 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Threading
 Imports Mono.Data.Sqlite
-Imports VaadBait.My
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -22,9 +21,12 @@ Friend Module Ozer
     Private ReadOnly Neenu As New HashSet(Of Form)
     Private SnapshotMuchan As Boolean
 
+    ''' <summary>The program's folder.</summary>
+    Public ReadOnly Tikia As String = Path.GetDirectoryName(GetType(frmMain).Assembly.Location)
+
     Public ReadOnly Property NovDb As String
         Get
-            Return Path.Combine(Application.StartupPath, "NovDb.mdb")
+            Return Path.Combine(Tikia, "NovDb.mdb")
         End Get
     End Property
 
@@ -50,7 +52,7 @@ Friend Module Ozer
             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        If Not t.Join(180000) Then Shgiot.Add(New TimeoutException("the test hung; messages: " & String.Join(" | ", Hodaot)))
+        If Not t.Join(60000) Then Shgiot.Add(New TimeoutException("the test hung with these forms open: " & String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & If(f.Visible, "", " (hidden)")))))
         If Shgiot.Count > 0 Then Throw New Exception(Shgiot(0).Message & " (messages: " & String.Join(" | ", Hodaot) & ")", Shgiot(0))
     End Sub
 
@@ -76,18 +78,24 @@ Friend Module Ozer
             If p Is Nothing Then Continue For
             Peulot.Remove(p)
             Neenu.Add(f)
-            Try
-                p.Item2(f)
-            Catch ex As Exception
-                Shgiot.Add(ex)
-                f.Close()
-            End Try
+            ' Run outside the timer's tick, so that the timer goes on answering the message
+            ' boxes that the user's steps raise.
+            f.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Try
+                        p.Item2.Invoke(f)
+                    Catch ex As Exception
+                        Shgiot.Add(ex)
+                        f.Close()
+                    End Try
+                End Sub))
         Next
     End Sub
 
     Private Sub AnehLeHodaa(f As Form)
         Const Pnimi As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         Hodaot.Add(CStr(f.GetType().GetField("msgbox_text", Pnimi).GetValue(f)))
+        Console.WriteLine(Hodaot.Last())
         Dim Kaftorim = CType(f.GetType().GetField("buttons", Pnimi).GetValue(f), Button()).Where(Function(b) b IsNot Nothing).ToList()
         Dim Kaftor As Button = Kaftorim(0)
         If Tshuvot.Count > 0 AndAlso Kaftorim.Count > 1 Then
@@ -103,7 +111,7 @@ Friend Module Ozer
         File.Delete(NovDb)
         Using con As New SqliteConnection("Data Source=" & NovDb)
             con.Open()
-            Using cmd As New SqliteCommand(File.ReadAllText(Path.Combine(Application.StartupPath, "NovDb.sql")), con)
+            Using cmd As New SqliteCommand(File.ReadAllText(Path.Combine(Tikia, "NovDb.sql")), con)
                 cmd.ExecuteNonQuery()
             End Using
         End Using
@@ -122,16 +130,16 @@ Friend Module Ozer
                 f.txtZip.Text = "31000"
                 f.btnSave.PerformClick()
             End Sub)
-        MyProject.Forms.frmSismatKnisa.Show()
-        Return MyProject.Forms.frmMain
+        VaadBait.My.MyProject.Forms.frmSismatKnisa.Show()
+        Return VaadBait.My.MyProject.Forms.frmMain
     End Function
 
     ''' <summary>
-    ''' A later start, behind the licence check that the first run stored: the login takes the
-    ''' password and opens the main window, which is returned.
+    ''' Puts in place the database as the first run left it: the licence it stored, the property
+    ''' it added. The first call makes it by running the first start once.
     ''' </summary>
-    Public Function PtachTochna(Optional sisma As String = "1234") As frmMain
-        Dim Snapshot As String = Path.Combine(Application.StartupPath, "NovDbRishon.mdb")
+    Public Sub HachanDb()
+        Dim Snapshot As String = Path.Combine(Tikia, "NovDbRishon.mdb")
         If Not SnapshotMuchan Then
             KnisaRishona()
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -144,13 +152,42 @@ Friend Module Ozer
         SqliteConnection.ClearAllPools()
         File.Copy(Snapshot, NovDb, True)
         Peilut = ""
-        With MyProject.Forms.frmSismatKnisa
-            .Show()
-            .txtNewSisma.Text = sisma
-            .btnSaveNewSisma.PerformClick()
-        End With
-        Return MyProject.Forms.frmMain
+        Hodaot.Clear()
+    End Sub
+
+    ''' <summary>The login: shows it, types the password and presses its button.</summary>
+    Public Function Knisa(sisma As String) As frmSismatKnisa
+        Dim Tofes As frmSismatKnisa = VaadBait.My.MyProject.Forms.frmSismatKnisa
+        Tofes.Show()
+        ' A login that the licence check refused has closed itself: there is nothing to type in.
+        If Tofes.IsDisposed Then Return Tofes
+        Tofes.txtNewSisma.Text = sisma
+        Tofes.btnSaveNewSisma.PerformClick()
+        Return Tofes
     End Function
+
+    ''' <summary>
+    ''' A later start, behind the licence check that the first run stored: the login takes the
+    ''' password and opens the main window, which is returned.
+    ''' </summary>
+    Public Function PtachTochna(Optional sisma As String = "1234") As frmMain
+        HachanDb()
+        Knisa(sisma)
+        Return VaadBait.My.MyProject.Forms.frmMain
+    End Function
+
+    ''' <summary>Writes to the database directly, to set up what a test needs.</summary>
+    Public Sub Pkuda(sql As String, ParamArray erchim() As Object)
+        Using con As New SqliteConnection("Data Source=" & NovDb)
+            con.Open()
+            Using cmd As New SqliteCommand(sql, con)
+                For Each erech In erchim
+                    cmd.Parameters.AddWithValue(Nothing, erech)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
 
     ''' <summary>Reads the database directly, for the asserts.</summary>
     Public Function Shailta(sql As String, ParamArray erchim() As Object) As DataTable
