@@ -100,7 +100,8 @@ Friend Module Ozer
         Dim Kaftor As Button = Kaftorim(0)
         If Tshuvot.Count > 0 AndAlso Kaftorim.Count > 1 Then
             Dim tshuva = CType(Tshuvot.Dequeue(), DialogResult)
-            Kaftor = Kaftorim.First(Function(b) b.DialogResult = tshuva)
+            ' Mono's Yes button has no DialogResult and its No button has Cancel: found by text.
+            Kaftor = If(Kaftorim.FirstOrDefault(Function(b) b.Text = tshuva.ToString()), Kaftorim.First(Function(b) b.DialogResult = tshuva))
         End If
         Kaftor.PerformClick()
     End Sub
