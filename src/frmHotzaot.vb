@@ -142,7 +142,7 @@ Public Class frmHotzaot
     Private Sub LoadHotzaotList()
         ds.Clear()
         sql = "SELECT HotzaaId,NechesId,Hdate,Pdate,SugHotzaa,Perut,OfenTashlum,CheckNum,Sapak,Kabala,Schum FROM tblHotzaot " &
-              "WHERE (NechesId = ?) AND (Pdate Between ? And ?)"
+              "WHERE (NechesId = ?) AND (Pdate >= ?) AND (Pdate < ?)"
         If Not String.IsNullOrEmpty(txtSearch.Text) Then
             sql &= " AND ((SugHotzaa LIKE ?) OR (Perut LIKE ?) OR (OfenTashlum LIKE ?) OR (CheckNum LIKE ?) OR (Sapak LIKE ?) OR (Kabala LIKE ?) OR (Schum LIKE ?))"
         End If
@@ -150,7 +150,8 @@ Public Class frmHotzaot
         da = New OleDbDataAdapter(sql, con)
         da.SelectCommand.Parameters.AddWithValue("?", NechesIdChoose)
         da.SelectCommand.Parameters.AddWithValue("?", txtFrom.Value.Date)
-        da.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date)
+        ' The whole last day, as the income/expense report counts it.
+        da.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date.AddDays(1))
         If Not String.IsNullOrEmpty(txtSearch.Text) Then
             For i As Integer = 1 To 7
                 da.SelectCommand.Parameters.AddWithValue("?", "%" & txtSearch.Text & "%")
