@@ -82,8 +82,6 @@ Public Class NovTests
                                       End Sub)
                       Assert.Equal(If(Reshet, "כן", "לא"), Rishayon()("Reshet"))
                       Assert.False(MyProject.Forms.frmNov.Visible)
-                      ' The next opening on a new instance: the helpers act only once on a form.
-                      MyProject.Forms.frmNov = Nothing
                   Next
                   Assert.Equal({False, True}, MesumanBaPticha)
                   Assert.Empty(Hodaot)

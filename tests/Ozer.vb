@@ -78,6 +78,9 @@ Friend Module Ozer
             If p Is Nothing Then Continue For
             Peulot.Remove(p)
             Neenu.Add(f)
+            ' The program shows the same form again on its next opening: then it is new to us.
+            RemoveHandler f.VisibleChanged, AddressOf NistarAoNiftach
+            AddHandler f.VisibleChanged, AddressOf NistarAoNiftach
             ' Run outside the timer's tick, so that the timer goes on answering the message
             ' boxes that the user's steps raise.
             f.BeginInvoke(New MethodInvoker(
@@ -90,6 +93,10 @@ Friend Module Ozer
                     End Try
                 End Sub))
         Next
+    End Sub
+
+    Private Sub NistarAoNiftach(sender As Object, e As EventArgs)
+        If Not CType(sender, Form).Visible Then Neenu.Remove(CType(sender, Form))
     End Sub
 
     Private Sub AnehLeHodaa(f As Form)
