@@ -58,8 +58,6 @@ Friend Module Ozer
 
     ''' <summary>When a form of type T opens, runs the user's steps on it.</summary>
     Public Sub KsheYiftach(Of T As Form)(peula As Action(Of T))
-        ' A form closed since it was acted on may be shown again (a default instance): it counts as new.
-        Neenu.RemoveWhere(Function(x) x.IsDisposed OrElse Not x.Visible)
         Peulot.Add(Tuple.Create(Of Type, Action(Of Form))(GetType(T), Sub(f) peula(CType(f, T))))
     End Sub
 
