@@ -196,7 +196,7 @@ Public Class frmGviya
         ' VB array bounds are upper indexes, so these hold MaxRowsGV + 1 slots and the last one is
         ' never used. Both arrays are indexed in step with the DiraNum order of this query.
         Dim MispareyDirot(MaxRowsGV) As Integer
-        Dim BitTeudat(MaxRowsGV) As Integer
+        Dim BitTeudat(MaxRowsGV) As Double
 
         For dx = 0 To MaxRowsGV - 1
             MispareyDirot(dx) = dsGV.Tables("MispareyDirot").Rows(dx).Item("DiraNum")
@@ -248,9 +248,7 @@ Public Class frmGviya
                 ' updated.
                 If dsGV.Tables("MachnisItra").Rows(0).Item("DiraNum") = MispareyDirot(RC) Then
 
-                    ' A null SchumShnati also throws here and the apartment is skipped. BitTeudat
-                    ' holds Integers, so a paid sum of 250.5 is rounded to 250 (banker's rounding)
-                    ' before it is subtracted.
+                    ' A null SchumShnati also throws here and the apartment is skipped.
                     dsGV.Tables("MachnisItra").Rows(0).Item("ChyuvItra") = dsGV.Tables("MachnisItra").Rows(0).Item("SchumShnati") - BitTeudat(RC)
                     daGV.Update(dsGV, "MachnisItra")
                 End If

@@ -100,7 +100,8 @@ Friend Module Ozer
         Dim Kaftor As Button = Kaftorim(0)
         If Tshuvot.Count > 0 AndAlso Kaftorim.Count > 1 Then
             Dim tshuva = CType(Tshuvot.Dequeue(), DialogResult)
-            Kaftor = Kaftorim.First(Function(b) b.DialogResult = tshuva)
+            ' Mono's box leaves its buttons' DialogResult unset (No says Cancel): the caption tells them apart.
+            Kaftor = Kaftorim.First(Function(b) b.Text.Replace("&", "") = tshuva.ToString())
         End If
         Kaftor.PerformClick()
     End Sub
