@@ -653,7 +653,7 @@ Public Class frmDochIncomeExpense
     Private Sub txtCheshbonNum_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCheshbonNum.TextChanged
 
     End Sub
-    Private Sub txtItratPticha_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtItratPticha_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItratPticha.KeyPress
         ' Digits, a point and a minus sign are allowed, so a negative opening balance can be
         ' typed.
         e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = "." Or e.KeyChar = "-")

@@ -44,6 +44,7 @@ Partial Class frmTizkorot
         '
         'dtgTizkoret
         '
+        Me.dtgTizkoret.AllowUserToAddRows = False
         Me.dtgTizkoret.BackgroundColor = System.Drawing.Color.White
         Me.dtgTizkoret.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.tlpMain.SetColumnSpan(Me.dtgTizkoret, 4)
