@@ -78,6 +78,9 @@ Friend Module Ozer
             If p Is Nothing Then Continue For
             Peulot.Remove(p)
             Neenu.Add(f)
+            ' The program shows the same form again on its next opening: then it is new to us.
+            RemoveHandler f.VisibleChanged, AddressOf NistarAoNiftach
+            AddHandler f.VisibleChanged, AddressOf NistarAoNiftach
             ' Run outside the timer's tick, so that the timer goes on answering the message
             ' boxes that the user's steps raise.
             f.BeginInvoke(New MethodInvoker(
@@ -92,6 +95,10 @@ Friend Module Ozer
         Next
     End Sub
 
+    Private Sub NistarAoNiftach(sender As Object, e As EventArgs)
+        If Not CType(sender, Form).Visible Then Neenu.Remove(CType(sender, Form))
+    End Sub
+
     Private Sub AnehLeHodaa(f As Form)
         Const Pnimi As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         Hodaot.Add(CStr(f.GetType().GetField("msgbox_text", Pnimi).GetValue(f)))
@@ -100,8 +107,8 @@ Friend Module Ozer
         Dim Kaftor As Button = Kaftorim(0)
         If Tshuvot.Count > 0 AndAlso Kaftorim.Count > 1 Then
             Dim tshuva = CType(Tshuvot.Dequeue(), DialogResult)
-            ' Mono's box leaves its buttons' DialogResult unset (No says Cancel): the caption tells them apart.
-            Kaftor = Kaftorim.First(Function(b) b.Text.Replace("&", "") = tshuva.ToString())
+            ' Mono's Yes button has no DialogResult and its No button has Cancel: found by text.
+            Kaftor = If(Kaftorim.FirstOrDefault(Function(b) b.Text = tshuva.ToString()), Kaftorim.First(Function(b) b.DialogResult = tshuva))
         End If
         Kaftor.PerformClick()
     End Sub
