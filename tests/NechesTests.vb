@@ -20,7 +20,7 @@ Friend Module OzerNeches
 
     ''' <summary>The row of a grid whose cell in the named column shows the text.</summary>
     Public Function ShuraShel(dtg As DataGridView, amuda As String, tochen As String) As Integer
-        Return dtg.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(amuda).Value.ToString()) = tochen).Index
+        Return dtg.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(amuda).Value.ToString() = tochen).Index
     End Function
 
     ''' <summary>Types the text key by key into a box, which takes or swallows each key as it does.</summary>

@@ -66,7 +66,6 @@ Public Class TizkorotTests
                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                           f.Dispose()
                       Next
-                      VaadBait.My.MyProject.Forms.frmTizkorot = Nothing
                       Pkuda("UPDATE tblUser SET RegStartDate = ?, RegEndDate = ?",
                             Today.AddDays(-40).ToString("yyyy-MM-dd HH:mm:ss"), Today.AddDays(-10).ToString("yyyy-MM-dd HH:mm:ss"))
                       Knisa("1234")
