@@ -56,6 +56,8 @@ Partial Public Class frmTakbulim
                 LoadDayarimListForTakbulim()
                 ' Called directly so the payments grid is filled as soon as the form opens.
                 btnShow_Click(sender, e)
+                NakeSadotNewTakbul()
+                MisparKabalaChadash()
 
             Case 2
                 'update takbul
@@ -156,6 +158,12 @@ Partial Public Class frmTakbulim
     End Sub
 
     Private Sub Hagdarot()
+        ' On a second opening the loaders refill the tables the grids are bound to while the grids
+        ' have no window, and Mono's grid then drops rows: each list is bound afresh instead.
+        dtgTakbulim.DataSource = Nothing
+        dtgDayarListTakbulim.DataSource = Nothing
+        dtgKartisDayarimList.DataSource = Nothing
+        dtgSugTakbul.DataSource = Nothing
         tlpTakbulNew.Visible = False
         tlpShnati.Visible = False
         tlpKartisDayar.Visible = False
@@ -403,8 +411,6 @@ Partial Public Class frmTakbulim
     Private Sub HadpesKabalaLaDayar()
         ' The wait cursor stays until the modal review window is closed.
         Me.Cursor = Cursors.WaitCursor
-        ' The shared mode becomes 6 before frmReview is shown. It is not restored here.
-        TakbulimPeulaIndicator = 6
         Dim dtPrint As System.Data.DataTable = New System.Data.DataTable
 
         With dtPrint

@@ -134,8 +134,8 @@ Partial Public Class frmTakbulim
         If cmbOfenTashlum.Text = "המחאה" And String.IsNullOrEmpty(txtSnifNum.Text) Then txtSnifNum.Text = "0"
         If cmbOfenTashlum.Text = "המחאה" And String.IsNullOrEmpty(txtCheshbonNum.Text) Then txtCheshbonNum.Text = "0"
 
-        ' Only an empty box or the exact text "0" is refused, so "0.00" or "00" passes this check.
-        If String.IsNullOrEmpty(txtSchum.Text) Or txtSchum.Text = "0" Then
+        ' An empty box is 0 to Val, as are "0.00" and "00".
+        If Val(txtSchum.Text) = 0 Then
             MsgBox("לא הוגדר סכום לפעולה זו", vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "סכום שגוי")
             txtSchum.Text = "0"
             txtSchum.Focus()
@@ -240,7 +240,7 @@ Partial Public Class frmTakbulim
         If cmbOfenTashlum.Text = "המחאה" And String.IsNullOrEmpty(txtBankNum.Text) Then txtBankNum.Text = "0"
         If cmbOfenTashlum.Text = "המחאה" And String.IsNullOrEmpty(txtSnifNum.Text) Then txtSnifNum.Text = "0"
         If cmbOfenTashlum.Text = "המחאה" And String.IsNullOrEmpty(txtCheshbonNum.Text) Then txtCheshbonNum.Text = "0"
-        If String.IsNullOrEmpty(txtSchum.Text) Or txtSchum.Text = "0" Then
+        If Val(txtSchum.Text) = 0 Then
             MsgBox("לא הוגדר סכום לפעולה זו", vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "סכום שגוי")
             txtSchum.Text = "0"
             txtSchum.Focus()

@@ -12,7 +12,7 @@ Partial Public Class frmTakbulim
                 ' message and the entry is left unchanged.
                 If row.Cells(2).Value.ToString = txtDiraKartisChoose.Text Then
                     Dim intRowID As Integer = row.Index
-                    dtgKartisDayarimList.Rows(row.Index).Cells(2).Selected = True
+                    dtgKartisDayarimList.CurrentCell = dtgKartisDayarimList.Rows(row.Index).Cells(2)
                     dtgKartisDayarimList.Select()
                     dtgKartisDayarimList.Rows(row.Index).Cells(3).Selected = True
                     dtgKartisDayarimList.Select()
@@ -23,7 +23,7 @@ Partial Public Class frmTakbulim
         Catch ex As Exception
             MsgBox("מספר הדירה המבוקש אינו קיים", MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.Critical, "שגיאת מספר דירה")
             ' Needs at least one row. With an empty grid this throws outside the Try.
-            dtgKartisDayarimList.Rows(0).Cells(2).Selected = True
+            dtgKartisDayarimList.CurrentCell = dtgKartisDayarimList.Rows(0).Cells(2)
             dtgKartisDayarimList.Select()
             dtgKartisDayarimList.Rows(0).Cells(3).Selected = True
             dtgKartisDayarimList.Select()
