@@ -228,7 +228,7 @@ Partial Public Class frmDayarim
                 rowNW = dsNW.Tables("AsefaChadasha").NewRow
 
                 rowNW("NechesId") = NechesIdChoose
-                rowNW("ADate") = txtAdate.Text
+                rowNW("ADate") = txtAdate.Value.ToShortDateString()
                 rowNW("Subject") = txtSubject.Text
                 rowNW("Message") = txtMessage.Text
                 ' The label is kept equal to lstMishtatfim.Items.Count by btnDown_Click and
@@ -325,7 +325,7 @@ Partial Public Class frmDayarim
         MyMessage = MyMessage & "אזהרה" & vbNewLine
         MyMessage = MyMessage & "" & vbNewLine
         MyMessage = MyMessage & "פעולה זו תבצע מחיקה של" & vbNewLine
-        MyMessage = MyMessage & "אסיפת דיירים מתאריך: " & txtAdateChoose.Text & vbNewLine
+        MyMessage = MyMessage & "אסיפת דיירים מתאריך: " & txtAdateChoose.Value.ToShortDateString() & vbNewLine
         MyMessage = MyMessage & "בנושא: " & txtSubjectCoose.Text & vbNewLine
         MyMessage = MyMessage & "" & vbNewLine
         MyMessage = MyMessage & "האם לבצע פעולה זו" & vbNewLine
@@ -497,7 +497,7 @@ Partial Public Class frmDayarim
 
         ' Every column read here must be non-null. Converting DBNull to the control text throws.
         ' Rows(0) throws if AsefaIdChoose matches no meeting.
-        txtAdateChoose.Text = dsSH.Tables("HatzegPirteyAsefa").Rows(0)("ADate")
+        txtAdateChoose.Value = dsSH.Tables("HatzegPirteyAsefa").Rows(0)("ADate")
         txtSubjectCoose.Text = dsSH.Tables("HatzegPirteyAsefa").Rows(0)("Subject")
         txtMessageChoose.Text = dsSH.Tables("HatzegPirteyAsefa").Rows(0)("Message")
         lblSachMishtatfimChoose.Text = dsSH.Tables("HatzegPirteyAsefa").Rows(0)("SachMishtatfim")

@@ -107,7 +107,7 @@ Partial Public Class frmDayarim
         msg += "אזהרה" + vbNewLine
         msg += vbNewLine
         msg += "פעולה זו תבצע מחיקה של" + vbNewLine
-        msg += "מכתב לדייר מתאריך: " + txtLdateHistory.Text + vbNewLine
+        msg += "מכתב לדייר מתאריך: " + txtLdateHistory.Value.ToShortDateString() + vbNewLine
         msg += vbNewLine
         msg += "האם לבצע פעולה זו" + vbNewLine
         msg += vbNewLine
@@ -174,7 +174,7 @@ Partial Public Class frmDayarim
 
         newRowNW("DayarId") = DayarIdLetter
         newRowNW("NechesId") = NechesIdChoose
-        newRowNW("Ldate") = txtLdate.Text
+        newRowNW("Ldate") = txtLdate.Value.ToShortDateString()
         newRowNW("ToLetter") = txtToLetterNew.Text
         newRowNW("TochenLetter") = txtTochenLetterNew.Text
 
@@ -287,7 +287,7 @@ Partial Public Class frmDayarim
 
         ' Cells are read by position, using the same column order as the history query.
         LetterIdChoose = dtgLettersHistory.Item(0, rowClick).Value.ToString()
-        txtLdateHistory.Text = dtgLettersHistory.Item(3, rowClick).Value.ToString()
+        txtLdateHistory.Value = dtgLettersHistory.Item(3, rowClick).Value.ToString()
         txtToHistory.Text = dtgLettersHistory.Item(4, rowClick).Value.ToString()
         txtTochenHistory.Text = dtgLettersHistory.Item(5, rowClick).Value.ToString()
     End Sub

@@ -197,7 +197,7 @@ Public Class frmEmail
         ' Reads from the frmDayarim default instance, so the letter fields there must already be
         ' filled.
         txtSubject.Text = frmDayarim.txtToHistory.Text & "  מכתב מתאריך: " & _
-            frmDayarim.txtLdateHistory.Text
+            frmDayarim.txtLdateHistory.Value.ToShortDateString()
         txtMessage.Text = frmDayarim.txtTochenHistory.Text
     End Sub
     Private Sub NakeSadot()
@@ -261,7 +261,7 @@ Public Class frmEmail
 
         Tochen += "דייר יקר" & vbCrLf
         Tochen += vbCrLf
-        Tochen += "באסיפת הדיירים שנערכה בתאריך " & frmDayarim.txtAdateChoose.Text & vbCrLf
+        Tochen += "באסיפת הדיירים שנערכה בתאריך " & frmDayarim.txtAdateChoose.Value.ToShortDateString() & vbCrLf
         Tochen += "נושא האסיפה: " & frmDayarim.txtSubjectCoose.Text & vbCrLf
         Tochen += vbCrLf
         Tochen += "להלן, תוכן האסיפה:" & vbCrLf
@@ -285,7 +285,7 @@ Public Class frmEmail
         Tochen += vbCrLf
 
 
-        txtSubject.Text = "סיכום אסיפת דיירים מתאריך " & frmDayarim.txtAdateChoose.Text
+        txtSubject.Text = "סיכום אסיפת דיירים מתאריך " & frmDayarim.txtAdateChoose.Value.ToShortDateString()
         txtMessage.Text = Tochen
     End Sub
     Private Sub dtgEmailDayarim_CellContentClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgEmailDayarim.CellContentClick
