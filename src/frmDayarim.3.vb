@@ -50,6 +50,8 @@ Partial Public Class frmDayarim
                     lblPeula.Text = "בחר את הדיירים המשתתפים באסיפה ותעד את פרטי האסיפה"
                     lstDayarim.Items.Clear()
                     lstMishtatfim.Items.Clear()
+                    ' Shown before the list is filled: Mono scrolls a list it has not laid out past its first resident.
+                    tlpAsefatDayarimNew.Visible = True
                     HosefDayarimLaReshima()
                     txtAdate.Value = Today.Date
                     txtSubject.Text = ""
@@ -60,7 +62,6 @@ Partial Public Class frmDayarim
                     txtNidcha.Text = "0"
                     cmbHuskam.Text = "כן"
                     HosefShemotVaadMembersToCombo()
-                    tlpAsefatDayarimNew.Visible = True
                     btnAsefaSave.Visible = True
                 Else
                     lblPeula.Text = "בחר את האסיפה הרצויה מרשימת האסיפות שהתקיימו עד היום"

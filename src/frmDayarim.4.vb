@@ -454,6 +454,8 @@ Partial Public Class frmDayarim
         ' remain from an earlier entry.
         lstDayarim.Items.Clear()
         lstMishtatfim.Items.Clear()
+        ' Shown before the list is filled: Mono scrolls a list it has not laid out past its first resident.
+        tlpAsefatDayarimNew.Visible = True
         HosefDayarimLaReshima()
         txtAdate.Value = Today.Date
         txtSubject.Text = ""
@@ -466,7 +468,6 @@ Partial Public Class frmDayarim
         txtNidcha.Text = "0"
         cmbHuskam.Text = "כן"
         HosefShemotVaadMembersToCombo()
-        tlpAsefatDayarimNew.Visible = True
         btnAsefaSave.Visible = True
     End Sub
 

@@ -12,6 +12,8 @@ Public Class DayarimTests
             con.Open()
             Using cmd As New SqliteCommand(sql, con)
                 For Each erech In erchim
+                    ' Dates as the program stores them.
+                    If TypeOf erech Is Date Then erech = CDate(erech).ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
                     cmd.Parameters.AddWithValue(Nothing, erech)
                 Next
                 cmd.ExecuteNonQuery()
@@ -57,6 +59,7 @@ Public Class DayarimTests
     Public Sub RashimatDayarimMutzegetUmudpeset()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   HosefDayar(3, "כהן", "דני")
                   Dim Shurot As New List(Of String)
                   Dim Duach As DataTable = Nothing, Mutzag As Boolean
@@ -87,6 +90,7 @@ Public Class DayarimTests
     Public Sub DayarChadashNishmarBaDiraHaba()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   Dim Muatza As String = Nothing, Haba As String = Nothing
                   KsheYiftach(Of frmDayarim)(
                       Sub(f)
@@ -115,6 +119,7 @@ Public Class DayarimTests
     Public Sub PirteyDayarMitadknim()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   Dim DayarId = HosefDayar(3, "כהן", "דני")
                   Dim Nimtza As String = Nothing, DiraNaula As Boolean
                   KsheYiftach(Of frmDayarim)(
@@ -142,6 +147,7 @@ Public Class DayarimTests
     Public Sub DayarNimchakImGviyatDirato()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   HosefDayar(3, "כהן", "דני")
                   For Each dira In {1, 3}
                       Ktov("INSERT INTO tblGviya (NechesId, DiraNum, Shana, SchumShnati) VALUES (?, ?, 2025, 1200)", NechesIdChoose, dira)
@@ -170,6 +176,7 @@ Public Class DayarimTests
     Public Sub AsefaNishmeretImHaMishtatfim()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   HosefDayar(3, "כהן", "דני")
                   Ktov("INSERT INTO tblVaadMembers (NechesId, VMemberName) VALUES (?, 'רות')", NechesIdChoose)
                   Dim Dayarim As List(Of String) = Nothing, Yoshvim As List(Of String) = Nothing
@@ -205,7 +212,7 @@ Public Class DayarimTests
                   Dim m = Shailta("SELECT NechesId, AsefaId, MishtatefName FROM tblAsefaMishtatfim ORDER BY MishtatefName")
                   Assert.Equal({"דירה 1 - אלמוני פלוני", "דירה 3 - דני כהן"}, m.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("MishtatefName"))))
                   Assert.All(m.Rows.Cast(Of DataRow), Sub(r)
-                                                          Assert.Equal(a.Rows(0)("AsefaId"), r("AsefaId"))
+                                                          Assert.Equal(CLng(a.Rows(0)("AsefaId")), CLng(r("AsefaId")))
                                                           Assert.Equal(NechesIdChoose, CLng(r("NechesId")))
                                                       End Sub)
               End Sub)
@@ -215,6 +222,7 @@ Public Class DayarimTests
     Public Sub AsefaKayemetMutzegetModpesetVeNimcheket()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   Dim Yeshana = HosefAsefa(New Date(2025, 1, 5), "גינה", "נטיעת עצים", "דירה 1 - אלמוני פלוני", "דירה 3 - דני כהן")
                   Dim Chadasha = HosefAsefa(New Date(2025, 5, 20), "מעלית", "תיקון המעלית", "דירה 1 - אלמונית פלוני")
                   Dim Reshima As New List(Of String), Pratim As String = Nothing
@@ -257,6 +265,7 @@ Public Class DayarimTests
     Public Sub MichtavChadashNishmarLaDayar()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   Dim DayarId = HosefDayar(3, "כהן", "דני")
                   Dim Lechvod As String = Nothing
                   KsheYiftach(Of frmDayarim)(
@@ -288,6 +297,7 @@ Public Class DayarimTests
     Public Sub MichtavKayamMutzagModpasVeNimchak()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   Dim DayarId = HosefDayar(3, "כהן", "דני")
                   HosefMichtav(DayarId, New Date(2025, 2, 1), "מכתב ראשון")
                   HosefMichtav(DayarId, New Date(2025, 4, 10), "מכתב שני")
@@ -328,6 +338,7 @@ Public Class DayarimTests
     Public Sub DoarAsefaMaleMeHaAsefaShenivchara()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   HosefDayar(3, "כהן", "דני", "dani@example.com")
                   HosefAsefa(New Date(2025, 1, 5), "גינה", "נטיעת עצים", "דירה 1 - אלמוני פלוני", "דירה 3 - דני כהן")
                   Dim Nose As String = Nothing, Guf As String = Nothing
@@ -360,6 +371,7 @@ Public Class DayarimTests
     Public Sub DoarMichtavMaleMeHaMichtavShenivchar()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   Dim DayarId = HosefDayar(3, "כהן", "דני", "dani@example.com")
                   HosefMichtav(DayarId, New Date(2025, 4, 10), "נא לשלם את דמי הוועד")
                   Dim Nose As String = Nothing, Guf As String = Nothing
@@ -389,6 +401,7 @@ Public Class DayarimTests
     Public Sub DiraVeShemMishpachaShguyimNidchim()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   KsheYiftach(Of frmDayarim)(
                       Sub(f)
                           f.txtLname.Text = "לוי"
@@ -423,6 +436,7 @@ Public Class DayarimTests
     Public Sub DayarYachidLoNimchak()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   KsheYiftach(Of frmDayarim)(
                       Sub(f)
                           Bchar(f.dtgDayarim, 0)
@@ -440,6 +454,7 @@ Public Class DayarimTests
     Public Sub MechikaSheBotlaLoMochekit()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
                   Dim DayarId = HosefDayar(3, "כהן", "דני")
                   HosefAsefa(New Date(2025, 1, 5), "גינה", "נטיעת עצים", "דירה 3 - דני כהן")
                   HosefMichtav(DayarId, New Date(2025, 4, 10), "מכתב")
@@ -479,9 +494,12 @@ Public Class DayarimTests
     Public Sub AsefaVeMichtavChaserimNidchim()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
+                  HosefAsefa(New Date(2025, 1, 5), "גינה", "נטיעת עצים", "דירה 1 - אלמוני פלוני")
                   Rashi.btnDayarim.PerformClick()
                   KsheYiftach(Of frmDayarim)(
                       Sub(f)
+                          f.btnAsefaNew.PerformClick()
                           f.txtSubject.Text = "נושא"
                           f.txtMessage.Text = "תוכן"
                           f.btnAsefaSave.PerformClick()
@@ -504,8 +522,8 @@ Public Class DayarimTests
                   Rashi.btnDayarLetter.PerformClick()
                   Assert.Equal({"עדיין לא נבחרו משתתפים באסיפה. נא להוסיף משתתפים חדשים", "יש לציין נושא אסיפה",
                                 "תוכן האסיפה ריק, נא להוסיף", "תוכן המכתב ריק, נא להוסיף"}, Hodaot)
-                  Assert.Equal(0, Shailta("SELECT * FROM tblAsefa").Rows.Count)
-                  Assert.Equal(0, Shailta("SELECT * FROM tblAsefaMishtatfim").Rows.Count)
+                  Assert.Equal(1, Shailta("SELECT * FROM tblAsefa").Rows.Count)
+                  Assert.Equal(1, Shailta("SELECT * FROM tblAsefaMishtatfim").Rows.Count)
                   Assert.Equal(0, Shailta("SELECT * FROM tblLetter").Rows.Count)
               End Sub)
     End Sub

@@ -78,6 +78,8 @@ Friend Module Ozer
             If p Is Nothing Then Continue For
             Peulot.Remove(p)
             Neenu.Add(f)
+            ' A modal form that closes is only hidden: shown again, it takes the next steps queued for it.
+            AddHandler f.FormClosed, Sub() Neenu.Remove(f)
             ' Run outside the timer's tick, so that the timer goes on answering the message
             ' boxes that the user's steps raise.
             f.BeginInvoke(New MethodInvoker(
@@ -99,7 +101,8 @@ Friend Module Ozer
         Dim Kaftor As Button = Kaftorim(0)
         If Tshuvot.Count > 0 AndAlso Kaftorim.Count > 1 Then
             Dim tshuva = CType(Tshuvot.Dequeue(), DialogResult)
-            Kaftor = Kaftorim.First(Function(b) b.DialogResult = tshuva)
+            ' Mono's message box buttons carry no DialogResult of their own; their text names the answer.
+            Kaftor = Kaftorim.First(Function(b) b.Text = tshuva.ToString())
         End If
         Kaftor.PerformClick()
     End Sub
