@@ -78,8 +78,9 @@ Friend Module Ozer
             If p Is Nothing Then Continue For
             Peulot.Remove(p)
             Neenu.Add(f)
-            ' A modal form that closes is only hidden: shown again, it takes the next steps queued for it.
-            AddHandler f.FormClosed, Sub() Neenu.Remove(f)
+            ' The program shows the same form again on its next opening: then it is new to us.
+            RemoveHandler f.VisibleChanged, AddressOf NistarAoNiftach
+            AddHandler f.VisibleChanged, AddressOf NistarAoNiftach
             ' Run outside the timer's tick, so that the timer goes on answering the message
             ' boxes that the user's steps raise.
             f.BeginInvoke(New MethodInvoker(
@@ -94,15 +95,20 @@ Friend Module Ozer
         Next
     End Sub
 
+    Private Sub NistarAoNiftach(sender As Object, e As EventArgs)
+        If Not CType(sender, Form).Visible Then Neenu.Remove(CType(sender, Form))
+    End Sub
+
     Private Sub AnehLeHodaa(f As Form)
         Const Pnimi As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         Hodaot.Add(CStr(f.GetType().GetField("msgbox_text", Pnimi).GetValue(f)))
+        Console.WriteLine(Hodaot.Last())
         Dim Kaftorim = CType(f.GetType().GetField("buttons", Pnimi).GetValue(f), Button()).Where(Function(b) b IsNot Nothing).ToList()
         Dim Kaftor As Button = Kaftorim(0)
         If Tshuvot.Count > 0 AndAlso Kaftorim.Count > 1 Then
             Dim tshuva = CType(Tshuvot.Dequeue(), DialogResult)
-            ' Mono's message box buttons carry no DialogResult of their own; their text names the answer.
-            Kaftor = Kaftorim.First(Function(b) b.Text = tshuva.ToString())
+            ' Mono's Yes button has no DialogResult and its No button has Cancel: found by text.
+            Kaftor = If(Kaftorim.FirstOrDefault(Function(b) b.Text = tshuva.ToString()), Kaftorim.First(Function(b) b.DialogResult = tshuva))
         End If
         Kaftor.PerformClick()
     End Sub
@@ -137,10 +143,10 @@ Friend Module Ozer
     End Function
 
     ''' <summary>
-    ''' A later start, behind the licence check that the first run stored: the login takes the
-    ''' password and opens the main window, which is returned.
+    ''' Puts in place the database as the first run left it: the licence it stored, the property
+    ''' it added. The first call makes it by running the first start once.
     ''' </summary>
-    Public Function PtachTochna(Optional sisma As String = "1234") As frmMain
+    Public Sub HachanDb()
         Dim Snapshot As String = Path.Combine(Tikia, "NovDbRishon.mdb")
         If Not SnapshotMuchan Then
             KnisaRishona()
@@ -154,13 +160,42 @@ Friend Module Ozer
         SqliteConnection.ClearAllPools()
         File.Copy(Snapshot, NovDb, True)
         Peilut = ""
-        With VaadBait.My.MyProject.Forms.frmSismatKnisa
-            .Show()
-            .txtNewSisma.Text = sisma
-            .btnSaveNewSisma.PerformClick()
-        End With
+        Hodaot.Clear()
+    End Sub
+
+    ''' <summary>The login: shows it, types the password and presses its button.</summary>
+    Public Function Knisa(sisma As String) As frmSismatKnisa
+        Dim Tofes As frmSismatKnisa = VaadBait.My.MyProject.Forms.frmSismatKnisa
+        Tofes.Show()
+        ' A login that the licence check refused has closed itself: there is nothing to type in.
+        If Tofes.IsDisposed Then Return Tofes
+        Tofes.txtNewSisma.Text = sisma
+        Tofes.btnSaveNewSisma.PerformClick()
+        Return Tofes
+    End Function
+
+    ''' <summary>
+    ''' A later start, behind the licence check that the first run stored: the login takes the
+    ''' password and opens the main window, which is returned.
+    ''' </summary>
+    Public Function PtachTochna(Optional sisma As String = "1234") As frmMain
+        HachanDb()
+        Knisa(sisma)
         Return VaadBait.My.MyProject.Forms.frmMain
     End Function
+
+    ''' <summary>Writes to the database directly, to set up what a test needs.</summary>
+    Public Sub Pkuda(sql As String, ParamArray erchim() As Object)
+        Using con As New SqliteConnection("Data Source=" & NovDb)
+            con.Open()
+            Using cmd As New SqliteCommand(sql, con)
+                For Each erech In erchim
+                    cmd.Parameters.AddWithValue(Nothing, erech)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
 
     ''' <summary>Reads the database directly, for the asserts.</summary>
     Public Function Shailta(sql As String, ParamArray erchim() As Object) As DataTable
