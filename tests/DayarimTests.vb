@@ -1,48 +1,36 @@
-Imports Mono.Data.Sqlite
-
 ''' <summary>
 ''' Tenants, meetings and letters (frmDayarim), each job run from the main window's tenants panel
 ''' as a user would. The first run leaves one tenant: flat 1, אלמוני and אלמונית פלוני.
 ''' </summary>
 Public Class DayarimTests
 
-    ''' <summary>Writes to the database directly, to seed what a test starts from.</summary>
-    Private Shared Sub Ktov(sql As String, ParamArray erchim() As Object)
-        Using con As New SqliteConnection("Data Source=" & NovDb)
-            con.Open()
-            Using cmd As New SqliteCommand(sql, con)
-                For Each erech In erchim
-                    ' Dates as the program stores them.
-                    If TypeOf erech Is Date Then erech = CDate(erech).ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
-                    cmd.Parameters.AddWithValue(Nothing, erech)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
+    ''' <summary>A date as the program stores it.</summary>
+    Private Shared Function TaarichShamur(d As Date) As String
+        Return d.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+    End Function
 
     ''' <summary>Adds a tenant to the active property and returns its DayarId.</summary>
     Private Shared Function HosefDayar(dira As Integer, lname As String, Optional dayar1 As String = "",
                                        Optional email As String = "None") As Long
-        Ktov("INSERT INTO tblDayarim (NechesId, DiraNum, Dayar1, Dayar2, Lname, Status, Paeil, Tel, Pel, Avoda, Email, Remark) " &
+        Pkuda("INSERT INTO tblDayarim (NechesId, DiraNum, Dayar1, Dayar2, Lname, Status, Paeil, Tel, Pel, Avoda, Email, Remark) " &
              "VALUES (?, ?, ?, '', ?, 'שוכר', 'כן', '04-1111111', '', '', ?, '')", NechesIdChoose, dira, dayar1, lname, email)
         Return CLng(Shailta("SELECT DayarId FROM tblDayarim WHERE NechesId = ? AND DiraNum = ?", NechesIdChoose, dira).Rows(0)(0))
     End Function
 
     ''' <summary>Adds a meeting of the active property with its participants and returns its AsefaId.</summary>
     Private Shared Function HosefAsefa(taarich As Date, nose As String, tochen As String, ParamArray mishtatfim() As String) As Long
-        Ktov("INSERT INTO tblAsefa (NechesId, ADate, Subject, Message, SachMishtatfim, Bead, Neged, Nidcha, Huskam, YoshevRoshVaad) " &
-             "VALUES (?, ?, ?, ?, ?, 1, 1, 0, 'לא', 'הנהלה')", NechesIdChoose, taarich, nose, tochen, mishtatfim.Length)
+        Pkuda("INSERT INTO tblAsefa (NechesId, ADate, Subject, Message, SachMishtatfim, Bead, Neged, Nidcha, Huskam, YoshevRoshVaad) " &
+             "VALUES (?, ?, ?, ?, ?, 1, 1, 0, 'לא', 'הנהלה')", NechesIdChoose, TaarichShamur(taarich), nose, tochen, mishtatfim.Length)
         Dim AsefaId = CLng(Shailta("SELECT max(AsefaId) FROM tblAsefa").Rows(0)(0))
         For Each shem In mishtatfim
-            Ktov("INSERT INTO tblAsefaMishtatfim (NechesId, AsefaId, MishtatefName) VALUES (?, ?, ?)", NechesIdChoose, AsefaId, shem)
+            Pkuda("INSERT INTO tblAsefaMishtatfim (NechesId, AsefaId, MishtatefName) VALUES (?, ?, ?)", NechesIdChoose, AsefaId, shem)
         Next
         Return AsefaId
     End Function
 
     Private Shared Sub HosefMichtav(dayarId As Long, taarich As Date, tochen As String)
-        Ktov("INSERT INTO tblLetter (DayarId, NechesId, Ldate, ToLetter, TochenLetter) VALUES (?, ?, ?, 'דירה 3 - כהן', ?)",
-             dayarId, NechesIdChoose, taarich, tochen)
+        Pkuda("INSERT INTO tblLetter (DayarId, NechesId, Ldate, ToLetter, TochenLetter) VALUES (?, ?, ?, 'דירה 3 - כהן', ?)",
+             dayarId, NechesIdChoose, TaarichShamur(taarich), tochen)
     End Sub
 
     Private Shared Function Parametrim(rpv As Microsoft.Reporting.WinForms.ReportViewer) As List(Of String)
@@ -150,7 +138,7 @@ Public Class DayarimTests
                   Hodaot.Clear()
                   HosefDayar(3, "כהן", "דני")
                   For Each dira In {1, 3}
-                      Ktov("INSERT INTO tblGviya (NechesId, DiraNum, Shana, SchumShnati) VALUES (?, ?, 2025, 1200)", NechesIdChoose, dira)
+                      Pkuda("INSERT INTO tblGviya (NechesId, DiraNum, Shana, SchumShnati) VALUES (?, ?, 2025, 1200)", NechesIdChoose, dira)
                   Next
                   Dim Nisharu As Integer
                   KsheYiftach(Of frmDayarim)(
@@ -178,7 +166,7 @@ Public Class DayarimTests
                   Dim Rashi = PtachTochna()
                   Hodaot.Clear()
                   HosefDayar(3, "כהן", "דני")
-                  Ktov("INSERT INTO tblVaadMembers (NechesId, VMemberName) VALUES (?, 'רות')", NechesIdChoose)
+                  Pkuda("INSERT INTO tblVaadMembers (NechesId, VMemberName) VALUES (?, 'רות')", NechesIdChoose)
                   Dim Dayarim As List(Of String) = Nothing, Yoshvim As List(Of String) = Nothing
                   KsheYiftach(Of frmDayarim)(
                       Sub(f)
@@ -495,6 +483,7 @@ Public Class DayarimTests
         Harez(Sub()
                   Dim Rashi = PtachTochna()
                   Hodaot.Clear()
+                  ' With a past meeting, the entry screen is reached through btnAsefaNew.
                   HosefAsefa(New Date(2025, 1, 5), "גינה", "נטיעת עצים", "דירה 1 - אלמוני פלוני")
                   Rashi.btnDayarim.PerformClick()
                   KsheYiftach(Of frmDayarim)(
