@@ -189,7 +189,7 @@ Public Class EmailTests
         Harez(Sub()
                   Dim Rashi = PtachTochna()
                   Dim Neches = Shailta("SELECT NechesId FROM tblNeches").Rows(0)(0)
-                  Shailta("INSERT INTO tblAsefa (NechesId, ADate, Subject, Message, SachMishtatfim, Bead, Neged, Nidcha, Huskam, YoshevRoshVaad) VALUES (?, '2026-11-03 00:00:00', 'גינה', 'שתילת פרחים', 0, 0, 0, 0, 'כן', 'הנהלה')", Neches)
+                  Pkuda("INSERT INTO tblAsefa (NechesId, ADate, Subject, Message, SachMishtatfim, Bead, Neged, Nidcha, Huskam, YoshevRoshVaad) VALUES (?, '2026-11-03 00:00:00', 'גינה', 'שתילת פרחים', 0, 0, 0, 0, 'כן', 'הנהלה')", Neches)
                   Dim Lifnei = Kayamim()
                   Dim n As Integer
                   KsheYiftach(Of frmDayarim)(Sub(d)
@@ -237,14 +237,14 @@ Public Class EmailTests
     Private Sub HosefDayarimVeAsefa()
         Dim Neches = Shailta("SELECT NechesId FROM tblNeches").Rows(0)(0)
         Dim Dayar = "INSERT INTO tblDayarim (NechesId, DiraNum, Dayar1, Dayar2, Lname, Status, Paeil, Tel, Pel, Avoda, Email, Remark) VALUES (?, ?, ?, '', ?, 'בעלים', 'כן', '', '', '', ?, '')"
-        Shailta(Dayar, Neches, 2, "דנה", "כהן", "dana@example.com")
-        Shailta(Dayar, Neches, 3, "יוסי", "לוי", "yossi@example.com")
-        Shailta(Dayar, Neches, 4, "רות", "מזרחי", "")
-        Shailta("INSERT INTO tblAsefa (NechesId, ADate, Subject, Message, SachMishtatfim, Bead, Neged, Nidcha, Huskam, YoshevRoshVaad) VALUES (?, '2026-11-03 00:00:00', 'צביעת חדר המדרגות', 'הוחלט לצבוע את חדר המדרגות בחודש הבא', 2, 2, 0, 0, 'כן', 'הנהלה')", Neches)
+        Pkuda(Dayar, Neches, 2, "דנה", "כהן", "dana@example.com")
+        Pkuda(Dayar, Neches, 3, "יוסי", "לוי", "yossi@example.com")
+        Pkuda(Dayar, Neches, 4, "רות", "מזרחי", "")
+        Pkuda("INSERT INTO tblAsefa (NechesId, ADate, Subject, Message, SachMishtatfim, Bead, Neged, Nidcha, Huskam, YoshevRoshVaad) VALUES (?, '2026-11-03 00:00:00', 'צביעת חדר המדרגות', 'הוחלט לצבוע את חדר המדרגות בחודש הבא', 2, 2, 0, 0, 'כן', 'הנהלה')", Neches)
         For Each Shem In {"דנה כהן", "יוסי לוי"}
-            Shailta("INSERT INTO tblAsefaMishtatfim (NechesId, AsefaId, MishtatefName) VALUES (?, (SELECT max(AsefaId) FROM tblAsefa), ?)", Neches, Shem)
+            Pkuda("INSERT INTO tblAsefaMishtatfim (NechesId, AsefaId, MishtatefName) VALUES (?, (SELECT max(AsefaId) FROM tblAsefa), ?)", Neches, Shem)
         Next
-        Shailta("INSERT INTO tblLetter (DayarId, NechesId, Ldate, ToLetter, TochenLetter) VALUES ((SELECT DayarId FROM tblDayarim WHERE Lname = 'כהן'), ?, '2026-11-10 00:00:00', 'משפחת כהן', 'נא לפנות את האופניים מחדר המדרגות')", Neches)
+        Pkuda("INSERT INTO tblLetter (DayarId, NechesId, Ldate, ToLetter, TochenLetter) VALUES ((SELECT DayarId FROM tblDayarim WHERE Lname = 'כהן'), ?, '2026-11-10 00:00:00', 'משפחת כהן', 'נא לפנות את האופניים מחדר המדרגות')", Neches)
     End Sub
 
     ''' <summary>Clicks the tenant's row of the address list (by its address cell), then "add recipient".</summary>
