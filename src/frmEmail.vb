@@ -139,6 +139,7 @@ Public Class frmEmail
         btnNimaanAdd.Visible = False
 
         NakeSadot()
+        NovDbIndicator = 0
         ' 5 builds a meeting summary and 6 a letter, both with the residents' address list. 11
         ' shows the contact buttons. Any other value leaves the optional panels hidden.
         Select Case DayarimPeulaIndicator

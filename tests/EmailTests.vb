@@ -124,6 +124,29 @@ Public Class EmailTests
     End Sub
 
     <Fact>
+    Public Sub KovetzHaNetunimSheButal_LoNishlachImHaDoarHaba()
+        Harez(Sub()
+                  Dim Rashi = PtachTochna()
+                  Dim Lifnei = Kayamim()
+                  KsheYiftach(Of frmEmail)(Sub(f)
+                                               f.btnGibuyNov.PerformClick()
+                                               f.btnBitul.PerformClick()
+                                           End Sub)
+                  Rashi.btnShonot.PerformClick()
+                  Rashi.btnContact.PerformClick()
+                  KsheYiftach(Of frmEmail)(Sub(f)
+                                               f.btnHamlatza.PerformClick()
+                                               f.txtTo.Text = "chaver@example.org"
+                                               f.txtSenderEmail.Text = "vaad.herzl10"
+                                               f.txtSismaEmail.Text = "sod123"
+                                               Shlach(f)
+                                           End Sub)
+                  Rashi.btnContact.PerformClick()
+                  Assert.Empty(Nitkablu(Lifnei).Single().Tzrufot)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SikumAsefa_NishlachLaDayarimShenivcharu()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
