@@ -290,6 +290,9 @@ Public Class EmailTests
     ''' (CommonDialog+DialogForm). The path is typed into its file-name box and Open is clicked.
     ''' </summary>
     Private Sub BacherKovetz(kovetz As String)
+        ' Mono's dialog opens in the folder it last used, else in the desktop folder, as a user's
+        ' machine has; it refuses to open in one that is missing.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dim Shaon As New Timer With {.Interval = 50}
         AddHandler Shaon.Tick,
             Sub()
