@@ -212,4 +212,56 @@ Friend Module Ozer
         Return dt
     End Function
 
+    ''' <summary>A mouse click in the middle of a grid cell: it enters the cell, and on a check box it ticks it.</summary>
+    Public Sub LechatzTa(dtg As DataGridView, amuda As Integer, shura As Integer)
+        Const Pnimi As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim r As Drawing.Rectangle = dtg.GetCellDisplayRectangle(amuda, shura, False)
+        Dim Achbar As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        dtg.Focus()
+        For Each Peula In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
+            GetType(DataGridView).GetMethod(Peula, Pnimi, Nothing, {GetType(MouseEventArgs)}, Nothing).Invoke(dtg, {Achbar})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>The row of a grid whose cell in the named column shows the text.</summary>
+    Public Function ShuraShel(dtg As DataGridView, amuda As String, tochen As String) As Integer
+        Return dtg.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(amuda).Value.ToString() = tochen).Index
+    End Function
+
+    ''' <summary>Types into a box key by key, as the keyboard sends it: a key-down, then its character.</summary>
+    Public Sub Hakled(tibah As Control, tavim As String)
+        Dim WndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
+        tibah.Focus()
+        For Each tav As Char In tavim
+            Dim Mafteach As Keys = Keys.A
+            If Char.IsDigit(tav) Then Mafteach = Keys.D0 + AscW(tav) - AscW("0"c)
+            If tav = "."c Then Mafteach = Keys.OemPeriod
+            If tav = "-"c Then Mafteach = Keys.OemMinus
+            If tav = vbCr Then Mafteach = Keys.Enter
+            If tav = vbBack Then Mafteach = Keys.Back
+            WndProc.Invoke(tibah, {Message.Create(tibah.Handle, &H100, New IntPtr(Mafteach), IntPtr.Zero)})
+            WndProc.Invoke(tibah, {Message.Create(tibah.Handle, &H102, New IntPtr(AscW(tav)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    ''' <summary>Adds a property row as the program keeps it and returns its id.</summary>
+    Public Function HosefNeches(ktovet As String, ir As String) As Long
+        Pkuda("INSERT INTO tblNeches (Address, City, Zip, VaadEmail) VALUES (?, ?, '00000', 'vaademail')", ktovet, ir)
+        Return CLng(Shailta("SELECT max(NechesId) FROM tblNeches").Rows(0)(0))
+    End Function
+
+    ''' <summary>The id of the property that the first run added (הרצל 10, חיפה).</summary>
+    Public Function NechesRishon() As Long
+        Return CLng(Shailta("SELECT NechesId FROM tblNeches WHERE Address = 'הרצל 10'").Rows(0)(0))
+    End Function
+
+    ''' <summary>What a print preview's report was given: its parameters ("name: value") and the rows of its data.</summary>
+    Public Function MaShenitan(dochot As Form) As Tuple(Of List(Of String), DataTable)
+        Dim Doch = dochot.Controls.OfType(Of Microsoft.Reporting.WinForms.ReportViewer)().Single(Function(c) c.Visible)
+        Dim Parametrim = Doch.Controls.OfType(Of ListBox)().Single().Items.Cast(Of String)().ToList()
+        Dim Netunim = CType(Doch.Controls.OfType(Of DataGridView)().Single().DataSource, DataTable)
+        Return Tuple.Create(Parametrim, Netunim)
+    End Function
+
 End Module

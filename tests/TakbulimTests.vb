@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The receipts window (frmTakbulim), opened from the main window's receipts buttons: new receipt,
 ''' update, delete, the list, the tenant's card and the year's dues panel.
@@ -36,22 +34,6 @@ Public Class TakbulimTests
                         NechesIdChoose, diraNum, shanaGviya).Rows(0)
         Return Enumerable.Range(1, 12).Where(Function(c) CBool(r(c - 1))).ToArray()
     End Function
-
-    ''' <summary>Types into a box key by key, as the keyboard sends it: a key-down, then its character.</summary>
-    Private Shared Sub Hakled(tibah As Control, tavim As String)
-        Dim WndProc = GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
-        tibah.Focus()
-        For Each tav As Char In tavim
-            Dim Mafteach As Keys = Keys.A
-            If Char.IsDigit(tav) Then Mafteach = Keys.D0 + AscW(tav) - AscW("0"c)
-            If tav = "."c Then Mafteach = Keys.OemPeriod
-            If tav = "-"c Then Mafteach = Keys.OemMinus
-            If tav = vbCr Then Mafteach = Keys.Enter
-            If tav = vbBack Then Mafteach = Keys.Back
-            WndProc.Invoke(tibah, {Message.Create(tibah.Handle, &H100, New IntPtr(Mafteach), IntPtr.Zero)})
-            WndProc.Invoke(tibah, {Message.Create(tibah.Handle, &H102, New IntPtr(AscW(tav)), IntPtr.Zero)})
-        Next
-    End Sub
 
     ''' <summary>Clicks the row of a grid whose cell in the given column shows the value.</summary>
     Private Shared Sub Bechar(grid As DataGridView, amuda As Integer, erech As Object)
