@@ -114,6 +114,7 @@ Partial Public Class frmMain
     Private Sub btnDayarim_Click(sender As Object, e As EventArgs) Handles btnDayarim.Click
         HaserGroupim()
         tlpDayarim.Visible = True
+        tlpMain.Controls.SetChildIndex(tlpDayarim, 0)
         tlpMain.SetRow(tlpDayarim, 2)
         tlpMain.SetRowSpan(tlpDayarim, 1)
         tlpMain.SetRow(wbrInternet, 3)
@@ -244,6 +245,7 @@ Partial Public Class frmMain
     Private Sub btnTakbulim_Click(sender As Object, e As EventArgs) Handles btnTakbulim.Click
         HaserGroupim()
         tlpTakbulim.Visible = True
+        tlpMain.Controls.SetChildIndex(tlpTakbulim, 0)
         tlpMain.SetRow(tlpTakbulim, 2)
         tlpMain.SetRowSpan(tlpTakbulim, 1)
         tlpMain.SetRow(wbrInternet, 3)
@@ -352,6 +354,7 @@ Partial Public Class frmMain
     Private Sub btnHotzaot_Click(sender As Object, e As EventArgs) Handles btnHotzaot.Click
         HaserGroupim()
         tlpHotzaot.Visible = True
+        tlpMain.Controls.SetChildIndex(tlpHotzaot, 0)
         tlpMain.SetRow(tlpHotzaot, 2)
         tlpMain.SetRowSpan(tlpHotzaot, 1)
         tlpMain.SetRow(wbrInternet, 3)
@@ -361,6 +364,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' Hides all six menu panels. Each panel button calls this before showing its own, so two
     ''' panels never show at once.
+    ''' Under Mono a hidden panel keeps its cell, so each button also brings its panel first in tlpMain.
     ''' </summary>
     Private Sub HaserGroupim()
         tlpDayarim.Visible = False
@@ -439,6 +443,7 @@ Partial Public Class frmMain
     Private Sub btnNeches_Click(sender As Object, e As EventArgs) Handles btnNeches.Click
         HaserGroupim()
         tlpNeches.Visible = True
+        tlpMain.Controls.SetChildIndex(tlpNeches, 0)
         tlpMain.SetRow(tlpNeches, 2)
         tlpMain.SetRowSpan(tlpNeches, 1)
         tlpMain.SetRow(wbrInternet, 3)
@@ -574,6 +579,7 @@ Partial Public Class frmMain
     Private Sub btnShonot_Click(sender As Object, e As EventArgs) Handles btnShonot.Click
         HaserGroupim()
         tlpShonot.Visible = True
+        tlpMain.Controls.SetChildIndex(tlpShonot, 0)
         tlpMain.SetRow(tlpShonot, 2)
         tlpMain.SetRowSpan(tlpShonot, 2)
         tlpMain.SetRow(wbrInternet, 4)

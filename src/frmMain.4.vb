@@ -86,6 +86,7 @@ Partial Public Class frmMain
     Private Sub btnMaazan_Click(sender As System.Object, e As System.EventArgs) Handles btnMaazan.Click
         HaserGroupim()
         tlpMaazan.Visible = True
+        tlpMain.Controls.SetChildIndex(tlpMaazan, 0)
 
         With tlpMain
             .SetRow(tlpMaazan, 2)

@@ -59,6 +59,26 @@ Public Class HafalaTests
     End Sub
 
     <Fact>
+    Public Sub LuachDayarimShalemGamAchareiShonot()
+        Harez(Sub()
+                  Dim Rashi = PtachTochna()
+                  Rashi.btnDayarim.PerformClick()
+                  Dim Gova = Rashi.btnDayarNew.Height
+                  Rashi.btnShonot.PerformClick()
+                  Rashi.btnDayarim.PerformClick()
+                  Assert.Equal(Gova, Rashi.btnDayarNew.Height)
+                  Assert.True(Rashi.tlpDayarim.Height > Gova)
+                  Dim Niftach As Boolean
+                  KsheYiftach(Of frmDayarim)(Sub(f)
+                                                 Niftach = f.Visible
+                                                 f.Close()
+                                             End Sub)
+                  Rashi.btnDayarNew.PerformClick()
+                  Assert.True(Niftach)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub BdikatHaRishayonOmedet()
         Harez(Sub()
                   HachanDb()
