@@ -118,8 +118,9 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' Access SQL to SQLite: #MM/dd/yyyy# dates (Between takes both whole end days), DISTINCTROW,
-        ''' DatePart, len(, True/False, the Access DDL types, and a trailing ";". Text between quotes
-        ''' is left as it is.
+        ''' DatePart, len(, True/False, the Access DDL types, and a trailing ";". A LIKE on the date
+        ''' columns the forms search (Tdate, Ttime) matches the date as Access shows it in text here:
+        ''' dd/MM/yyyy, then the time when it has one. Text between quotes is left as it is.
         ''' </summary>
         Friend Shared Function Targem(sql As String) As String
             sql = If(sql, "").Trim().TrimEnd(";"c).TrimEnd()
@@ -151,6 +152,9 @@ Namespace Global.System.Data.OleDb
                 s = Regex.Replace(s, "\blen\s*\(", "length(", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "(?<!\[)\bTrue\b(?!\])", "1", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "(?<!\[)\bFalse\b(?!\])", "0", RegexOptions.IgnoreCase)
+                s = Regex.Replace(s, "\b((?:\w+\.)?(?:Tdate|Ttime))(\s+LIKE)\b",
+                    "(strftime('%d/%m/%Y', $1) || CASE strftime('%H:%M:%S', $1) WHEN '00:00:00' THEN '' ELSE strftime(' %H:%M:%S', $1) END)$2",
+                    RegexOptions.IgnoreCase)
                 If DDL Then
                     s = Regex.Replace(s, "\bCOUNTER\b(\s+NOT\s+NULL)?(\s+PRIMARY\s+KEY)?", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
                     s = Regex.Replace(s, "\bLONG\b", "INT", RegexOptions.IgnoreCase)
