@@ -47,6 +47,24 @@ Public Class TizkorotTests
     End Sub
 
     <Fact>
+    Public Sub ChipusLefiTaarichVeLefiShaa()
+        Harez(Sub()
+                  Dim Rashi = PtachTochna()
+                  Pkuda("INSERT INTO tblTizkoret (NechesId, Tdate, Ttime, Tizkoret) VALUES (?, '2026-12-18 00:00:00', '2026-05-01 09:30:00', 'לתקן את המשאבה')", NechesIdChoose)
+                  Pkuda("INSERT INTO tblTizkoret (NechesId, Tdate, Ttime, Tizkoret) VALUES (?, '2026-11-03 00:00:00', '2026-05-01 17:45:00', 'לשלם לגנן')", NechesIdChoose)
+                  KsheYiftach(Of frmTizkorot)(
+                      Sub(f)
+                          f.txtSearch.Text = "18/12"
+                          Assert.Equal({"לתקן את המשאבה"}, Reshima(f))
+                          f.txtSearch.Text = "17:45"
+                          Assert.Equal({"לשלם לגנן"}, Reshima(f))
+                          f.Close()
+                      End Sub)
+                  Rashi.btnMesimot.PerformClick()
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TizkoretRekaNidcheitVeSofNisayonMastirShmira()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
