@@ -13,7 +13,8 @@ Public Class frmBank
     Private sqlHO As String
     Private dtBK As DataTable
 
-    Private ItratPtichaBank, SachSchumIn, SachSchumOut, ItraSofit As Double
+    Private ItratPtichaBank, ItraPtichaTkufa, SachSchumIn, SachSchumOut, ItraSofit As Double
+    Private PtichaDateBank As Date
 
     Private Sub frmBank_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         con.ConnectionString = DbProvider & DbSource
@@ -57,9 +58,9 @@ Public Class frmBank
                 lblCheshbonNum.Text = .Item("CheshbonNum").ToString
                 lblPtichaDate.Text = Format(.Item("PtichaDate"), "dd/MM/yyyy")
                 ItratPtichaBank = Val(.Item("ItratPticha").ToString)
+                PtichaDateBank = CDate(.Item("PtichaDate")).Date
             End With
         End If
-        lblItratPticha.Text = Format(ItratPtichaBank, "#,##0.00")
         con.Close()
     End Sub
 
@@ -92,6 +93,10 @@ Public Class frmBank
         daHO.SelectCommand.Parameters.AddWithValue("?", txtTo.Value.Date.AddDays(1))
         daHO.SelectCommand.Parameters.AddWithValue("?", "מזומן")
         daHO.Fill(dsHO, "HotzaotBank")
+        ' The period opens with the account's opening balance and its movements from the opening
+        ' date to the day before txtFrom; a period that ends before the account opened, with 0.
+        ItraPtichaTkufa = 0
+        If txtTo.Value.Date >= PtichaDateBank Then ItraPtichaTkufa = ItratPtichaBank + SchumLifneyTkufa("tblTakbulim") - SchumLifneyTkufa("tblHotzaot")
         con.Close()
         '------------------------------------------------------
         '---One list of receipts (in) and expenses (out) by Pdate---
@@ -138,8 +143,19 @@ Public Class frmBank
             .Columns(7).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
         End With
     End Sub
+    Private Function SchumLifneyTkufa(ByVal Tavla As String) As Double
+        Dim dsLT As New DataSet
+        Dim daLT As New OleDbDataAdapter("SELECT SUM(Schum) AS SachSchum FROM " & Tavla & " WHERE (NechesId = ?) AND (Pdate >= ?) AND (Pdate < ?) AND (OfenTashlum <> ?)", con)
+        daLT.SelectCommand.Parameters.AddWithValue("?", CInt(NechesIdChoose))
+        daLT.SelectCommand.Parameters.AddWithValue("?", PtichaDateBank)
+        daLT.SelectCommand.Parameters.AddWithValue("?", txtFrom.Value.Date)
+        daLT.SelectCommand.Parameters.AddWithValue("?", "מזומן")
+        daLT.Fill(dsLT, "LifneyTkufa")
+        Return Val(dsLT.Tables("LifneyTkufa").Rows(0)("SachSchum").ToString)
+    End Function
     Private Sub HatzegItra()
-        ItraSofit = ItratPtichaBank + SachSchumIn - SachSchumOut
+        lblItratPticha.Text = Format(ItraPtichaTkufa, "#,##0.00")
+        ItraSofit = ItraPtichaTkufa + SachSchumIn - SachSchumOut
         lblItraSofit.Text = Format(ItraSofit, "#,##0.00")
         If ItraSofit >= 0 Then
             lblItraSofit.ForeColor = Color.Blue

@@ -64,18 +64,18 @@ Public Class BankTests
                   Rashi.btnMaazan.PerformClick()
                   Rashi.btnDochBank.PerformClick()
 
-                  Assert.Equal("12 345 678901 1,000.00 01/01/2025", Heshbon)
+                  Assert.Equal("12 345 678901 910.00 01/01/2025", Heshbon)
                   Assert.Equal({"01/03/2025 | כהן | המחאה | 500.00 | ",
                                 "05/03/2025 | חברת ניקיון | הוראת קבע |  | 150.00",
                                 "20/03/2025 | כהן | המחאה | 250.00 | ",
                                 "25/03/2025 | חברת חשמל | תשלום מחשבון |  | 120.00",
                                 "31/03/2025 | כהן | ה.בנקאית | 300.00 | "}, Shurot)
-                  Assert.Equal({"1,050.00", "270.00", "1,780.00"}, Sachim)
+                  Assert.Equal({"1,050.00", "270.00", "1,690.00"}, Sachim)
                   Assert.True(BankNireh)
                   Assert.Equal({"01/03/2025 | כהן | 500.00 | ", "05/03/2025 | חברת ניקיון |  | 150.00", "20/03/2025 | כהן | 250.00 | ",
                                 "25/03/2025 | חברת חשמל |  | 120.00", "31/03/2025 | כהן | 300.00 | "}, ShurotHadpasa)
-                  Assert.Superset(New HashSet(Of String) From {"FromDate: 01/03/2025", "ToDate: 31/03/2025", "BankNum: 12", "ItratPticha: 1,000.00",
-                                                             "SachSchumIn: 1,050.00", "SachSchumOut: 270.00", "ItraSofit: 1,780.00"}, Parametrim.ToHashSet())
+                  Assert.Superset(New HashSet(Of String) From {"FromDate: 01/03/2025", "ToDate: 31/03/2025", "BankNum: 12", "ItratPticha: 910.00",
+                                                             "SachSchumIn: 1,050.00", "SachSchumOut: 270.00", "ItraSofit: 1,690.00"}, Parametrim.ToHashSet())
               End Sub)
     End Sub
 
@@ -133,7 +133,7 @@ Public Class BankTests
                   Rashi.btnDochBank.PerformClick()
                   Rashi.btnHafkadot.PerformClick()
 
-                  Assert.Equal({"0", "0.00", "0.00", "1,000.00"}, Bank)
+                  Assert.Equal({"0", "0.00", "0.00", "0.00"}, Bank)
                   Assert.Equal({"0", "0.00", "0", "0.00", "0.00"}, Hafkadot)
               End Sub)
     End Sub
