@@ -138,4 +138,24 @@ Public Class BankTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub TkufaAchreyHaPtichaKolletBaItraTnuotShelifneha()
+        Harez(Sub()
+                  Dim Rashi = PtachTochna()
+                  HachenTnuot()
+                  Dim Itrot As String() = Nothing
+                  KsheYiftach(Of frmBank)(Sub(f)
+                                              f.txtFrom.Value = New Date(2025, 4, 1)
+                                              f.txtTo.Value = New Date(2025, 12, 31)
+                                              f.btnShow.PerformClick()
+                                              Itrot = {f.lblItratPticha.Text, f.lblItraSofit.Text}
+                                              f.Close()
+                                          End Sub)
+                  Rashi.btnMaazan.PerformClick()
+                  Rashi.btnDochBank.PerformClick()
+
+                  Assert.Equal({"1,690.00", "2,090.00"}, Itrot)
+              End Sub)
+    End Sub
+
 End Class
