@@ -159,7 +159,7 @@ Partial Class frmDayarim
         Me.lblPeula.ForeColor = System.Drawing.Color.LightCyan
         Me.lblPeula.Location = New System.Drawing.Point(98, 25)
         Me.lblPeula.Name = "lblPeula"
-        Me.lblPeula.Size = New System.Drawing.Size(666, 18)
+        Me.lblPeula.Size = New System.Drawing.Size(666, 23)
         Me.lblPeula.TabIndex = 270
         Me.lblPeula.Text = "כותרת מתאימה לטופס דיירים"
         Me.lblPeula.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

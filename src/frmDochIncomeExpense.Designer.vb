@@ -680,7 +680,7 @@ Partial Class frmDochIncomeExpense
         Me.lblOutSachHbankait.ForeColor = System.Drawing.Color.DarkRed
         Me.lblOutSachHbankait.Location = New System.Drawing.Point(31, 110)
         Me.lblOutSachHbankait.Name = "lblOutSachHbankait"
-        Me.lblOutSachHbankait.Size = New System.Drawing.Size(56, 14)
+        Me.lblOutSachHbankait.Size = New System.Drawing.Size(56, 16)
         Me.lblOutSachHbankait.TabIndex = 357
         Me.lblOutSachHbankait.Text = "15550.23"
         Me.lblOutSachHbankait.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -773,7 +773,7 @@ Partial Class frmDochIncomeExpense
         Me.lblOutSachTcheshbon.ForeColor = System.Drawing.Color.DarkRed
         Me.lblOutSachTcheshbon.Location = New System.Drawing.Point(31, 89)
         Me.lblOutSachTcheshbon.Name = "lblOutSachTcheshbon"
-        Me.lblOutSachTcheshbon.Size = New System.Drawing.Size(56, 14)
+        Me.lblOutSachTcheshbon.Size = New System.Drawing.Size(56, 16)
         Me.lblOutSachTcheshbon.TabIndex = 350
         Me.lblOutSachTcheshbon.Text = "15550.23"
         Me.lblOutSachTcheshbon.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -786,7 +786,7 @@ Partial Class frmDochIncomeExpense
         Me.lblOutSachKeva.ForeColor = System.Drawing.Color.DarkRed
         Me.lblOutSachKeva.Location = New System.Drawing.Point(31, 70)
         Me.lblOutSachKeva.Name = "lblOutSachKeva"
-        Me.lblOutSachKeva.Size = New System.Drawing.Size(56, 14)
+        Me.lblOutSachKeva.Size = New System.Drawing.Size(56, 16)
         Me.lblOutSachKeva.TabIndex = 349
         Me.lblOutSachKeva.Text = "15550.23"
         Me.lblOutSachKeva.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -799,7 +799,7 @@ Partial Class frmDochIncomeExpense
         Me.lblOutSachAshray.ForeColor = System.Drawing.Color.DarkRed
         Me.lblOutSachAshray.Location = New System.Drawing.Point(31, 51)
         Me.lblOutSachAshray.Name = "lblOutSachAshray"
-        Me.lblOutSachAshray.Size = New System.Drawing.Size(56, 14)
+        Me.lblOutSachAshray.Size = New System.Drawing.Size(56, 16)
         Me.lblOutSachAshray.TabIndex = 348
         Me.lblOutSachAshray.Text = "15550.23"
         Me.lblOutSachAshray.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -812,7 +812,7 @@ Partial Class frmDochIncomeExpense
         Me.lblOutSachChecks.ForeColor = System.Drawing.Color.DarkRed
         Me.lblOutSachChecks.Location = New System.Drawing.Point(31, 32)
         Me.lblOutSachChecks.Name = "lblOutSachChecks"
-        Me.lblOutSachChecks.Size = New System.Drawing.Size(56, 14)
+        Me.lblOutSachChecks.Size = New System.Drawing.Size(56, 16)
         Me.lblOutSachChecks.TabIndex = 347
         Me.lblOutSachChecks.Text = "15550.23"
         Me.lblOutSachChecks.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -825,7 +825,7 @@ Partial Class frmDochIncomeExpense
         Me.lblOutSachMezuman.ForeColor = System.Drawing.Color.DarkRed
         Me.lblOutSachMezuman.Location = New System.Drawing.Point(104, 11)
         Me.lblOutSachMezuman.Name = "lblOutSachMezuman"
-        Me.lblOutSachMezuman.Size = New System.Drawing.Size(56, 14)
+        Me.lblOutSachMezuman.Size = New System.Drawing.Size(56, 16)
         Me.lblOutSachMezuman.TabIndex = 346
         Me.lblOutSachMezuman.Text = "15550.23"
         Me.lblOutSachMezuman.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1005,7 +1005,7 @@ Partial Class frmDochIncomeExpense
         Me.lblIncomeSachHbankait.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblIncomeSachHbankait.Location = New System.Drawing.Point(27, 98)
         Me.lblIncomeSachHbankait.Name = "lblIncomeSachHbankait"
-        Me.lblIncomeSachHbankait.Size = New System.Drawing.Size(56, 14)
+        Me.lblIncomeSachHbankait.Size = New System.Drawing.Size(56, 16)
         Me.lblIncomeSachHbankait.TabIndex = 374
         Me.lblIncomeSachHbankait.Text = "15550.23"
         Me.lblIncomeSachHbankait.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1085,7 +1085,7 @@ Partial Class frmDochIncomeExpense
         Me.lblIncomeSachKeva.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblIncomeSachKeva.Location = New System.Drawing.Point(27, 81)
         Me.lblIncomeSachKeva.Name = "lblIncomeSachKeva"
-        Me.lblIncomeSachKeva.Size = New System.Drawing.Size(56, 14)
+        Me.lblIncomeSachKeva.Size = New System.Drawing.Size(56, 16)
         Me.lblIncomeSachKeva.TabIndex = 367
         Me.lblIncomeSachKeva.Text = "15550.23"
         Me.lblIncomeSachKeva.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1098,7 +1098,7 @@ Partial Class frmDochIncomeExpense
         Me.lblIncomeSachAshray.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblIncomeSachAshray.Location = New System.Drawing.Point(27, 62)
         Me.lblIncomeSachAshray.Name = "lblIncomeSachAshray"
-        Me.lblIncomeSachAshray.Size = New System.Drawing.Size(56, 14)
+        Me.lblIncomeSachAshray.Size = New System.Drawing.Size(56, 16)
         Me.lblIncomeSachAshray.TabIndex = 366
         Me.lblIncomeSachAshray.Text = "15550.23"
         Me.lblIncomeSachAshray.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1111,7 +1111,7 @@ Partial Class frmDochIncomeExpense
         Me.lblIncomeSachChecks.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblIncomeSachChecks.Location = New System.Drawing.Point(27, 43)
         Me.lblIncomeSachChecks.Name = "lblIncomeSachChecks"
-        Me.lblIncomeSachChecks.Size = New System.Drawing.Size(56, 14)
+        Me.lblIncomeSachChecks.Size = New System.Drawing.Size(56, 16)
         Me.lblIncomeSachChecks.TabIndex = 365
         Me.lblIncomeSachChecks.Text = "15550.23"
         Me.lblIncomeSachChecks.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1124,7 +1124,7 @@ Partial Class frmDochIncomeExpense
         Me.lblIncomeSachMezuman.ForeColor = System.Drawing.Color.DarkBlue
         Me.lblIncomeSachMezuman.Location = New System.Drawing.Point(100, 22)
         Me.lblIncomeSachMezuman.Name = "lblIncomeSachMezuman"
-        Me.lblIncomeSachMezuman.Size = New System.Drawing.Size(56, 14)
+        Me.lblIncomeSachMezuman.Size = New System.Drawing.Size(56, 16)
         Me.lblIncomeSachMezuman.TabIndex = 364
         Me.lblIncomeSachMezuman.Text = "15550.23"
         Me.lblIncomeSachMezuman.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

@@ -70,7 +70,7 @@ Partial Class frmEmail
         Me.lblPeula.ForeColor = System.Drawing.Color.LightCyan
         Me.lblPeula.Location = New System.Drawing.Point(118, 26)
         Me.lblPeula.Name = "lblPeula"
-        Me.lblPeula.Size = New System.Drawing.Size(666, 18)
+        Me.lblPeula.Size = New System.Drawing.Size(666, 23)
         Me.lblPeula.TabIndex = 271
         Me.lblPeula.Text = "שליחת אי-מייל"
         Me.lblPeula.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

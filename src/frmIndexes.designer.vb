@@ -75,7 +75,7 @@ Partial Class frmIndexes
         Me.lblPeula.ForeColor = System.Drawing.Color.LightCyan
         Me.lblPeula.Location = New System.Drawing.Point(116, 25)
         Me.lblPeula.Name = "lblPeula"
-        Me.lblPeula.Size = New System.Drawing.Size(666, 18)
+        Me.lblPeula.Size = New System.Drawing.Size(666, 23)
         Me.lblPeula.TabIndex = 271
         Me.lblPeula.Text = "אינדקסים - חברי ועד / הוצאות / תקבולים"
         Me.lblPeula.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

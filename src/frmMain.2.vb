@@ -516,14 +516,14 @@ Partial Public Class frmMain
                 .Visible = False
                 .Location = New Point(2, 59)
                 .Width = 887
-                .Height = 323
+                .Height = 285
             End With
 
             With .tlpPirteyDayar
                 .Visible = False
-                .Location = New Point(2, 389)
+                .Location = New Point(2, 349)
                 .Width = 887
-                .Height = 98
+                .Height = 140
             End With
 
             With .tlpAsefatDayarimNew
@@ -575,19 +575,19 @@ Partial Public Class frmMain
                 .Visible = False
                 .Location = New Point(1, 70)
                 .Width = 882
-                .Height = 103
+                .Height = 130
             End With
 
             With .tlpTakbulNew
                 .Visible = False
                 .Location = New Point(1, 70)
                 .Width = 882
-                .Height = 130
+                .Height = 140
             End With
 
             With .tlpShnati
                 .Visible = False
-                .Location = New Point(1, 190)
+                .Location = New Point(1, 212)
                 .Width = 882
                 .Height = 65
             End With

@@ -64,7 +64,7 @@ Partial Class frmNeches
         Me.lblPeula.ForeColor = System.Drawing.Color.LightCyan
         Me.lblPeula.Location = New System.Drawing.Point(163, 27)
         Me.lblPeula.Name = "lblPeula"
-        Me.lblPeula.Size = New System.Drawing.Size(576, 18)
+        Me.lblPeula.Size = New System.Drawing.Size(576, 23)
         Me.lblPeula.TabIndex = 269
         Me.lblPeula.Text = "תאור פעולה לביצוע בזמן העלאת הטופס"
         Me.lblPeula.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

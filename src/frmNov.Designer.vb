@@ -86,7 +86,7 @@ Partial Class frmNov
         Me.lblPeula.ForeColor = System.Drawing.Color.LightCyan
         Me.lblPeula.Location = New System.Drawing.Point(66, 26)
         Me.lblPeula.Name = "lblPeula"
-        Me.lblPeula.Size = New System.Drawing.Size(759, 18)
+        Me.lblPeula.Size = New System.Drawing.Size(759, 23)
         Me.lblPeula.TabIndex = 271
         Me.lblPeula.Text = "נ . ו . ב  - ניהול ועד בית"
         Me.lblPeula.TextAlign = System.Drawing.ContentAlignment.MiddleCenter

@@ -38,8 +38,8 @@ Partial Public Class frmTakbulim
                 chkDec.Enabled = True
                 With tlpTakbulim
                     .Visible = True
-                    .Location = New Point(1, 260)
-                    .Height = Me.Height - 360
+                    .Location = New Point(1, 282)
+                    .Height = Me.Height - 382
                 End With
                 ' When Matzav is 1 or 2, Save stays hidden.
                 If Matzav = 1 Or Matzav = 2 Then
@@ -81,8 +81,8 @@ Partial Public Class frmTakbulim
                 chkDec.Enabled = True
                 With tlpTakbulim
                     .Visible = True
-                    .Location = New Point(1, 260)
-                    .Height = Me.Height - 360
+                    .Location = New Point(1, 282)
+                    .Height = Me.Height - 382
                 End With
                 btnUpdate.Visible = True
                 LoadSugTakbul()
@@ -149,8 +149,8 @@ Partial Public Class frmTakbulim
 
                 With tlpTakbulim
                     .Visible = True
-                    .Location = New Point(1, 260)
-                    .Height = Me.Height - 360
+                    .Location = New Point(1, 282)
+                    .Height = Me.Height - 382
                 End With
                 btnPrintTakbulimList.Visible = True
         End Select
