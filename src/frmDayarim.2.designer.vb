@@ -609,6 +609,7 @@ Partial Class frmDayarim
         Me.Label16.Text = "תאריך אסיפה:"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         'txtAdate
+        Me.txtAdate.CustomFormat = "dd/MM/yyyy"
         Me.txtAdate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtAdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtAdate.Location = New System.Drawing.Point(43, 159)
@@ -947,6 +948,7 @@ Partial Class frmDayarim
         Me.Label25.Text = "תאריך אסיפה:"
         Me.Label25.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         'txtAdateChoose
+        Me.txtAdateChoose.CustomFormat = "dd/MM/yyyy"
         Me.txtAdateChoose.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtAdateChoose.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtAdateChoose.Location = New System.Drawing.Point(221, 16)
@@ -1017,6 +1019,7 @@ Partial Class frmDayarim
         Me.dtgLetterNew.Size = New System.Drawing.Size(16, 14)
         Me.dtgLetterNew.TabIndex = 315
         'txtLdate
+        Me.txtLdate.CustomFormat = "dd/MM/yyyy"
         Me.txtLdate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtLdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtLdate.Location = New System.Drawing.Point(3, 81)
@@ -1182,6 +1185,7 @@ Partial Class frmDayarim
         Me.txtToHistory.Size = New System.Drawing.Size(37, 20)
         Me.txtToHistory.TabIndex = 315
         'txtLdateHistory
+        Me.txtLdateHistory.CustomFormat = "dd/MM/yyyy"
         Me.txtLdateHistory.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtLdateHistory.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtLdateHistory.Location = New System.Drawing.Point(3, 116)
