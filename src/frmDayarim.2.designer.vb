@@ -789,6 +789,7 @@ Partial Class frmDayarim
         Me.btnAsefaDelete.Text = "מחק"
         Me.btnAsefaDelete.UseVisualStyleBackColor = False
         'dtgAsefotDayarimList
+        Me.dtgAsefotDayarimList.AllowUserToAddRows = False
         Me.dtgAsefotDayarimList.BackgroundColor = System.Drawing.Color.White
         Me.dtgAsefotDayarimList.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dtgAsefotDayarimList.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1011,6 +1012,7 @@ Partial Class frmDayarim
         Me.btnAsefaEmail.Text = "אימייל"
         Me.btnAsefaEmail.UseVisualStyleBackColor = False
         'dtgLetterNew
+        Me.dtgLetterNew.AllowUserToAddRows = False
         Me.dtgLetterNew.BackgroundColor = System.Drawing.Color.White
         Me.dtgLetterNew.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dtgLetterNew.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1151,6 +1153,7 @@ Partial Class frmDayarim
         Me.btnLetterDelete.Text = "מחק"
         Me.btnLetterDelete.UseVisualStyleBackColor = False
         'dtgDayarimLetter
+        Me.dtgDayarimLetter.AllowUserToAddRows = False
         Me.dtgDayarimLetter.BackgroundColor = System.Drawing.Color.White
         Me.dtgDayarimLetter.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dtgDayarimLetter.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1159,6 +1162,7 @@ Partial Class frmDayarim
         Me.dtgDayarimLetter.Size = New System.Drawing.Size(14, 20)
         Me.dtgDayarimLetter.TabIndex = 319
         'dtgLettersHistory
+        Me.dtgLettersHistory.AllowUserToAddRows = False
         Me.dtgLettersHistory.BackgroundColor = System.Drawing.Color.White
         Me.dtgLettersHistory.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TableLayoutPanel8.SetColumnSpan(Me.dtgLettersHistory, 2)

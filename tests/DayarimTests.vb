@@ -323,6 +323,46 @@ Public Class DayarimTests
     End Sub
 
     <Fact>
+    Public Sub ShneyMichtavimLeShneyDayarimBeOtaRitza()
+        Harez(Sub()
+                  Dim Rashi = PtachTochna()
+                  Hodaot.Clear()
+                  Dim DayarId = HosefDayar(3, "כהן", "דני")
+                  HosefMichtav(DayarId, New Date(2025, 2, 1), "מכתב קיים")
+                  Dim Historia As New List(Of String), Pratim As String = Nothing
+                  KsheYiftach(Of frmDayarim)(
+                      Sub(f)
+                          Bchar(f.dtgDayarimLetter, 1)
+                          f.btnLetterNew.PerformClick()
+                          Bchar(f.dtgLetterNew, 0)
+                          f.txtTochenLetterNew.Text = "מכתב לפלוני"
+                          f.btnLetterSave.PerformClick()
+                      End Sub)
+                  Rashi.btnDayarim.PerformClick()
+                  Rashi.btnDayarLetter.PerformClick()
+                  KsheYiftach(Of frmDayarim)(
+                      Sub(f)
+                          Bchar(f.dtgDayarimLetter, 1)
+                          For Each r As DataGridViewRow In f.dtgLettersHistory.Rows
+                              Historia.Add(CStr(r.Cells(5).Value))
+                          Next
+                          Bchar(f.dtgLettersHistory, 0)
+                          Pratim = f.txtLdateHistory.Text & "|" & f.txtTochenHistory.Text
+                          f.btnLetterNew.PerformClick()
+                          Bchar(f.dtgLetterNew, 1)
+                          f.txtTochenLetterNew.Text = "מכתב לכהן"
+                          f.btnLetterSave.PerformClick()
+                      End Sub)
+                  Rashi.btnDayarLetter.PerformClick()
+                  Assert.Equal({"מכתב קיים"}, Historia)
+                  Assert.Equal("01/02/2025|מכתב קיים", Pratim)
+                  Assert.Equal({"המכתב החדש נשמר  בהצלחה", "המכתב החדש נשמר  בהצלחה"}, Hodaot)
+                  Assert.Equal({"1 מכתב לפלוני", "3 מכתב לכהן", "3 מכתב קיים"},
+                               Shailta("SELECT d.DiraNum, l.TochenLetter FROM tblLetter l JOIN tblDayarim d ON d.DayarId = l.DayarId ORDER BY 1, 2").Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1)))
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DoarAsefaMaleMeHaAsefaShenivchara()
         Harez(Sub()
                   Dim Rashi = PtachTochna()
