@@ -19,23 +19,23 @@ Partial Public Class frmDayarim
                 lblPeula.Text = "מלא את השדות הבאים להוספת דייר חדש"
                 btnSave.Visible = True
                 txtDiraNum.Enabled = True
+                tlpDayarim.Visible = True
+                tlpPirteyDayar.Visible = True
                 ' LoadDayarimList must run before the next line, because it sets MisparDiraAcharon
                 ' from the last row ordered by DiraNum. If the highest apartment is 12, the
                 ' suggested number is 13.
                 LoadDayarimList()
                 txtDiraNum.Focus()
                 txtDiraNum.Text = MisparDiraAcharon + 1
-                tlpDayarim.Visible = True
-                tlpPirteyDayar.Visible = True
             Case Is = 3
                 lblPeula.Text = "בחר את הדייר הנדרש מהטבלה ועדכן את הפרטים הרצויים בטבלה"
                 btnUpdate.Visible = True
                 ' The apartment number is locked in update mode, since btnUpdate_Click never
                 ' writes DiraNum back.
                 txtDiraNum.Enabled = False
-                LoadDayarimList()
                 tlpDayarim.Visible = True
                 tlpPirteyDayar.Visible = True
+                LoadDayarimList()
             Case Is = 4
                 lblPeula.Text = "בחר את הדייר הנדרש מהטבלה ובצע מחיקה ממסד הנתונים"
                 btnDelete.Visible = True
