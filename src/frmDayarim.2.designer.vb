@@ -609,6 +609,7 @@ Partial Class frmDayarim
         Me.Label16.Text = "תאריך אסיפה:"
         Me.Label16.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         'txtAdate
+        Me.txtAdate.CustomFormat = "dd/MM/yyyy"
         Me.txtAdate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtAdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtAdate.Location = New System.Drawing.Point(43, 159)
@@ -788,6 +789,7 @@ Partial Class frmDayarim
         Me.btnAsefaDelete.Text = "מחק"
         Me.btnAsefaDelete.UseVisualStyleBackColor = False
         'dtgAsefotDayarimList
+        Me.dtgAsefotDayarimList.AllowUserToAddRows = False
         Me.dtgAsefotDayarimList.BackgroundColor = System.Drawing.Color.White
         Me.dtgAsefotDayarimList.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dtgAsefotDayarimList.Dock = System.Windows.Forms.DockStyle.Fill
@@ -947,6 +949,7 @@ Partial Class frmDayarim
         Me.Label25.Text = "תאריך אסיפה:"
         Me.Label25.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         'txtAdateChoose
+        Me.txtAdateChoose.CustomFormat = "dd/MM/yyyy"
         Me.txtAdateChoose.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtAdateChoose.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtAdateChoose.Location = New System.Drawing.Point(221, 16)
@@ -1009,6 +1012,7 @@ Partial Class frmDayarim
         Me.btnAsefaEmail.Text = "אימייל"
         Me.btnAsefaEmail.UseVisualStyleBackColor = False
         'dtgLetterNew
+        Me.dtgLetterNew.AllowUserToAddRows = False
         Me.dtgLetterNew.BackgroundColor = System.Drawing.Color.White
         Me.dtgLetterNew.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dtgLetterNew.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1017,6 +1021,7 @@ Partial Class frmDayarim
         Me.dtgLetterNew.Size = New System.Drawing.Size(16, 14)
         Me.dtgLetterNew.TabIndex = 315
         'txtLdate
+        Me.txtLdate.CustomFormat = "dd/MM/yyyy"
         Me.txtLdate.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtLdate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtLdate.Location = New System.Drawing.Point(3, 81)
@@ -1148,6 +1153,7 @@ Partial Class frmDayarim
         Me.btnLetterDelete.Text = "מחק"
         Me.btnLetterDelete.UseVisualStyleBackColor = False
         'dtgDayarimLetter
+        Me.dtgDayarimLetter.AllowUserToAddRows = False
         Me.dtgDayarimLetter.BackgroundColor = System.Drawing.Color.White
         Me.dtgDayarimLetter.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dtgDayarimLetter.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1156,6 +1162,7 @@ Partial Class frmDayarim
         Me.dtgDayarimLetter.Size = New System.Drawing.Size(14, 20)
         Me.dtgDayarimLetter.TabIndex = 319
         'dtgLettersHistory
+        Me.dtgLettersHistory.AllowUserToAddRows = False
         Me.dtgLettersHistory.BackgroundColor = System.Drawing.Color.White
         Me.dtgLettersHistory.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TableLayoutPanel8.SetColumnSpan(Me.dtgLettersHistory, 2)
@@ -1182,6 +1189,7 @@ Partial Class frmDayarim
         Me.txtToHistory.Size = New System.Drawing.Size(37, 20)
         Me.txtToHistory.TabIndex = 315
         'txtLdateHistory
+        Me.txtLdateHistory.CustomFormat = "dd/MM/yyyy"
         Me.txtLdateHistory.Dock = System.Windows.Forms.DockStyle.Fill
         Me.txtLdateHistory.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtLdateHistory.Location = New System.Drawing.Point(3, 116)
