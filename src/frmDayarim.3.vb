@@ -475,8 +475,8 @@ Partial Public Class frmDayarim
                 lstDayarim.Items.Add("דירה " & DiraNumMishtatef & " - " & LnameMishtatef)
             End If
         Next
-        ' The first resident is preselected.
-        lstDayarim.SelectedIndex = 0
+        ' When the list is not empty, the first resident is preselected.
+        If lstDayarim.Items.Count > 0 Then lstDayarim.SelectedIndex = 0
         con.Close()
     End Sub
 
