@@ -360,7 +360,7 @@ Partial Public Class frmDayarim
             MsgBox("המחיקה בוצעה בהצלחה", MsgBoxStyle.Information, "מחיקה")
             Me.Close()
 
-            Peilut = Peilut & "מחק דייר קיים" & vbNewLine
+            Peilut = Peilut & "מחק אסיפת דיירים" & vbNewLine
         Else
             MsgBox("פעולת מחיקת האסיפה בוטלה", MsgBoxStyle.Exclamation, "ביטול מחיקה")
             Exit Sub
