@@ -116,6 +116,7 @@ Partial Public Class frmDayarim
         ' The right-align and RTL flags lay out the Hebrew text correctly.
         ansMikza = MsgBox(msg, vbYesNo + vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "מחיקה")
         If ansMikza = vbYes Then
+            Try
             con.Open()
 
             dsDE.Clear()
@@ -125,7 +126,9 @@ Partial Public Class frmDayarim
             daDE = New OleDbDataAdapter(sqlDE, con)
             daDE.Fill(dsDE, "MechakLetter")
 
+            Finally
             con.Close()
+            End Try
 
             MsgBox("המחיקה בוצעה בהצלחה", vbInformation, "מחיקה")
 
@@ -205,17 +208,25 @@ Partial Public Class frmDayarim
     Private Sub dtgDayarimLetter_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgDayarimLetter.CellEnter
         Dim rowClick As Integer = Me.dtgDayarimLetter.CurrentRow.Index
         Dim colClick As Integer = 0
-        On Error Resume Next
+        Try
 
-        ' If a cell value is null, ToString fails and On Error Resume Next skips the assignment.
-        ' The variable then keeps the id from the previous row.
+        ' If a cell value is null, ToString fails and the Catch below reports it.
+        ' The history is then not loaded for that row.
         DayarIdLetter = dtgDayarimLetter.Item(0, rowClick).Value.ToString()
 
         ' The string is converted to Long implicitly, so non-numeric text raises an error here,
-        ' which On Error Resume Next also skips.
+        ' which the Catch below also reports.
         NechesIdLetter = dtgDayarimLetter.Item(1, rowClick).Value.ToString()
 
         HatzegLetterHistory()
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            dtgLettersHistory.Visible = False
+            btnLetterPrint.Visible = False
+            btnLetterEmail.Visible = False
+            btnLetterDelete.Visible = False
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "שגיאה")
+        End Try
     End Sub
 
     Private Sub HatzegLetterHistory()
@@ -311,13 +322,17 @@ Partial Public Class frmDayarim
     Private Sub dtgAsefotDayarimList_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgAsefotDayarimList.CellEnter
         Dim rowClick As Integer = Me.dtgAsefotDayarimList.CurrentRow.Index
         Dim colClick As Integer = 0
-        On Error Resume Next
+        Try
 
-        ' As in the residents grid, a null id cell leaves AsefaIdChoose unchanged, and the details
-        ' for the previous selection are shown again.
+        ' As in the residents grid, a null id cell is reported by the Catch below, and the details
+        ' are not reloaded.
         AsefaIdChoose = dtgAsefotDayarimList.Item(0, rowClick).Value.ToString()
 
         HatzegPirteyAsefa()
+        Catch ex As Exception
+            If con.State = ConnectionState.Open Then con.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "שגיאה")
+        End Try
     End Sub
 
     Private Sub btnVideo_MouseLeave(sender As System.Object, e As System.EventArgs) Handles btnVideo.MouseLeave
