@@ -268,6 +268,7 @@ Public Class frmDochIncomeExpense
                 Exit For
             End If
         Next
+        dtgSikum.Columns.Clear()
         With dtgSikum
             .Columns.Add("DescOut", "סוג הוצאה")
             .Columns.Add("SchumOut", "סך הוצאה")
@@ -573,7 +574,7 @@ Public Class frmDochIncomeExpense
         daBD.Update(dsBD, "BankDetailsUpdate")
         con.Close()
 
-        MsgBox("פרטי חשבון בנק הועד עודכנו בהצלחה", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטי חשבון")
+        MsgBox("פרטי חשבון בנק הועד עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטי חשבון")
         Peilut = Peilut & "עידכן יתרת פתיחה" & vbCrLf
         ' The new balance is stored before the refresh below, so the summary uses it without
         ' reloading.
