@@ -60,6 +60,7 @@ Public Class frmEmail
 
         Cursor.Current = Cursors.WaitCursor
 
+        Try
         SendersEmail = txtSenderEmail.Text + "@gmail.com"
         Dim ToArray() As String = txtTo.Text.Split(",")
         objEmail.Subject = txtSubject.Text
@@ -73,14 +74,12 @@ Public Class frmEmail
             Dim attach As New Attachment(txtAttach.Text)
             objEmail.Attachments.Add(attach)
         End If
-        ' The flag is cleared before the send is tried, so the data file goes only with the
-        ' message built right after btnGibuyNov.
+        ' The flag is cleared only after a successful send, so the data file goes with every
+        ' attempt made after btnGibuyNov until one succeeds.
         If NovDbIndicator = 1 Then
             NovDbAttach = New Attachment(App_Path() & "\NovDb.mdb")
             objEmail.Attachments.Add(NovDbAttach)
         End If
-        NovDbIndicator = 0
-        Try
             ' Port 587 with EnableSsl makes SmtpClient upgrade the connection with STARTTLS.
             ' SmtpClient has no implicit-TLS mode, so port 465 would not work here.
             objSMTPClient.EnableSsl = True
@@ -88,6 +87,7 @@ Public Class frmEmail
             objSMTPClient.Credentials = New System.Net.NetworkCredential(SendersEmail, txtSismaEmail.Text)
             objSMTPClient.Port = "587"
             objSMTPClient.Send(objEmail)
+            NovDbIndicator = 0
             Cursor.Current = Cursors.Default
             ' The login is saved only after a successful send, so a password that failed is never
             ' remembered.
@@ -101,6 +101,9 @@ Public Class frmEmail
         Catch ex As Exception
             Cursor.Current = Cursors.Default
             MsgBox(ex.ToString)
+        Finally
+            objEmail.Dispose()
+            objSMTPClient.Dispose()
         End Try
         ' This runs whether the send succeeded or failed.
         Peilut = Peilut & "שלח אי-מייל לדייר" & vbCrLf
@@ -212,6 +215,7 @@ Public Class frmEmail
     Private Sub LoadDayarimEmailList()
 
         con.Open()
+        Try
         ds.Clear()
 
         ' The OleDb ? placeholder is bound by position, not by the parameter name. Only addresses
@@ -247,10 +251,12 @@ Public Class frmEmail
 
             .Columns(3).HeaderText = "דואר אלקטרוני"
             .Columns(3).Width = 180
-            .Columns(3).CellTemplate.Style.Alignment = DataGridViewContentAlignment.MiddleRight
+            .Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
             .Columns(3).ReadOnly = True
         End With
+        Finally
         con.Close()
+        End Try
 
     End Sub
     ''' <summary>
