@@ -74,19 +74,25 @@ Public Class frmGibuy
 
         Cursor = Cursors.WaitCursor
 
-        ' "hh" is the 12-hour clock, so 14:05:09 and 02:05:09 both give "02-05-09".
-        sCurrTime = Format(Now(), "hh-mm-ss")
+        ' "HH" is the 24-hour clock, so 14:05:09 gives "14-05-09" and 02:05:09 gives "02-05-09".
+        sCurrTime = Format(Now(), "HH-mm-ss")
 
         ' Day and month are not zero-padded, so day 5 of month 3 gives "-5-3-".
         sDirName = txtDirectoryDestination.Text & "\GibuyNov-" & DatePart("d", Now()) & "-" & DatePart("m", Now()) & "-" & DatePart("yyyy", Now()) & "-" & sCurrTime
 
-        ' FileCopy does not create folders, so the dated folder must exist before the copy.
-        System.IO.Directory.CreateDirectory(sDirName)
+        Try
+            ' FileCopy does not create folders, so the dated folder must exist before the copy.
+            System.IO.Directory.CreateDirectory(sDirName)
 
-        Dim sFile As String = "\NovDb.mdb"
-        sTheSource = App_Path() & "\NovDb.mdb"
-        sTheTarget = sDirName & sFile
-        FileCopy(sTheSource, sTheTarget)
+            Dim sFile As String = "\NovDb.mdb"
+            sTheSource = App_Path() & "\NovDb.mdb"
+            sTheTarget = sDirName & sFile
+            FileCopy(sTheSource, sTheTarget)
+        Catch ex As Exception
+            Cursor = Cursors.Default
+            MsgBox("הגיבוי נכשל" & vbNewLine & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRtlReading + MsgBoxStyle.OkOnly, "גיבוי")
+            Exit Sub
+        End Try
 
         Cursor = Cursors.Default
 
