@@ -77,9 +77,11 @@ Public Class frmIndexes
 
     Private Sub LoadSugTakbulList()
         txtSugTakbul.Text = ""
+        ShemSugTakbul = ""
+        SugTakbulIdChoose = 0
         con.Open()
         ' From here on every runtime error is skipped. With an empty list Rows(0) fails,
-        ' ShemSugTakbul keeps its previous value, that value is put in the text box, and con.Close
+        ' ShemSugTakbul stays empty, the text box stays empty, and con.Close
         ' still runs. con.Open above is not covered.
         On Error Resume Next ' במקרה של שגיאה מצא מאיפה להתחיל
         dsTK.Clear() ' כדי שלא ימשיך הלאה מהנתונים הקודמים
@@ -106,10 +108,12 @@ Public Class frmIndexes
     End Sub
     ''' <summary>
     ''' This follows the same flow as LoadSugTakbulList, for expense types. An empty list leaves the
-    ''' previous ShemSugHotzaa in the box.
+    ''' box empty.
     ''' </summary>
     Private Sub LoadSugHotzaaList()
         txtSugHotzaa.Text = ""
+        ShemSugHotzaa = ""
+        SugHotzaaIdChoose = 0
         con.Open()
         On Error Resume Next ' במקרה של שגיאה מצא מאיפה להתחיל
         dsHO.Clear() ' כדי שלא ימשיך הלאה מהנתונים הקודמים
@@ -261,7 +265,7 @@ Public Class frmIndexes
         End If
     End Sub
     Private Sub btnVMUpdate_Click(sender As Object, e As EventArgs) Handles btnVMUpdate.Click
-        If txtShemChaverVaad.Text = "הנהלה" Then
+        If txtShemChaverVaad.Text = "הנהלה" Or (ShemChaverVaad = "הנהלה" And txtShemChaverVaad.Text <> "") Then
             MsgBox("לא ניתן לשנות להוסיף או למחוק את הנהלה", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
         End If
@@ -290,18 +294,20 @@ Public Class frmIndexes
         sql = "SELECT VMemberNameId,NechesId,VMemberName FROM tblVaadMembers WHERE VMemberNameId = " & VMemberIdChoose
         da = New OleDbDataAdapter(sql, con)
 
-        da.Fill(ds, "VMIdkun")
-        Dim objCbVM As New OleDbCommandBuilder(da)
-        ds.Tables("VMIdkun").Rows(0).Item("VMemberName") = txtShemChaverVaad.Text
-        da.Update(ds, "VMIdkun")
-        MsgBox("פרטי שם חבר הועד עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
-
-        con.Close()
+        Try
+            da.Fill(ds, "VMIdkun")
+            Dim objCbVM As New OleDbCommandBuilder(da)
+            ds.Tables("VMIdkun").Rows(0).Item("VMemberName") = txtShemChaverVaad.Text
+            da.Update(ds, "VMIdkun")
+            MsgBox("פרטי שם חבר הועד עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+        Finally
+            con.Close()
+        End Try
         LoadVaadMembersList()
     End Sub
 
     Private Sub btnVMDelete_Click(sender As Object, e As EventArgs) Handles btnVMDelete.Click
-        If txtShemChaverVaad.Text = "הנהלה" Then
+        If txtShemChaverVaad.Text = "הנהלה" Or (ShemChaverVaad = "הנהלה" And txtShemChaverVaad.Text <> "") Then
             MsgBox("לא ניתן לשנות להוסיף או למחוק את הנהלה", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
         End If
@@ -322,8 +328,9 @@ Public Class frmIndexes
         BoxText &= vbNewLine
         BoxText &= "פעולה זו תבצע מחיקה של" & vbNewLine
         ' The name shown and the id deleted both come from the last grid selection, or from the
-        ' first row after a load, not from the text box. The text box only feeds the
-        ' protected-name and empty checks.
+        ' first row after a load, not from the text box. The text box feeds the empty check, and
+        ' the protected-name check looks at the text box and, when that is not empty, at the
+        ' selected name.
         BoxText &= "חבר הועד: " & ShemChaverVaad & vbNewLine
         BoxText &= vbNewLine
         BoxText &= "האם לבצע פעולה זו" & vbNewLine
@@ -458,7 +465,7 @@ Public Class frmIndexes
         End If
     End Sub
     Private Sub btnSugTakbulUpdate_Click(sender As Object, e As EventArgs) Handles btnSugTakbulUpdate.Click
-        If txtSugTakbul.Text = "ועד בית" Then
+        If txtSugTakbul.Text = "ועד בית" Or (ShemSugTakbul = "ועד בית" And txtSugTakbul.Text <> "") Then
             MsgBox("לא ניתן לשנות להוסיף או למחוק את ועד בית", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
         End If
@@ -470,25 +477,35 @@ Public Class frmIndexes
 
         con.Open()
 
+        Call BdokKfilutSugTakbul()
+        If SugTakbulKaful = 1 Then
+            MsgBox("סוג תקבול זה כבר קיים, נסה שם אחר", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+            con.Close()
+            txtSugTakbul.Focus()
+            Exit Sub
+        End If
+
         ' The row is looked up by SugTakbulIdChoose from the last grid selection. The key column
         ' is selected so the command builder can build the UPDATE.
         dsUC.Clear()
         sqlUC = "SELECT SugTakbulId,NechesId,SugTakbul FROM tblSugTakbul WHERE SugTakbulId = " & SugTakbulIdChoose
         daUC = New OleDbDataAdapter(sqlUC, con)
 
-        daUC.Fill(dsUC, "SugTakbulIdkun")
-        Dim objCbUC As New OleDbCommandBuilder(daUC)
-        dsUC.Tables("SugTakbulIdkun").Rows(0).Item("SugTakbul") = txtSugTakbul.Text
-        daUC.Update(dsUC, "SugTakbulIdkun")
+        Try
+            daUC.Fill(dsUC, "SugTakbulIdkun")
+            Dim objCbUC As New OleDbCommandBuilder(daUC)
+            dsUC.Tables("SugTakbulIdkun").Rows(0).Item("SugTakbul") = txtSugTakbul.Text
+            daUC.Update(dsUC, "SugTakbulIdkun")
 
-        MsgBox("פרטי סוג תקבול עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
-
-        con.Close()
+            MsgBox("פרטי סוג תקבול עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+        Finally
+            con.Close()
+        End Try
         LoadSugTakbulList()
     End Sub
 
     Private Sub btnSugTakbulDelete_Click(sender As Object, e As EventArgs) Handles btnSugTakbulDelete.Click
-        If txtSugTakbul.Text = "ועד בית" Then
+        If txtSugTakbul.Text = "ועד בית" Or (ShemSugTakbul = "ועד בית" And txtSugTakbul.Text <> "") Then
             MsgBox("לא ניתן לשנות להוסיף או למחוק את ועד בית", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
         End If
@@ -594,7 +611,7 @@ Public Class frmIndexes
     End Sub
 
     Private Sub btnSugHotzaaUpdate_Click(sender As Object, e As EventArgs) Handles btnSugHotzaaUpdate.Click
-        If txtSugHotzaa.Text = "שונות" Then
+        If txtSugHotzaa.Text = "שונות" Or (ShemSugHotzaa = "שונות" And txtSugHotzaa.Text <> "") Then
             MsgBox("לא ניתן לשנות להוסיף או למחוק את שונות", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
         End If
@@ -607,25 +624,35 @@ Public Class frmIndexes
 
         con.Open()
 
+        Call BdokKfilutSugHotzaa()
+        If SugHotzaaKaful = 1 Then
+            MsgBox("סוג הוצאה זה כבר קיים, נסה שם אחר", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "כפילות")
+            con.Close()
+            txtSugHotzaa.Focus()
+            Exit Sub
+        End If
+
         ' The row is looked up by SugHotzaaIdChoose from the last grid selection. The key column
         ' is selected so the command builder can build the UPDATE.
         dsUC.Clear()
         sqlUC = "SELECT SugHotzaaId,NechesId,SugHotzaa FROM tblSugHotzaa WHERE SugHotzaaId = " & SugHotzaaIdChoose
         daUC = New OleDbDataAdapter(sqlUC, con)
 
-        daUC.Fill(dsUC, "SugHotzaaIdkun")
-        Dim objCbUC As New OleDbCommandBuilder(daUC)
-        dsUC.Tables("SugHotzaaIdkun").Rows(0).Item("SugHotzaa") = txtSugHotzaa.Text
-        daUC.Update(dsUC, "SugHotzaaIdkun")
+        Try
+            daUC.Fill(dsUC, "SugHotzaaIdkun")
+            Dim objCbUC As New OleDbCommandBuilder(daUC)
+            dsUC.Tables("SugHotzaaIdkun").Rows(0).Item("SugHotzaa") = txtSugHotzaa.Text
+            daUC.Update(dsUC, "SugHotzaaIdkun")
 
-        MsgBox("פרטי סוג הוצאה עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
-
-        con.Close()
+            MsgBox("פרטי סוג הוצאה עודכנו בהצלחה", MsgBoxStyle.Information + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "עדכון פרטים")
+        Finally
+            con.Close()
+        End Try
         LoadSugHotzaaList()
     End Sub
 
     Private Sub btnSugHotzaaDelete_Click(sender As Object, e As EventArgs) Handles btnSugHotzaaDelete.Click
-        If txtSugHotzaa.Text = "שונות" Then
+        If txtSugHotzaa.Text = "שונות" Or (ShemSugHotzaa = "שונות" And txtSugHotzaa.Text <> "") Then
             MsgBox("לא ניתן לשנות להוסיף או למחוק את שונות", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "לא ניתן לבצע פעולה זו")
             Exit Sub
         End If
