@@ -41,6 +41,7 @@ Partial Public Class frmMain
                     strWarning = strWarning & ""
                     MsgBox(strWarning, vbInformation + vbMsgBoxRight + vbMsgBoxRtlReading, "עדכון בוצע")
                 Catch ex As Exception
+                    Me.Cursor = Cursors.Default
                     strWarning = ""
                     strWarning = strWarning & "לא ניתן להתחבר לאינטרנט כרגע" & vbNewLine
                     strWarning = strWarning & vbNewLine
