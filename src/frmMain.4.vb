@@ -111,9 +111,11 @@ Partial Public Class frmMain
     Private Sub HodaatPticha()
         Try
             Dim url As String = "http://updates.example/wp-content/uploads/vaadbait/Hodaot.txt"
-            Dim web As WebClient = New WebClient
-            Dim receive = New StreamReader(web.OpenRead(url))
-            txtMessages.Text = receive.ReadToEnd
+            Using web As WebClient = New WebClient
+                Using receive = New StreamReader(web.OpenRead(url))
+                    txtMessages.Text = receive.ReadToEnd
+                End Using
+            End Using
         Catch ex As Exception
             txtMessages.Text = "עבודה נעימה"
         End Try
@@ -213,7 +215,13 @@ Partial Public Class frmMain
                 Me.Cursor = Cursors.WaitCursor
                 Dim uri As String = "http://downloads.example/showmypc.exe"
                 Dim Mykomyut As String = App_Path() + "\showmypc.exe"
-                My.Computer.Network.DownloadFile(uri, Mykomyut, "", "", False, 500000, True)
+                Try
+                    My.Computer.Network.DownloadFile(uri, Mykomyut, "", "", False, 500000, True)
+                Catch exDownload As Exception
+                    Me.Cursor = Cursors.Default
+                    MsgBox(exDownload.Message, MsgBoxStyle.Exclamation Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading)
+                    Return
+                End Try
                 Me.Cursor = Cursors.Default
 
                 s = ""
@@ -294,9 +302,11 @@ Partial Public Class frmMain
         'Available
         Try
             Dim request = DirectCast(WebRequest.Create("http://updates.example/wp-content/uploads/vaadbait/Update.txt"), HttpWebRequest)
-            Dim response = DirectCast(request.GetResponse, HttpWebResponse)
-            Dim receive = New StreamReader(response.GetResponseStream)
-            ZurOnline = receive.ReadToEnd
+            Using response = DirectCast(request.GetResponse, HttpWebResponse)
+                Using receive = New StreamReader(response.GetResponseStream)
+                    ZurOnline = receive.ReadToEnd
+                End Using
+            End Using
         Catch ex As Exception
             ZurOnline = ""
         End Try
@@ -309,7 +319,7 @@ Partial Public Class frmMain
         lblSoftwareVersionLast.Text = ZurOnline
 
         'Bdok
-        If lblSoftwareVersion.Text = lblSoftwareVersionLast.Text Then
+        If ZurOnline.Contains(ZurMikomi) Then
             btnShadregNow.Visible = False
             lblNoNeedUpdate.Visible = True
         Else
@@ -317,7 +327,7 @@ Partial Public Class frmMain
             lblNoNeedUpdate.Visible = False
         End If
 
-        If ZurOnline.Contains(ZurMikomi) = True Then
+        If ZurOnline = "" OrElse ZurOnline.Contains(ZurMikomi) = True Then
             IdkunNewAvailable = Nothing
         Else
             IdkunNewAvailable = "מנוי תוכנה, שלום" + ControlChars.NewLine

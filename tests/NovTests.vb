@@ -151,6 +151,10 @@ Public Class NovTests
         Try
             Harez(Sub()
                       Dim Rashi = PtachRashi()
+                      ' No update server answers here: no new version is announced. Once one is
+                      ' found, frmNov's update button opens the download.
+                      Assert.Null(IdkunNewAvailable)
+                      IdkunNewAvailable = "קיימת גרסה חדשה לתוכנה"
                       PtachNov(Rashi, Sub(f)
                                           Assert.True(f.btnSoftwareUpdate.Enabled)
                                           f.btnSoftwareUpdate.PerformClick()
