@@ -21,6 +21,7 @@ Public Class frmNeches
     Dim HarshamaSochen As String
     Dim HarshamaDate As String
     Dim HarshamaHakol As String
+    Dim ReloadAfterDelete As Boolean
 
     ''' <summary>
     ''' The form serves three modes chosen by Variables.NechesPeulaIndikator: 1 activates a
@@ -91,9 +92,6 @@ Public Class frmNeches
     ''' </summary>
     Private Sub LoadNechasimList()
         con.Open()
-        ' From here to the end of this procedure, a runtime error moves on to the next statement
-        ' instead of raising.
-        On Error Resume Next
         ds.Clear()
 
         sql = "SELECT NechesId,Address,City,Zip FROM tblNeches ORDER BY Address,City"
@@ -122,7 +120,7 @@ Public Class frmNeches
         ' leave none. So modes 1 and 3 close the form in that case.
         MaxRows = ds.Tables("NechasimList").Rows.Count
         If MaxRows = 1 Then
-            If Variables.NechesPeulaIndikator = 3 Then
+            If Variables.NechesPeulaIndikator = 3 And Not ReloadAfterDelete Then
                 MsgBox("ישנו רק נכס אחד במסד הנתונים. הוסף נכס חדש כדי לבצע פעולת מחיקת נכס", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "קיים נכס אחד בלבד")
                 con.Close()
                 Me.Close()
@@ -301,15 +299,14 @@ Public Class frmNeches
     End Sub
 
     ''' <summary>
-    ''' Takes the last row of an unsorted SELECT * as the building just inserted, so it relies on
-    ''' the new row coming back last. For example, 4 rows gives index 3, and that row's NechesId
-    ''' becomes NechesIdChadash. It must run after da.Update in btnSave_Click, or the new row is not
-    ''' in the table yet.
+    ''' Reads the id that the open connection assigned to the building just inserted. It comes
+    ''' back as a single row, and that row's NechesId becomes NechesIdChadash. It must run after
+    ''' da.Update in btnSave_Click on the same connection, or the new id is not available yet.
     ''' </summary>
     Private Sub KodNechesChadash()
         ds.Clear()
 
-        sql = "SELECT * FROM tblNeches"
+        sql = "SELECT @@IDENTITY AS NechesId"
         da = New OleDbDataAdapter(sql, con)
         da.Fill(ds, "KodNechesChadash")
         MaxRows = ds.Tables("KodNechesChadash").Rows.Count
@@ -465,7 +462,9 @@ Public Class frmNeches
             ' The list is reloaded and its first row, ordered by Address and City, becomes the
             ' active building. The main form's labels then show that building instead of the
             ' deleted one.
+            ReloadAfterDelete = True
             LoadNechasimList()
+            ReloadAfterDelete = False
             Variables.NechesIdChoose = dtgNechasim.Item(0, 0).Value.ToString
             NechesNivchar()
             Cursor = Cursors.Default

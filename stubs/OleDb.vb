@@ -118,9 +118,10 @@ Namespace Global.System.Data.OleDb
 
         ''' <summary>
         ''' Access SQL to SQLite: #MM/dd/yyyy# dates (Between takes both whole end days), DISTINCTROW,
-        ''' DatePart, len(, True/False, the Access DDL types, and a trailing ";". A LIKE on the date
-        ''' columns the forms search (Tdate, Ttime) matches the date as Access shows it in text here:
-        ''' dd/MM/yyyy, then the time when it has one. Text between quotes is left as it is.
+        ''' DatePart, len(, @@IDENTITY, True/False, the Access DDL types, and a trailing ";". A LIKE
+        ''' on the date columns the forms search (Tdate, Ttime) matches the date as Access shows it
+        ''' in text here: dd/MM/yyyy, then the time when it has one. Text between quotes is left as it
+        ''' is.
         ''' </summary>
         Friend Shared Function Targem(sql As String) As String
             sql = If(sql, "").Trim().TrimEnd(";"c).TrimEnd()
@@ -150,6 +151,7 @@ Namespace Global.System.Data.OleDb
                 s = Regex.Replace(s, "#([^#]+)#", Function(b) TaarichSql(b.Groups(1).Value, False))
                 s = Regex.Replace(s, "\bDISTINCTROW\s+", "", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "\blen\s*\(", "length(", RegexOptions.IgnoreCase)
+                s = Regex.Replace(s, "@@IDENTITY\b", "last_insert_rowid()", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "(?<!\[)\bTrue\b(?!\])", "1", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "(?<!\[)\bFalse\b(?!\])", "0", RegexOptions.IgnoreCase)
                 s = Regex.Replace(s, "\b((?:\w+\.)?(?:Tdate|Ttime))(\s+LIKE)\b",
