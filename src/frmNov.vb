@@ -134,6 +134,7 @@ Public Class frmNov
 
         Cursor.Current = Cursors.WaitCursor
 
+        Try
         conOD.Open()
         con.Open()
 
@@ -173,10 +174,12 @@ Public Class frmNov
         HafelNechesMeshudrag()
         NechesNivchar()
 
+        Finally
         conOD.Close()
         con.Close()
 
         Cursor.Current = Cursors.Default
+        End Try
         Me.Close()
 
     End Sub
@@ -258,6 +261,7 @@ Public Class frmNov
             On Error Resume Next
             lstShidrug.Items.Add("דירה: " & DiraNum & " סך שנתי: " & SchumShnati & " לשנת: " & Shana)
             lstShidrug.SelectedIndex = lstShidrug.Items.Count - 1
+            On Error GoTo 0
         Next
     End Sub
 
@@ -603,7 +607,7 @@ Public Class frmNov
     End Sub
     Private Sub KodNechesChadash()
         ds.Clear()
-        sql = "SELECT * FROM tblNeches"
+        sql = "SELECT @@IDENTITY AS NechesId"
         da = New OleDbDataAdapter(sql, con)
         da.Fill(ds, "KodNechesChadash")
         MaxRows = ds.Tables("KodNechesChadash").Rows.Count
