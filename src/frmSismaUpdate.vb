@@ -41,15 +41,18 @@ Public Class frmSismaUpdate
             Exit Sub
         End If
         con.Open()
-        ds.Clear()
-        sql = "SELECT * FROM tblUser WHERE PasValid = ?"
-        da = New System.Data.OleDb.OleDbDataAdapter(sql, con)
-        da.SelectCommand.Parameters.AddWithValue("@PasValid", lblSismaCurrent.Text)
-        da.Fill(ds, "Idkun")
-        Dim cb As New System.Data.OleDb.OleDbCommandBuilder(da)
-        ds.Tables("Idkun").Rows(0).Item(5) = txtNewSisma.Text
-        da.Update(ds, "Idkun")
-        con.Close()
+        Try
+            ds.Clear()
+            sql = "SELECT * FROM tblUser WHERE PasValid = ?"
+            da = New System.Data.OleDb.OleDbDataAdapter(sql, con)
+            da.SelectCommand.Parameters.AddWithValue("@PasValid", lblSismaCurrent.Text)
+            da.Fill(ds, "Idkun")
+            Dim cb As New System.Data.OleDb.OleDbCommandBuilder(da)
+            ds.Tables("Idkun").Rows(0).Item(5) = txtNewSisma.Text
+            da.Update(ds, "Idkun")
+        Finally
+            con.Close()
+        End Try
         MsgBox("שמירת הסיסמא החדשה בוצעה בהצלחה", MsgBoxStyle.OkOnly, "שמירה")
         Me.Close()
         Peilut = Peilut & "שינה סיסמת כניסה" & vbNewLine
