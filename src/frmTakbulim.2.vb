@@ -195,10 +195,10 @@ Partial Public Class frmTakbulim
         lblSearch.Visible = False
         txtSearch.Visible = False
 
-        ' The string becomes a Date through the current culture. "31/12/" parses only where the
-        ' culture reads the day before the month.
+        ' The string becomes a Date through the current culture. The end date is built from its
+        ' parts, so it does not depend on the culture's day and month order.
         txtFrom.Value = ("01/01/" & DatePart(DateInterval.Year, Today.Date))
-        txtTo.Value = ("31/12/" & DatePart(DateInterval.Year, Today.Date))
+        txtTo.Value = New Date(Today.Year, 12, 31)
         lblAtraa.Visible = False
 
     End Sub
