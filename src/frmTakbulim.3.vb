@@ -24,18 +24,18 @@ Partial Public Class frmTakbulim
         End With
         Dim row As DataGridViewRow
         For Each row In dtgTakbulim.Rows
-            ' CStr and CDbl need a value in each cell. A DBNull cell stops the copy with an error.
-            Dim Tdate As String = CStr(row.Cells("Tdate").Value)
-            Dim Pdate As String = CStr(row.Cells("Pdate").Value)
-            Dim DiraNum As String = CStr(row.Cells("DiraNum").Value)
-            Dim VaadMember As String = CStr(row.Cells("VaadMember").Value)
-            Dim SugTakbul As String = CStr(row.Cells("SugTakbul").Value)
-            Dim Perut As String = CStr(row.Cells("Perut").Value)
-            Dim OfenTashlum As String = CStr(row.Cells("OfenTashlum").Value)
+            ' A DBNull cell is copied as an empty string, and an empty amount counts as 0.
+            Dim Tdate As String = Convert.ToString(row.Cells("Tdate").Value)
+            Dim Pdate As String = Convert.ToString(row.Cells("Pdate").Value)
+            Dim DiraNum As String = Convert.ToString(row.Cells("DiraNum").Value)
+            Dim VaadMember As String = Convert.ToString(row.Cells("VaadMember").Value)
+            Dim SugTakbul As String = Convert.ToString(row.Cells("SugTakbul").Value)
+            Dim Perut As String = Convert.ToString(row.Cells("Perut").Value)
+            Dim OfenTashlum As String = Convert.ToString(row.Cells("OfenTashlum").Value)
             ' The CheckNum cell is passed on to the report's CheckNum column.
-            Dim MoneyComment As String = CStr(row.Cells("CheckNum").Value)
-            Dim KabalaNum As String = CStr(row.Cells("KabalaNum").Value)
-            Dim Schum As Double = CDbl(row.Cells("Schum").Value)
+            Dim MoneyComment As String = Convert.ToString(row.Cells("CheckNum").Value)
+            Dim KabalaNum As String = Convert.ToString(row.Cells("KabalaNum").Value)
+            Dim Schum As Double = If(IsDBNull(row.Cells("Schum").Value), 0, CDbl(row.Cells("Schum").Value))
             ' The amount is sent as text with a thousands separator and two decimals, so 1234.5
             ' becomes "1,234.50".
             dtRows.Rows.Add(Tdate, Pdate, DiraNum, VaadMember, SugTakbul, Perut, OfenTashlum, MoneyComment, KabalaNum, Format(Schum, "#,##0.00"))
@@ -233,9 +233,8 @@ Partial Public Class frmTakbulim
         'When button Show is clicked: this source run only for Idkunim or SearchByTakbul
         Dim sFrom As String = txtFrom.Value.ToString("dd/MM/yyyy")
         Dim sTo As String = txtTo.Value.ToString("dd/MM/yyyy")
-        ' The summary year is taken from the To date. DatePart parses sTo back using the current
-        ' culture, so the dd/MM order has to match it.
-        cmbShana.Text = DatePart("yyyy", sTo) 'כדי שלא יאפס את התצוגה האישית
+        ' The summary year is taken from the To date.
+        cmbShana.Text = DatePart("yyyy", txtTo.Value) 'כדי שלא יאפס את התצוגה האישית
         ' The mode decides which loader runs. Modes 1, 2 and 5 also refresh the yearly figures,
         ' mode 4 sets the title and adds a line to the activity log, and any other value loads
         ' nothing.
@@ -354,9 +353,9 @@ ContinueHere:
             GoTo ContinueHere
         End If
 ContinueHere:
-        ' After this line any error moves on to the next statement. The connection is still closed
-        ' at the end, even when the fill fails.
-        On Error Resume Next
+        ' After this line any error jumps to the handler at the end, which closes the connection
+        ' and shows the error.
+        On Error GoTo LoadError
         ds.Clear()
         sql = "SELECT tblTakbulim.TakbulId,tblDayarim.NechesId,tblDayarim.DayarId,Tdate,tblTakbulim.Pdate,tblDayarim.DiraNum,tblTakbulim.VaadMember," & _
         "tblTakbulim.SugTakbul,tblTakbulim.Perut,tblTakbulim.OfenTashlum,tblTakbulim.CheckNum,tblTakbulim.KabalaNum,tblTakbulim.Schum FROM tblTakbulim INNER JOIN tblDayarim ON tblDayarim.DayarId = tblTakbulim.DayarId " & _
@@ -419,6 +418,13 @@ ContinueHere:
             .Columns(12).ReadOnly = True
         End With
         con.Close()
+        Exit Sub
+LoadError:
+        con.Close()
+        btnUpdate.Visible = False
+        lblCount.Text = 0
+        lblSachSchum.Text = Format(0, "#,##0.00")
+        MsgBox(Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading)
     End Sub
     Private Sub LoadTakbulimListNewTakbul()
         Dim FromDate As String = txtFrom.Value.ToString("MM/dd/yyyy")
