@@ -12,8 +12,8 @@ Partial Public Class frmTakbulim
 
         ' Jet reads a #...# date literal as month/day/year, so both ends are formatted month-first
         ' whatever the machine's locale. For example, 3 April 2024 becomes #04/03/2024#.
-        fromDach = txtFrom.Value.ToString("MM/dd/yyyy")
-        toDach = txtTo.Value.ToString("MM/dd/yyyy")
+        fromDach = txtFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        toDach = txtTo.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         ' The connection may already be open when this is called from a save, so it is opened only
         ' if closed.
@@ -142,9 +142,9 @@ Partial Public Class frmTakbulim
             Exit Sub
         End If
         If String.IsNullOrEmpty(txtGviyaShnati.Text) Then txtGviyaShnati.Text = "0"
-        ' This Open is unconditional, so the connection must be closed on entry. LoadTakbulimList
+        ' The connection is opened only if it is closed, as in LoadTakbulimList. LoadTakbulimList
         ' and the other handlers close it when they finish.
-        con.Open()
+        If con.State = ConnectionState.Closed Then con.Open()
         dsTU.Clear()
         ' === Update Tbale 
         sqlTU = "SELECT TakbulId,Tdate,SugTakbul,OfenTashlum,Perut,CheckNum,BankNum,SnifNum,CheshbonNum,Pdate,VaadMember,Schum,KabalaNum FROM tblTakbulim WHERE TakbulId = " & TakbulIdChoose
