@@ -47,7 +47,7 @@ Public Class frmTizkorot
             Case 2 'not done
                 sqlTZ = "SELECT TizkoretId,NechesId,TDate,TTime,Butza,Tizkoret FROM tblTizkoret WHERE (NechesId = " & NechesIdChoose & ") AND (Butza = False) ORDER BY TDate DESC,TTime DESC"
             Case 3 ' all of it
-                sqlTZ = "SELECT TizkoretId,NechesId,TDate,TTime,Butza,Tizkoret FROM tblTizkoret ORDER BY TDate DESC,TTime DESC"
+                sqlTZ = "SELECT TizkoretId,NechesId,TDate,TTime,Butza,Tizkoret FROM tblTizkoret WHERE (NechesId = " & NechesIdChoose & ") ORDER BY TDate DESC,TTime DESC"
         End Select
 
         ' While there is search text, this query replaces the filter query, so the done or pending
