@@ -68,7 +68,7 @@ Public Class frmDochIncomeExpense
         '---Setting DateTimePicker's default Date value---
         '--------------------------------------------------
         txtFrom.Value = CDate("01/01/" & DatePart(DateInterval.Year, Today.Date))
-        txtTo.Value = CDate("31/12/" & DatePart(DateInterval.Year, Today.Date))
+        txtTo.Value = New Date(Today.Year, 12, 31)
         '---------------------------------------------------------------
         '--------------------------------------------------
         'Setting Cheshbon Bank details textboxes empty
@@ -233,8 +233,8 @@ Public Class frmDochIncomeExpense
     Private Sub btnShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShow.Click
         ' Access reads a date between # signs as month first, so the range goes into the SQL as
         ' MM/dd. Built as dd/MM, day 5 of month 3 would be read as day 3 of month 5.
-        FromTemp = txtFrom.Value.ToString("MM/dd/yyyy")
-        ToTemp = txtTo.Value.ToString("MM/dd/yyyy")
+        FromTemp = txtFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        ToTemp = txtTo.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
         '------------------------------------------
         '---Empty Array for Hotzaot and Takbulim---
         '------------------------------------------

@@ -262,8 +262,8 @@ Partial Public Class frmTakbulim
         ' The range is written month-first because Jet reads #…# date literals in US order
         ' whatever the Windows culture; day 3 of month 4 must go in as 04/03, while the screens
         ' and reports show dd/MM.
-        Dim FromDate As String = txtFrom.Value.ToString("MM/dd/yyyy")
-        Dim ToDate As String = txtTo.Value.ToString("MM/dd/yyyy")
+        Dim FromDate As String = txtFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        Dim ToDate As String = txtTo.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         ' Open on an already open connection throws, so an open connection goes straight on. Both
         ' paths reach the same label, and the method closes the connection when it is done.
@@ -344,8 +344,8 @@ ContinueHere:
         con.Close()
     End Sub
     Private Sub LoadTakbulimListIdkunTakbul()
-        Dim FromDate As String = txtFrom.Value.ToString("MM/dd/yyyy")
-        Dim ToDate As String = txtTo.Value.ToString("MM/dd/yyyy")
+        Dim FromDate As String = txtFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        Dim ToDate As String = txtTo.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         If con.State = ConnectionState.Closed Then
             con.Open()
@@ -427,8 +427,8 @@ LoadError:
         MsgBox(Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading)
     End Sub
     Private Sub LoadTakbulimListNewTakbul()
-        Dim FromDate As String = txtFrom.Value.ToString("MM/dd/yyyy")
-        Dim ToDate As String = txtTo.Value.ToString("MM/dd/yyyy")
+        Dim FromDate As String = txtFrom.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        Dim ToDate As String = txtTo.Value.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture)
 
         If con.State = ConnectionState.Closed Then
             con.Open()
