@@ -91,9 +91,16 @@ Public Class IndexesTests
                                               r.Tiba.Text = "כהן"
                                               r.Hosef.PerformClick()
                                           Next
-                                          ' A member's new name must not be one already there, its own included.
-                                          LechatzTa(f.dtgVMembers, 2, ShuraShel(f.dtgVMembers, "VMemberName", "כהן"))
-                                          f.btnVMUpdate.PerformClick()
+                                          For Each r In Reshimot(f)
+                                              ' The protected row chosen in the grid keeps its name, whatever the box holds.
+                                              LechatzTa(r.Reshet, 2, ShuraShel(r.Reshet, r.Amuda, r.Mugan))
+                                              r.Tiba.Text = "אחר"
+                                              r.Adken.PerformClick()
+                                              r.Mchak.PerformClick()
+                                              ' A new name must not be one already there, its own included.
+                                              LechatzTa(r.Reshet, 2, ShuraShel(r.Reshet, r.Amuda, "כהן"))
+                                              r.Adken.PerformClick()
+                                          Next
                                       End Sub)
                   Assert.Equal({"יש להקליד שם חבר ועד", "יש להקליד שם חבר ועד", "יש לבחור חבר ועד למחיקה מהטבלה",
                                 "לא ניתן לשנות להוסיף או למחוק את הנהלה", "לא ניתן לשנות להוסיף או למחוק את הנהלה", "לא ניתן לשנות להוסיף או למחוק את הנהלה",
@@ -104,7 +111,9 @@ Public Class IndexesTests
                                 "יש להקליד סוג הוצאה", "יש להקליד סוג הוצאה", "יש להקליד סוג הוצאה",
                                 "לא ניתן לשנות להוסיף או למחוק את שונות", "לא ניתן לשנות להוסיף או למחוק את שונות", "לא ניתן לשנות להוסיף או למחוק את שונות",
                                 "סוג הוצאה זה כבר קיים, נסה שם אחר",
-                                "שם חבר ועד זה כבר קיים, נסה שם אחר"}, Hodaot)
+                                "לא ניתן לשנות להוסיף או למחוק את הנהלה", "לא ניתן לשנות להוסיף או למחוק את הנהלה", "שם חבר ועד זה כבר קיים, נסה שם אחר",
+                                "לא ניתן לשנות להוסיף או למחוק את ועד בית", "לא ניתן לשנות להוסיף או למחוק את ועד בית", "סוג תקבול זה כבר קיים, נסה שם אחר",
+                                "לא ניתן לשנות להוסיף או למחוק את שונות", "לא ניתן לשנות להוסיף או למחוק את שונות", "סוג הוצאה זה כבר קיים, נסה שם אחר"}, Hodaot)
                   Assert.Equal({"הנהלה", "כהן"}, Shemot("tblVaadMembers", "VMemberName"))
                   Assert.Equal({"ועד בית", "כהן"}, Shemot("tblSugTakbul", "SugTakbul"))
                   Assert.Equal({"כהן", "שונות"}, Shemot("tblSugHotzaa", "SugHotzaa"))

@@ -146,6 +146,10 @@ Public Class NechesTests
                   Assert.Equal("ביאליק 5", Rashi.lblAddress.Text)
                   Assert.Equal("תל אביב", Rashi.lblCity.Text)
                   Assert.Equal(Bialik, NechesIdChoose)
+                  ' The one that is left is not reported as undeletable until it is asked for.
+                  Assert.DoesNotContain("ישנו רק נכס אחד במסד הנתונים. הוסף נכס חדש כדי לבצע פעולת מחיקת נכס", Hodaot)
+                  Rashi.btnNechesDelete.PerformClick()
+                  Assert.Equal("ישנו רק נכס אחד במסד הנתונים. הוסף נכס חדש כדי לבצע פעולת מחיקת נכס", Hodaot.Last())
               End Sub)
     End Sub
 

@@ -10,6 +10,8 @@ Public Class TizkorotTests
         Harez(Sub()
                   Dim Rashi = PtachTochna()
                   Hodaot.Clear()
+                  ' Another property's reminder is in none of the lists.
+                  Pkuda("INSERT INTO tblTizkoret (NechesId, Tdate, Ttime, Tizkoret) VALUES (?, '2026-05-01 00:00:00', '2026-05-01 08:00:00', 'של נכס אחר')", NechesIdChoose + 1)
                   KsheYiftach(Of frmTizkorot)(
                       Sub(f)
                           Assert.True(f.optLoButza.Checked)
