@@ -17,9 +17,9 @@ Partial Public Class frmMain
         Dim FinalName As String
         Dim OriginName As String
         Dim DestName As String
-        ' "hh" is the hour on a 12-hour clock. DatePart values have no leading zeros, so day and
+        ' "HH" is the hour on a 24-hour clock. DatePart values have no leading zeros, so day and
         ' month may be one or two digits.
-        Dim SheemHikia As String = Format(Now, "hh-mm-ss")
+        Dim SheemHikia As String = Format(Now, "HH-mm-ss")
         Dim gibuyName As String = "GibuyNov-" & DatePart("d", Now) & "-" & DatePart("m", Now) & "-" & DatePart("yyyy", Now) & "-" & SheemHikia
         Dim TmpPath As String = AppPath & "\" & gibuyName
         ' CreateDirectory does nothing if the folder already exists.
