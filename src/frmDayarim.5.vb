@@ -207,7 +207,6 @@ Partial Public Class frmDayarim
 
     Private Sub dtgDayarimLetter_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgDayarimLetter.CellEnter
         Dim rowClick As Integer = Me.dtgDayarimLetter.CurrentRow.Index
-        Dim colClick As Integer = 0
         Try
 
         ' If a cell value is null, ToString fails and the Catch below reports it.
@@ -294,7 +293,6 @@ Partial Public Class frmDayarim
 
     Private Sub dtgLettersHistory_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgLettersHistory.CellEnter
         Dim rowClick As Integer = Me.dtgLettersHistory.CurrentRow.Index
-        Dim colClick As Integer = 0
 
         ' Cells are read by position, using the same column order as the history query.
         LetterIdChoose = dtgLettersHistory.Item(0, rowClick).Value.ToString()
@@ -305,7 +303,6 @@ Partial Public Class frmDayarim
 
     Private Sub dtgLetterNew_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgLetterNew.CellEnter
         Dim rowClick As Integer = Me.dtgLetterNew.CurrentRow.Index
-        Dim colClick As Integer = 0
 
         DayarIdLetter = dtgLetterNew.Item(0, rowClick).Value.ToString()
         NechesIdLetter = dtgLetterNew.Item(1, rowClick).Value.ToString()
@@ -321,7 +318,6 @@ Partial Public Class frmDayarim
 
     Private Sub dtgAsefotDayarimList_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgAsefotDayarimList.CellEnter
         Dim rowClick As Integer = Me.dtgAsefotDayarimList.CurrentRow.Index
-        Dim colClick As Integer = 0
         Try
 
         ' As in the residents grid, a null id cell is reported by the Catch below, and the details

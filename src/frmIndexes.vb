@@ -177,7 +177,6 @@ Public Class frmIndexes
 
     Private Sub dtgVMembers_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dtgVMembers.CellEnter
         Dim CurrentRow As Integer = dtgVMembers.CurrentRow.Index
-        Dim l_CellColumn As Integer = 0
 
         ' The id cell text is converted to Long by implicit conversion. Update and delete act on
         ' this id.
@@ -376,7 +375,6 @@ Public Class frmIndexes
     Private Sub dtgSugTakbul_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dtgSugTakbul.CellEnter
 
         Dim CurrentRow As Integer = dtgSugTakbul.CurrentRow.Index
-        Dim l_CellColumn As Integer = 0
 
         SugTakbulIdChoose = dtgSugTakbul.Item(0, CurrentRow).Value.ToString()
         ShemSugTakbul = dtgSugTakbul.Item(2, CurrentRow).Value.ToString()
@@ -554,7 +552,6 @@ Public Class frmIndexes
     Private Sub dtgSugHotzaa_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dtgSugHotzaa.CellEnter
 
         Dim CurrentRow As Integer = dtgSugHotzaa.CurrentRow.Index
-        Dim l_CellColumn As Integer = 0
 
         SugHotzaaIdChoose = dtgSugHotzaa.Item(0, CurrentRow).Value.ToString()
         ShemSugHotzaa = dtgSugHotzaa.Item(2, CurrentRow).Value.ToString()

@@ -202,7 +202,6 @@ Public Class frmNeches
     ''' </summary>
     Private Sub dtgNechasim_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles dtgNechasim.CellEnter
         Dim currentrow As Integer = dtgNechasim.CurrentRow.Index
-        Dim currentcol As Integer = 0
         Dim ResultFromTavla As String
 
         NechesIdFromGrid = dtgNechasim.Item(0, currentrow).Value.ToString

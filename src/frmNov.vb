@@ -547,8 +547,6 @@ Public Class frmNov
         da.Update(ds, "NechesChadash")
     End Sub
     Private Sub HaatekVcheshbon()
-        Dim ItratPticha As Double
-        Dim PtichaDate As Date
 
         dsOD.Clear()
         sqlOD = "SELECT ItratPticha,PtichaDate FROM tblAmuta"

@@ -11,7 +11,6 @@ Partial Public Class frmTakbulim
                 ' goes to the Catch. If no row matches and nothing throws, the loop ends with no
                 ' message and the entry is left unchanged.
                 If row.Cells(2).Value.ToString = txtDiraKartisChoose.Text Then
-                    Dim intRowID As Integer = row.Index
                     dtgKartisDayarimList.CurrentCell = dtgKartisDayarimList.Rows(row.Index).Cells(2)
                     dtgKartisDayarimList.Select()
                     dtgKartisDayarimList.Rows(row.Index).Cells(3).Selected = True
