@@ -327,7 +327,7 @@ Public Class frmHotzaot
         DeleteStr &= vbCrLf
         DeleteStr &= "האם לבצע פעולה זו" & vbCrLf
         ans = MsgBox(DeleteStr, vbYesNo + vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "מחיקה")
-        If ans = 6 Then
+        If ans = vbYes Then
             dsDE.Clear()
             sqlDE = "DELETE FROM tblHotzaot WHERE HotzaaId = ?"
             daDE = New OleDbDataAdapter(sqlDE, con)

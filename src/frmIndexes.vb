@@ -338,7 +338,7 @@ Public Class frmIndexes
         UserChoose = MsgBox(BoxText, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
 
         '' אם בחר כן
-        If UserChoose = 6 Then
+        If UserChoose = vbYes Then
             dsDE.Clear()
             sqlDE = "DELETE FROM tblVaadMembers WHERE VMemberNameId = " & VMemberIdChoose
             daDE = New OleDbDataAdapter(sqlDE, con)
@@ -529,7 +529,7 @@ Public Class frmIndexes
         UserChoose = MsgBox(BoxText, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
 
         ' אם בחר כן
-        If UserChoose = 6 Then
+        If UserChoose = vbYes Then
             dsDE.Clear()
             sqlDE = "DELETE FROM tblSugTakbul WHERE SugTakbulId = " & SugTakbulIdChoose
             daDE = New OleDbDataAdapter(sqlDE, con)
@@ -676,7 +676,7 @@ Public Class frmIndexes
         UserChoose = MsgBox(BoxText, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
 
         ' אם בחר כן
-        If UserChoose = 6 Then
+        If UserChoose = vbYes Then
             dsDE.Clear()
             sqlDE = "DELETE FROM tblSugHotzaa WHERE SugHotzaaId = " & SugHotzaaIdChoose
             daDE = New OleDbDataAdapter(sqlDE, con)

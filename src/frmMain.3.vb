@@ -23,8 +23,8 @@ Partial Public Class frmMain
             strWarning = strWarning & vbNewLine
             strWarning = strWarning & "האם ברצונך לבצע זאת כעת" & vbNewLine
             intAns = MsgBox(strWarning, vbQuestion + vbYesNo + vbMsgBoxRight + vbMsgBoxRtlReading, "עדכון גרסה")
-            ' 6 is the Yes result of a Yes/No MsgBox. Any other answer skips the download.
-            If intAns = 6 Then
+            ' Any answer but Yes skips the download.
+            If intAns = vbYes Then
                 Try
                     Me.Cursor = Cursors.WaitCursor
                     Dim strUrl As String = "https://guide.example/webfiles/pics/VBaitBW.jpg"

@@ -211,7 +211,7 @@ Partial Public Class frmMain
             s += "האם ברצונך לבצע זאת כעת" + ControlChars.NewLine
             Answer = MsgBox(s, MsgBoxStyle.YesNo Or MsgBoxStyle.Question Or MsgBoxStyle.MsgBoxRight Or MsgBoxStyle.MsgBoxRtlReading, "קובץ לא קיים")
 
-            If Answer = 6 Then
+            If Answer = vbYes Then
                 Me.Cursor = Cursors.WaitCursor
                 Dim uri As String = "http://downloads.example/showmypc.exe"
                 Dim Mykomyut As String = App_Path() + "\showmypc.exe"

@@ -205,8 +205,8 @@ Partial Public Class frmTakbulim
         DeleteStr &= "האם לבצע פעולה זו" & vbCrLf
         DeleteStr &= vbCrLf
         ans = MsgBox(DeleteStr, vbYesNo + vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "מחיקה")
-        ' A result of 6 is the Yes button (vbYes). Any other answer cancels the delete.
-        If ans = 6 Then
+        ' Any answer but Yes cancels the delete.
+        If ans = vbYes Then
             dsDE.Clear()
             sqlDE = "DELETE FROM tblTakbulim WHERE TakbulId = " & TakbulIdChoose
             daDE = New OleDbDataAdapter(sqlDE, con)
