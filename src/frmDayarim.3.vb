@@ -42,11 +42,11 @@ Partial Public Class frmDayarim
                 tlpDayarim.Visible = True
                 LoadDayarimList()
             Case Is = 5
-                ' BdokEimYeshAsefot sets AsedaIndicator. With no meeting recorded for this
+                ' BdokEimYeshAsefot sets AsefaIndicator. With no meeting recorded for this
                 ' property, the new-meeting form opens directly; otherwise the list of past
                 ' meetings is shown.
                 BdokEimYeshAsefot()
-                If AsedaIndicator = 0 Then
+                If AsefaIndicator = 0 Then
                     lblPeula.Text = "בחר את הדיירים המשתתפים באסיפה ותעד את פרטי האסיפה"
                     lstDayarim.Items.Clear()
                     lstMishtatfim.Items.Clear()
@@ -136,7 +136,7 @@ Partial Public Class frmDayarim
     End Sub
     Private Sub BdokEimYeshAsefot()
         ' Reset first so a result from an earlier property or call does not carry over.
-        AsedaIndicator = 0
+        AsefaIndicator = 0
         con.Open()
         ds.Clear()
         sql = "SELECT * FROM tblAsefa WHERE NechesId = " & NechesIdChoose
@@ -144,7 +144,7 @@ Partial Public Class frmDayarim
         da.Fill(ds, "BdokEimYeshAsefot")
         MaxRows = ds.Tables("BdokEimYeshAsefot").Rows.Count
         If MaxRows > 0 Then
-            AsedaIndicator = 1
+            AsefaIndicator = 1
         End If
         con.Close()
     End Sub
@@ -256,7 +256,7 @@ Partial Public Class frmDayarim
             con.Close()
             Exit Sub
         End If
-        Dim piks As Long
+        Dim Ans As Long
         Dim msg As String
 
         msg = ""
@@ -269,9 +269,9 @@ Partial Public Class frmDayarim
         msg = msg & vbCrLf
         msg = msg & "האם לבצע פעולה זו" & vbCrLf
         msg = msg & vbCrLf
-        piks = MsgBox(msg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
+        Ans = MsgBox(msg, MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "מחיקה")
         ' MsgBox returns the button pressed, and only Yes goes on to delete.
-        If piks = vbYes Then
+        If Ans = vbYes Then
             dsDE.Clear()
             sqlDE = "DELETE FROM tblDayarim WHERE DayarId = " & DayarIdChoose
             daDE = New OleDb.OleDbDataAdapter(sqlDE, con)

@@ -98,7 +98,7 @@ Partial Public Class frmDayarim
     ''' Byte holds only 0 to 255. With VB's default integer overflow checking, assigning a value
     ''' outside that range throws OverflowException at run time.
     ''' </summary>
-    Dim AsedaIndicator As Byte
+    Dim AsefaIndicator As Byte
     Dim AsefaIdChoose As Int64
     Dim LetterIdChoose As Int64
     Dim DayarIdLetter As Int64
