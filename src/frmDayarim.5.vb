@@ -117,17 +117,17 @@ Partial Public Class frmDayarim
         ansMikza = MsgBox(msg, vbYesNo + vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "מחיקה")
         If ansMikza = vbYes Then
             Try
-            con.Open()
+                con.Open()
 
-            dsDE.Clear()
-            ' The DELETE text runs through Fill, which executes the command and adds no rows to
-            ' dsDE. LetterIdChoose is the letter last entered in the history grid.
-            sqlDE = "DELETE FROM tblLetter WHERE letterId = " & LetterIdChoose
-            daDE = New OleDbDataAdapter(sqlDE, con)
-            daDE.Fill(dsDE, "MechakLetter")
+                dsDE.Clear()
+                ' The DELETE text runs through Fill, which executes the command and adds no rows to
+                ' dsDE. LetterIdChoose is the letter last entered in the history grid.
+                sqlDE = "DELETE FROM tblLetter WHERE letterId = " & LetterIdChoose
+                daDE = New OleDbDataAdapter(sqlDE, con)
+                daDE.Fill(dsDE, "MechakLetter")
 
             Finally
-            con.Close()
+                con.Close()
             End Try
 
             MsgBox("המחיקה בוצעה בהצלחה", vbInformation, "מחיקה")
@@ -208,16 +208,15 @@ Partial Public Class frmDayarim
     Private Sub dtgDayarimLetter_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgDayarimLetter.CellEnter
         Dim rowClick As Integer = Me.dtgDayarimLetter.CurrentRow.Index
         Try
+            ' If a cell value is null, ToString fails and the Catch below reports it.
+            ' The history is then not loaded for that row.
+            DayarIdLetter = dtgDayarimLetter.Item(0, rowClick).Value.ToString()
 
-        ' If a cell value is null, ToString fails and the Catch below reports it.
-        ' The history is then not loaded for that row.
-        DayarIdLetter = dtgDayarimLetter.Item(0, rowClick).Value.ToString()
+            ' The string is converted to Long implicitly, so non-numeric text raises an error here,
+            ' which the Catch below also reports.
+            NechesIdLetter = dtgDayarimLetter.Item(1, rowClick).Value.ToString()
 
-        ' The string is converted to Long implicitly, so non-numeric text raises an error here,
-        ' which the Catch below also reports.
-        NechesIdLetter = dtgDayarimLetter.Item(1, rowClick).Value.ToString()
-
-        HatzegLetterHistory()
+            HatzegLetterHistory()
         Catch ex As Exception
             If con.State = ConnectionState.Open Then con.Close()
             dtgLettersHistory.Visible = False
@@ -319,12 +318,11 @@ Partial Public Class frmDayarim
     Private Sub dtgAsefotDayarimList_CellEnter(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dtgAsefotDayarimList.CellEnter
         Dim rowClick As Integer = Me.dtgAsefotDayarimList.CurrentRow.Index
         Try
+            ' As in the residents grid, a null id cell is reported by the Catch below, and the
+            ' details are not reloaded.
+            AsefaIdChoose = dtgAsefotDayarimList.Item(0, rowClick).Value.ToString()
 
-        ' As in the residents grid, a null id cell is reported by the Catch below, and the details
-        ' are not reloaded.
-        AsefaIdChoose = dtgAsefotDayarimList.Item(0, rowClick).Value.ToString()
-
-        HatzegPirteyAsefa()
+            HatzegPirteyAsefa()
         Catch ex As Exception
             If con.State = ConnectionState.Open Then con.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "שגיאה")

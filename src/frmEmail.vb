@@ -61,24 +61,24 @@ Public Class frmEmail
         Cursor.Current = Cursors.WaitCursor
 
         Try
-        SendersEmail = txtSenderEmail.Text + "@gmail.com"
-        Dim ToArray() As String = txtTo.Text.Split(",")
-        objEmail.Subject = txtSubject.Text
-        For i = 0 To ToArray.Length - 1
-            objEmail.[To].Add(ToArray(i))
-        Next
-        objEmail.From = New MailAddress(SendersEmail, "ועד הבית", System.Text.Encoding.UTF8)
-        objEmail.Body = txtMessage.Text
-        If String.IsNullOrEmpty(txtAttach.Text) Then
-        Else
-            Dim attach As New Attachment(txtAttach.Text)
-            objEmail.Attachments.Add(attach)
-        End If
-        ' The flag is cleared only after a successful send, so the data file goes with every
-        ' attempt made after btnGibuyNov until one succeeds.
-        If NovDbIndicator = 1 Then
-            NovDbAttach = New Attachment(App_Path() & "\NovDb.mdb")
-            objEmail.Attachments.Add(NovDbAttach)
+            SendersEmail = txtSenderEmail.Text + "@gmail.com"
+            Dim ToArray() As String = txtTo.Text.Split(",")
+            objEmail.Subject = txtSubject.Text
+            For i = 0 To ToArray.Length - 1
+                objEmail.[To].Add(ToArray(i))
+            Next
+            objEmail.From = New MailAddress(SendersEmail, "ועד הבית", System.Text.Encoding.UTF8)
+            objEmail.Body = txtMessage.Text
+            If String.IsNullOrEmpty(txtAttach.Text) Then
+            Else
+                Dim attach As New Attachment(txtAttach.Text)
+                objEmail.Attachments.Add(attach)
+            End If
+            ' The flag is cleared only after a successful send, so the data file goes with every
+            ' attempt made after btnGibuyNov until one succeeds.
+            If NovDbIndicator = 1 Then
+                NovDbAttach = New Attachment(App_Path() & "\NovDb.mdb")
+                objEmail.Attachments.Add(NovDbAttach)
         End If
             ' Port 587 with EnableSsl makes SmtpClient upgrade the connection with STARTTLS.
             ' SmtpClient has no implicit-TLS mode, so port 465 would not work here.
@@ -216,46 +216,46 @@ Public Class frmEmail
 
         con.Open()
         Try
-        ds.Clear()
+            ds.Clear()
 
-        ' The OleDb ? placeholder is bound by position, not by the parameter name. Only addresses
-        ' longer than 6 characters are listed.
-        sql = "SELECT NechesId,DiraNum,Lname,Email FROM tblDayarim" _
-            & " WHERE (NechesId = ?)" _
-            & " AND (len(Email)>6)"
-        da = New OleDbDataAdapter(sql, con)
-        da.SelectCommand.Parameters.AddWithValue("@NechesId", NechesIdChoose)
-        da.Fill(ds, "DayarimEmailList")
+            ' The OleDb ? placeholder is bound by position, not by the parameter name. Only
+            ' addresses longer than 6 characters are listed.
+            sql = "SELECT NechesId,DiraNum,Lname,Email FROM tblDayarim" _
+                & " WHERE (NechesId = ?)" _
+                & " AND (len(Email)>6)"
+            da = New OleDbDataAdapter(sql, con)
+            da.SelectCommand.Parameters.AddWithValue("@NechesId", NechesIdChoose)
+            da.Fill(ds, "DayarimEmailList")
 
-        MaxRows = ds.Tables("DayarimEmailList").Rows.Count
-        ' Code after Close still runs, so the grid is bound and the connection below is still
-        ' closed.
-        If MaxRows = 0 Then
-            MsgBox("פעולה זו לא ניתנת לביצוע, מאחר ועדיין לא צויינו כתובות דואר אלקטרוני של אף דייר", vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "לא קיימות כתובות דואר אלקטרוני של דיירים")
-            Me.Close()
-        End If
-        With dtgEmailDayarim
-            ' Column indexes 0–3 follow the SELECT order. CellEnter reads the address from index
-            ' 3, so reordering the SELECT changes what is hidden and what gets sent to.
-            .DataSource = ds.Tables("DayarimEmailList")
-            .Columns(0).HeaderText = "קוד נכס"
-            .Columns(0).Visible = False
+            MaxRows = ds.Tables("DayarimEmailList").Rows.Count
+            ' Code after Close still runs, so the grid is bound and the connection below is still
+            ' closed.
+            If MaxRows = 0 Then
+                MsgBox("פעולה זו לא ניתנת לביצוע, מאחר ועדיין לא צויינו כתובות דואר אלקטרוני של אף דייר", vbCritical + vbMsgBoxRight + vbMsgBoxRtlReading, "לא קיימות כתובות דואר אלקטרוני של דיירים")
+                Me.Close()
+            End If
+            With dtgEmailDayarim
+                ' Column indexes 0–3 follow the SELECT order. CellEnter reads the address from
+                ' index 3, so reordering the SELECT changes what is hidden and what gets sent to.
+                .DataSource = ds.Tables("DayarimEmailList")
+                .Columns(0).HeaderText = "קוד נכס"
+                .Columns(0).Visible = False
 
-            .Columns(1).HeaderText = "דירה"
-            .Columns(1).Width = 40
-            .Columns(1).ReadOnly = True
+                .Columns(1).HeaderText = "דירה"
+                .Columns(1).Width = 40
+                .Columns(1).ReadOnly = True
 
-            .Columns(2).HeaderText = "שם משפחה"
-            .Columns(2).Width = 70
-            .Columns(2).ReadOnly = True
+                .Columns(2).HeaderText = "שם משפחה"
+                .Columns(2).Width = 70
+                .Columns(2).ReadOnly = True
 
-            .Columns(3).HeaderText = "דואר אלקטרוני"
-            .Columns(3).Width = 180
-            .Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-            .Columns(3).ReadOnly = True
-        End With
+                .Columns(3).HeaderText = "דואר אלקטרוני"
+                .Columns(3).Width = 180
+                .Columns(3).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                .Columns(3).ReadOnly = True
+            End With
         Finally
-        con.Close()
+            con.Close()
         End Try
 
     End Sub

@@ -135,50 +135,50 @@ Public Class frmNov
         Cursor.Current = Cursors.WaitCursor
 
         Try
-        conOD.Open()
-        con.Open()
+            conOD.Open()
+            con.Open()
 
-        lstShidrug.Items.Clear()
-        lstShidrug.Items.Add("...אנא המתן... ... מעתיק נתונים ...")
+            lstShidrug.Items.Clear()
+            lstShidrug.Items.Add("...אנא המתן... ... מעתיק נתונים ...")
 
-        HaatekUserDetails()
-        HaatekNeches()
-        KodNechesChadash()
-        HaatekVcheshbon()
-        MisparDayarimInOldDb()
-        ShmorDayarimFromOldToNewDb()
-        MisparAsefotKayamotOldDb()
-        If MaxRowsOD <> 0 Then
-            HaatekAsefot()
-        End If
-        MisparVMembersOldDb()
-        HaatekVaadMembers()
-        MisparSugTakbulOldDb()
-        HaatekSugTakbul()
-        MisparTakbulimInOldDb()
-        If MaxRowsOD <> 0 Then
-            HaatekTakbulim()
-        End If
-        MisparGviyaShnatiInOldDb()
-        If MaxRowsOD <> 0 Then
-            HaatekGviyaShnati()
-        End If
-        MisparSugHotzaalOldDb()
-        HaatekSugHotzaa()
-        MisparHotzaotInOldDb()
-        If MaxRowsOD <> 0 Then
-            HaatekHotzaot()
-        End If
+            HaatekUserDetails()
+            HaatekNeches()
+            KodNechesChadash()
+            HaatekVcheshbon()
+            MisparDayarimInOldDb()
+            ShmorDayarimFromOldToNewDb()
+            MisparAsefotKayamotOldDb()
+            If MaxRowsOD <> 0 Then
+                HaatekAsefot()
+            End If
+            MisparVMembersOldDb()
+            HaatekVaadMembers()
+            MisparSugTakbulOldDb()
+            HaatekSugTakbul()
+            MisparTakbulimInOldDb()
+            If MaxRowsOD <> 0 Then
+                HaatekTakbulim()
+            End If
+            MisparGviyaShnatiInOldDb()
+            If MaxRowsOD <> 0 Then
+                HaatekGviyaShnati()
+            End If
+            MisparSugHotzaalOldDb()
+            HaatekSugHotzaa()
+            MisparHotzaotInOldDb()
+            If MaxRowsOD <> 0 Then
+                HaatekHotzaot()
+            End If
 
-        MechakNechesRek()
-        HafelNechesMeshudrag()
-        NechesNivchar()
+            MechakNechesRek()
+            HafelNechesMeshudrag()
+            NechesNivchar()
 
         Finally
-        conOD.Close()
-        con.Close()
+            conOD.Close()
+            con.Close()
 
-        Cursor.Current = Cursors.Default
+            Cursor.Current = Cursors.Default
         End Try
         Me.Close()
 
