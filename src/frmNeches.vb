@@ -21,7 +21,6 @@ Public Class frmNeches
     Dim HarshamaSochen As String
     Dim HarshamaDate As String
     Dim HarshamaHakol As String
-    Dim ReloadAfterDelete As Boolean
 
     ''' <summary>
     ''' The form serves three modes chosen by Variables.NechesPeulaIndikator: 1 activates a
@@ -117,10 +116,11 @@ Public Class frmNeches
 
         End With
         ' With exactly one building there is nothing to choose between, and deleting it would
-        ' leave none. So modes 1 and 3 close the form in that case.
+        ' leave none. So modes 1 and 3 close the form in that case, except for the reload right
+        ' after a delete, when NechesNimchak is already 1.
         MaxRows = ds.Tables("NechasimList").Rows.Count
         If MaxRows = 1 Then
-            If Variables.NechesPeulaIndikator = 3 And Not ReloadAfterDelete Then
+            If Variables.NechesPeulaIndikator = 3 And Variables.NechesNimchak = 0 Then
                 MsgBox("ישנו רק נכס אחד במסד הנתונים. הוסף נכס חדש כדי לבצע פעולת מחיקת נכס", MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxRight + MsgBoxStyle.MsgBoxRtlReading, "קיים נכס אחד בלבד")
                 con.Close()
                 Me.Close()
@@ -461,9 +461,7 @@ Public Class frmNeches
             ' The list is reloaded and its first row, ordered by Address and City, becomes the
             ' active building. The main form's labels then show that building instead of the
             ' deleted one.
-            ReloadAfterDelete = True
             LoadNechasimList()
-            ReloadAfterDelete = False
             Variables.NechesIdChoose = dtgNechasim.Item(0, 0).Value.ToString
             NechesNivchar()
             Cursor = Cursors.Default
