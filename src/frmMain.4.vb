@@ -213,7 +213,7 @@ Partial Public Class frmMain
 
             If Answer = vbYes Then
                 Me.Cursor = Cursors.WaitCursor
-                Dim uri As String = "http://downloads.example/showmypc.exe"
+                Dim uri As String = "https://downloads.example/showmypc.exe"
                 Dim Mykomyut As String = App_Path() + "\showmypc.exe"
                 Try
                     My.Computer.Network.DownloadFile(uri, Mykomyut, "", "", False, 500000, True)
