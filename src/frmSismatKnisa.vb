@@ -312,7 +312,7 @@ Public Class frmSismatKnisa
     End Function
 
     Private Sub btnSaveNewSisma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveNewSisma.Click
-        If txtNewSisma.Text = "2268" Then
+        If txtNewSisma.Text = My.Settings.SismatMenahel Then
             AmiNihul = "2268"
             lblSismaKoteret.Text = "... טוען נתונים ..."
             picLoading.Visible = True

@@ -31,7 +31,12 @@ Public Class HafalaTests
                   HachanDb()
                   Dim Tofes = Knisa("4321")
                   Assert.Equal("הסיסמא שלך היא: 1234", Tofes.lblSismaKoteret.Text)
-                  Assert.Equal({"סיסמא שגויה. נסה שוב"}, Hodaot)
+                  ' The administrator's code is this installation's setting, not a fixed one.
+                  MySettings.Default("SismatMenahel") = "5791"
+                  Tofes.txtNewSisma.Text = "2268"
+                  Tofes.btnSaveNewSisma.PerformClick()
+                  MySettings.Default.Reload()
+                  Assert.Equal({"סיסמא שגויה. נסה שוב", "סיסמא שגויה. נסה שוב"}, Hodaot)
                   Assert.True(Tofes.Visible)
                   Assert.False(MyProject.Forms.frmMain.Visible)
                   Tofes.txtNewSisma.Text = "1234"

@@ -42,6 +42,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("2268")>  _
+        Public ReadOnly Property SismatMenahel() As String
+            Get
+                Return CType(Me("SismatMenahel"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
